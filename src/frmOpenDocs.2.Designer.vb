@@ -1,0 +1,5 @@
+Partial Class frmOpenDocs
+    Inherits System.Windows.Forms.Form
+
+
+End Class

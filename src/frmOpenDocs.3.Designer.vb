@@ -1,0 +1,4 @@
+Partial Class frmOpenDocs
+    Inherits System.Windows.Forms.Form
+
+End Class
