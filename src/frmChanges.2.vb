@@ -190,6 +190,7 @@ Partial Public Class frmChanges
             iworksheet(0, 11).Value = "Bounding Box:"
             iworksheet(0, 12).Value = "Extended Geometry (Face Info):"
             iworksheet(0, 13).Value = "Extended Geometry (Geom Info):"
+            iworksheet(0, 14).Value = "Width:"
             iworksheet(0, 0).EntireRow.Font.Bold = True
             iworksheet(0, 0).EntireRow.Font.Size = 12
         End If
@@ -517,6 +518,61 @@ Partial Public Class frmChanges
         defCells(0, 1).EntireColumn.AutoFit()
         WorkbookView1.ReleaseLock()
     End Sub
+
+    ''' <summary>
+    ''' Compares file1 (the current model) with file2 (the previous one): the Info sheet, then one
+    ''' sheet per checked category, then the Deleted, Added and Modified sheets of each. Returns True.
+    ''' </summary>
+    Public Function RunComparison(file1 As String, file2 As String) As Boolean
+        SharedParams.wb = WorkbookView1
+        Dim workbook As IWorkbook = WorkbookView1.ActiveWorkbook
+        Dim docs As Document() = {Rvtapp.Application.OpenDocumentFile(file1), Rvtapp.Application.OpenDocumentFile(file2)}
+        Dim info As String() = {"Current Model:", file1, "Previous Model:", file2, "Date:", Date.Now.ToString(), "Mode:", If(Licensing.ActiveLic, "Licensed", "Demo")}
+        For i = 0 To 7
+            ExtractToSheet(workbook, "Info", i \ 2, i Mod 2, info(i))
+        Next
+        Dim sheets As New List(Of String)
+        For Each cat In Categories().Where(Function(x) x.Item3)
+            Dim name As String = cat.Item1
+            sheets.Add(name)
+            CreateNewSheet(workbook, name)
+            Dim opts = ColumnOptions(name)
+            WorkbookView1.GetLock()
+            Dim heads = Enumerable.Range(1, opts.Count).Select(Function(c) workbook.Worksheets(name).Cells(0, c).Value.ToString()).ToList()
+            WorkbookView1.ReleaseLock()
+            ' Current model first, then previous; matched by id. Demo mode keeps 20 of each.
+            Dim els = docs.Select(Function(d) New FilteredElementCollector(d).OfCategory(cat.Item2).ToElements().Where(Function(el) OfCheckedKind(el, name)).Take(If(Licensing.ActiveLic, Integer.MaxValue, 20)).ToList()).ToArray()
+            Dim olds = els(1).ToDictionary(Function(el) el.Id.ToString())
+            Dim ids As New HashSet(Of String)(els(0).Select(Function(el) el.Id.ToString()))
+            Dim row As Integer = 1
+            For Each el In els(0).Concat(els(1).Where(Function(x) Not ids.Contains(x.Id.ToString())))
+                Dim id As String = el.Id.ToString()
+                Dim old As Element = Nothing
+                Dim status As String = If(ids.Contains(id), "New Element, not present in older version", "Removed Element, not present in this version")
+                Dim both As Boolean = ids.Contains(id) AndAlso olds.TryGetValue(id, old)
+                Dim changed As String = ""
+                For c = 1 To heads.Count
+                    If Not opts(c - 1).Item1 Then Continue For
+                    Dim v As String = ElementValue(el, heads(c - 1))
+                    If both AndAlso ValuesDiffer(v, ElementValue(old, heads(c - 1)), opts(c - 1).Item2) Then changed &= ", " & heads(c - 1).TrimEnd(":"c)
+                    ExtractToSheet(workbook, name, row, c + 1, v)
+                Next
+                If both Then status = If(changed = "", "No Change", "Mod: " & changed)
+                ExtractToSheet(workbook, name, row, 0, id)
+                ExtractToSheet(workbook, name, row, 1, status)
+                row += 1
+            Next
+        Next
+        docs(0).Close(False)
+        docs(1).Close(False)
+        For Each sheet As String In sheets
+            workbook.Worksheets(sheet).Select()
+            Button1_Click(Nothing, EventArgs.Empty)
+            Button2_Click(Nothing, EventArgs.Empty)
+            Button3_Click(Nothing, EventArgs.Empty)
+        Next
+        Return True
+    End Function
 
     ''' <summary>
     ''' Repaints the form and the picture box on every tick.

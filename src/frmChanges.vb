@@ -281,6 +281,7 @@ Partial Public Class frmChanges
         ' The file paths are read from SharedParams at this point, so changes made after the form
         ' is shown are not seen by this comparison.
         isComplete = RunComparison(SharedParams.compFile1, SharedParams.compFile2)
+        If isComplete Then Me.Close()
 
     End Sub
 

@@ -1,4 +1,0 @@
-Partial Class frmOpenDocs
-    Inherits System.Windows.Forms.Form
-
-End Class
