@@ -1,0 +1,80 @@
+Imports System.Reflection
+Imports ZenveTro
+Imports ZenveTro.SharedParams
+
+Public Class ComparisonTests
+    Private Shared Function Walls(folder As String, name As String, ParamArray lines As String()) As String
+        Return Model(folder, name, lines.Select(Function(w) w.Replace("W|", "|Walls|")).ToArray())
+    End Function
+
+    <Fact>
+    Public Sub Statuses_follow_the_checked_properties_and_their_tolerance()
+        Fresh()
+        Dim d = NewFolder()
+        CheckWalls = True : cbWallName = True : cbWallHeight = True : cbWallLoc = True : txtWallLoc = "0.5"
+        Dim cur = Walls(d, "cur.rvt", "1W|Wall|Height=10|Location=0,0,0;10,0,0", "2W|Wall|Height=12|Location=1,0,0;11,0,0",
+                        "3W|Wall|Height=10|Location=0.2,0,0;10.2,0,0", "5W|Wall|Height=10", "6W|Wall|Height=10|Width=2")
+        Dim prev = Walls(d, "prev.rvt", "1W|Wall|Height=10|Location=0,0,0;10,0,0", "2W|Wall|Height=10|Location=0,0,0;10,0,0",
+                         "3W|Wall|Height=10|Location=0,0,0;10,0,0", "4W|Wall|Height=10", "6W|Wall|Height=10|Width=1")
+        Dim wb = Compare(cur, prev).Workbook
+
+        Assert.Equal({"1=No Change", "2=Mod: , Height, Location Orientation Coords", "3=No Change", "5=New Element, not present in older version",
+                      "6=No Change", "4=Removed Element, not present in this version"}, Rows(wb, "Walls"))
+        Assert.Equal("Demo", wb.Worksheets("Info").Cells(3, 1).Value)
+        Assert.Equal({"4="}, Rows(wb, "Walls - Deleted"))
+        Assert.Equal({"5="}, Rows(wb, "Walls - Added"))
+        Assert.Equal({"2=Mod: , Height, Location Orientation Coords"}, Rows(wb, "Walls - Modified"))
+        Assert.Empty(frmChanges.Rvtapp.Application.Documents)
+    End Sub
+
+    <Fact>
+    Public Sub Demo_mode_keeps_20_elements_and_walls_are_filtered_by_kind()
+        Fresh()
+        Dim d = NewFolder()
+        CheckWalls = True : cbWallName = True
+        Dim many = Walls(d, "many.rvt", Enumerable.Range(1, 25).Select(Function(i) i & "W|Wall").ToArray())
+        Assert.Equal(20, Rows(Compare(many, many).Workbook, "Walls").Length)
+
+        Fresh()
+        CheckWalls = True : cbWallStruct = True
+        Dim kinds = Walls(d, "kinds.rvt", "1W|Bearing|Structural=1", "2W|Partition|Structural=0")
+        Assert.Equal({"1=No Change"}, Rows(Compare(kinds, kinds).Workbook, "Walls"))
+    End Sub
+
+    <Fact>
+    Public Sub Running_an_extraction_again_shows_the_existing_sheet()
+        Fresh()
+        CheckDoors = True : cbDoorName = True
+        Dim doors = Model(NewFolder(), "doors.rvt", "7|Doors|Door")
+        Dim f = Compare(doors, doors)
+        Dim wb = f.Workbook
+        Dim count = wb.Worksheets.Count
+        wb.Worksheets("Doors").Select()
+        GetType(frmChanges).GetMethod("Button1_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+        Assert.Equal(count, wb.Worksheets.Count)
+        Assert.Equal("Doors - Deleted", wb.ActiveWorksheet.Name)
+    End Sub
+
+    <Fact>
+    Public Sub Saving_the_workbook_writes_a_readable_xlsx()
+        Fresh()
+        CheckDoors = True : cbDoorName = True
+        Dim d = NewFolder()
+        Dim doors = Model(d, "doors.rvt", "7|Doors|Door")
+        Compare(doors, doors)
+        Dim xlsx = IO.Path.Combine(d, "report.xlsx")
+        Call New c_cmdChangeManager().SaveActiveWorkbook(SharedParams.wb, xlsx)
+        Assert.Equal({"Info", "Doors", "Doors - Deleted", "Doors - Added", "Doors - Modified"}, MiniExcelLibs.MiniExcel.GetSheetNames(xlsx))
+        Dim row = CType(MiniExcelLibs.MiniExcel.Query(xlsx, sheetName:="Doors").ElementAt(1), IDictionary(Of String, Object))
+        Assert.Equal({"7", "No Change", "Door"}, {row("A").ToString(), row("B"), row("C")})
+    End Sub
+
+    <Fact>
+    Public Sub Values_differ_outside_their_numbers_or_beyond_the_tolerance()
+        Assert.False(ModUtils.ValuesDiffer("(1, 2, 3)", "(1, 2.4, 3)", "0.5"))
+        Assert.True(ModUtils.ValuesDiffer("(1, 2, 3)", "(1, 2.6, 3)", "0.5"))
+        Assert.True(ModUtils.ValuesDiffer("1", "1.1", "not a number"))
+        Assert.True(ModUtils.ValuesDiffer("Basic Wall", "Basic Wall 2", ""))
+        Assert.True(ModUtils.ValuesDiffer("(1, 2)", "(1, 2, 3)", "5"))
+    End Sub
+End Class
