@@ -1,5 +1,3 @@
-Imports System.Drawing
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmOpenDocs
     Inherits System.Windows.Forms.Form
@@ -21,358 +19,1497 @@ Partial Class frmOpenDocs
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Label1 = New Label With {.AutoSize = True, .Location = New Point(12, 15), .Name = "Label1", .Text = "Current model"}
-        Me.basetxtCurMod = New TextBox With {.Location = New Point(110, 12), .Name = "basetxtCurMod", .Size = New Size(560, 20)}
-        Me.Button1 = New Button With {.Location = New Point(676, 11), .Name = "Button1", .Size = New Size(36, 22), .Text = "..."}
-        Me.Label2 = New Label With {.AutoSize = True, .Location = New Point(12, 43), .Name = "Label2", .Text = "Previous model"}
-        Me.basetxtPrevMod = New TextBox With {.Location = New Point(110, 40), .Name = "basetxtPrevMod", .Size = New Size(560, 20)}
-        Me.Button2 = New Button With {.Location = New Point(676, 39), .Name = "Button2", .Size = New Size(36, 22), .Text = "..."}
-        Me.Label5 = New Label With {.AutoSize = True, .Location = New Point(12, 71), .Name = "Label5", .Text = "Template"}
-        Me.basetxtTemplate = New TextBox With {.Location = New Point(110, 68), .Name = "basetxtTemplate", .Size = New Size(560, 20)}
-        Me.Button4 = New Button With {.Location = New Point(676, 67), .Name = "Button4", .Size = New Size(36, 22), .Text = "..."}
-        Me.TabControl1 = New TabControl With {.Location = New Point(12, 96), .Name = "TabControl1", .Size = New Size(700, 390)}
-        Me.TabPage1 = New TabPage With {.Name = "TabPage1", .Text = "Columns"}
-        Me.Label6 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label6", .Text = "Tolerance"}
-        Me.cbColName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbColName", .Text = "Name"}
-        Me.cbColBaseLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbColBaseLevel", .Text = "Base Level"}
-        Me.cbColBaseLevelO = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbColBaseLevelO", .Text = "Base Offset"}
-        Me.txtColBaseLevelO = New TextBox With {.Location = New Point(230, 75), .Name = "txtColBaseLevelO"}
-        Me.cbColTopLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbColTopLevel", .Text = "Top Level"}
-        Me.cbColTopLevelO = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbColTopLevelO", .Text = "Top Offset"}
-        Me.txtColTopLevelO = New TextBox With {.Location = New Point(230, 123), .Name = "txtColTopLevelO"}
-        Me.cbColLoc = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbColLoc", .Text = "Location"}
-        Me.txtColLoc = New TextBox With {.Location = New Point(230, 147), .Name = "txtColLoc"}
-        Me.cbColVol = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbColVol", .Text = "Volume"}
-        Me.txtColVol = New TextBox With {.Location = New Point(230, 171), .Name = "txtColVol"}
-        Me.cbColMat = New CheckBox With {.AutoSize = True, .Location = New Point(10, 196), .Name = "cbColMat", .Text = "Material"}
-        Me.cbColEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 220), .Name = "cbColEx", .Text = "Extended Geometry"}
-        Me.txtColEx = New TextBox With {.Location = New Point(230, 219), .Name = "txtColEx"}
-        Me.cbColArch = New CheckBox With {.AutoSize = True, .Location = New Point(360, 28), .Name = "cbColArch", .Text = "Architectural"}
-        Me.cbColStruct = New CheckBox With {.AutoSize = True, .Location = New Point(360, 52), .Name = "cbColStruct", .Text = "Structural"}
-        Me.TabPage1.Controls.AddRange(New Control() {Me.Label6, Me.cbColName, Me.cbColBaseLevel, Me.cbColBaseLevelO, _
-            Me.txtColBaseLevelO, Me.cbColTopLevel, Me.cbColTopLevelO, Me.txtColTopLevelO, Me.cbColLoc, Me.txtColLoc, _
-            Me.cbColVol, Me.txtColVol, Me.cbColMat, Me.cbColEx, Me.txtColEx, Me.cbColArch, Me.cbColStruct})
-        Me.TabPage2 = New TabPage With {.Name = "TabPage2", .Text = "Doors"}
-        Me.Label37 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label37", .Text = "Tolerance"}
-        Me.cbDoorName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbDoorName", .Text = "Name"}
-        Me.cbDoorLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbDoorLevel", .Text = "Level"}
-        Me.cbDoorSillHeight = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbDoorSillHeight", .Text = "Sill Height"}
-        Me.txtDoorSillHeight = New TextBox With {.Location = New Point(230, 75), .Name = "txtDoorSillHeight"}
-        Me.cbDoorHeadHeight = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbDoorHeadHeight", .Text = "Head Height"}
-        Me.txtDoorHeadHeight = New TextBox With {.Location = New Point(230, 99), .Name = "txtDoorHeadHeight"}
-        Me.cbDoorMat = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbDoorMat", .Text = "Material"}
-        Me.cbDoorLoc = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbDoorLoc", .Text = "Location Point"}
-        Me.txtDoorLoc = New TextBox With {.Location = New Point(230, 147), .Name = "txtDoorLoc"}
-        Me.cbDoorEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbDoorEx", .Text = "Extended Geometry"}
-        Me.txtDoorEx = New TextBox With {.Location = New Point(230, 171), .Name = "txtDoorEx"}
-        Me.TabPage2.Controls.AddRange(New Control() {Me.Label37, Me.cbDoorName, Me.cbDoorLevel, Me.cbDoorSillHeight, _
-            Me.txtDoorSillHeight, Me.cbDoorHeadHeight, Me.txtDoorHeadHeight, Me.cbDoorMat, Me.cbDoorLoc, Me.txtDoorLoc, _
-            Me.cbDoorEx, Me.txtDoorEx})
-        Me.TabPage3 = New TabPage With {.Name = "TabPage3", .Text = "Floors"}
-        Me.Label13 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label13", .Text = "Tolerance"}
-        Me.cbFlrName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbFlrName", .Text = "Name"}
-        Me.cbFlrLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbFlrLevel", .Text = "Level"}
-        Me.cbFlrLevelO = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbFlrLevelO", .Text = "Level Offset"}
-        Me.txtFlrLevelO = New TextBox With {.Location = New Point(230, 75), .Name = "txtFlrLevelO"}
-        Me.cbFlrTopLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbFlrTopLevel", .Text = "Elevation at Top"}
-        Me.cbFlrBotLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbFlrBotLevel", .Text = "Elevation at Bottom"}
-        Me.cbFlrVol = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbFlrVol", .Text = "Volume"}
-        Me.txtFlrVol = New TextBox With {.Location = New Point(230, 147), .Name = "txtFlrVol"}
-        Me.cbFlrThickness = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbFlrThickness", .Text = "Thickness"}
-        Me.txtFlrThk = New TextBox With {.Location = New Point(230, 171), .Name = "txtFlrThk"}
-        Me.cbFlrMat = New CheckBox With {.AutoSize = True, .Location = New Point(10, 196), .Name = "cbFlrMat", .Text = "Material"}
-        Me.cbFlrFaceArea = New CheckBox With {.AutoSize = True, .Location = New Point(10, 220), .Name = "cbFlrFaceArea", .Text = "Total Face Area"}
-        Me.txtFlrFaceArea = New TextBox With {.Location = New Point(230, 219), .Name = "txtFlrFaceArea"}
-        Me.cbFlrEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 244), .Name = "cbFlrEx", .Text = "Extended Geometry"}
-        Me.txtFlrEx = New TextBox With {.Location = New Point(230, 243), .Name = "txtFlrEx"}
-        Me.cbFlrStruct = New CheckBox With {.AutoSize = True, .Location = New Point(360, 28), .Name = "cbFlrStruct", .Text = "Structural"}
-        Me.cbFlrNonStruct = New CheckBox With {.AutoSize = True, .Location = New Point(360, 52), .Name = "cbFlrNonStruct", .Text = "Non-structural"}
-        Me.TabPage3.Controls.AddRange(New Control() {Me.Label13, Me.cbFlrName, Me.cbFlrLevel, Me.cbFlrLevelO, _
-            Me.txtFlrLevelO, Me.cbFlrTopLevel, Me.cbFlrBotLevel, Me.cbFlrVol, Me.txtFlrVol, Me.cbFlrThickness, _
-            Me.txtFlrThk, Me.cbFlrMat, Me.cbFlrFaceArea, Me.txtFlrFaceArea, Me.cbFlrEx, Me.txtFlrEx, Me.cbFlrStruct, _
-            Me.cbFlrNonStruct})
-        Me.TabPage4 = New TabPage With {.Name = "TabPage4", .Text = "Generic Models"}
-        Me.Label49 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label49", .Text = "Tolerance"}
-        Me.cbGenName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbGenName", .Text = "Name"}
-        Me.cbGenVol = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbGenVol", .Text = "Volume"}
-        Me.txtGenVol = New TextBox With {.Location = New Point(230, 51), .Name = "txtGenVol"}
-        Me.cbGenMat = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbGenMat", .Text = "Material"}
-        Me.cbGenBB = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbGenBB", .Text = "Bounding Box"}
-        Me.txtGenBB = New TextBox With {.Location = New Point(230, 99), .Name = "txtGenBB"}
-        Me.TabPage4.Controls.AddRange(New Control() {Me.Label49, Me.cbGenName, Me.cbGenVol, Me.txtGenVol, Me.cbGenMat, _
-            Me.cbGenBB, Me.txtGenBB})
-        Me.TabPage5 = New TabPage With {.Name = "TabPage5", .Text = "Mass"}
-        Me.Label55 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label55", .Text = "Tolerance"}
-        Me.cbMassName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbMassName", .Text = "Name"}
-        Me.cbMassElev = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbMassElev", .Text = "Elevation"}
-        Me.txtMassElev = New TextBox With {.Location = New Point(230, 51), .Name = "txtMassElev"}
-        Me.cbMassArea = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbMassArea", .Text = "Surface Area"}
-        Me.txtMassArea = New TextBox With {.Location = New Point(230, 75), .Name = "txtMassArea"}
-        Me.cbMassVol = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbMassVol", .Text = "Volume"}
-        Me.txtMassVol = New TextBox With {.Location = New Point(230, 99), .Name = "txtMassVol"}
-        Me.cbMassMat = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbMassMat", .Text = "Material"}
-        Me.cbMassLoc = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbMassLoc", .Text = "Location Point"}
-        Me.txtMassLoc = New TextBox With {.Location = New Point(230, 147), .Name = "txtMassLoc"}
-        Me.cbMassEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbMassEx", .Text = "Extended Geometry"}
-        Me.txtMassEx = New TextBox With {.Location = New Point(230, 171), .Name = "txtMassEx"}
-        Me.TabPage5.Controls.AddRange(New Control() {Me.Label55, Me.cbMassName, Me.cbMassElev, Me.txtMassElev, _
-            Me.cbMassArea, Me.txtMassArea, Me.cbMassVol, Me.txtMassVol, Me.cbMassMat, Me.cbMassLoc, Me.txtMassLoc, _
-            Me.cbMassEx, Me.txtMassEx})
-        Me.TabPage6 = New TabPage With {.Name = "TabPage6", .Text = "Roofs"}
-        Me.Label67 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label67", .Text = "Tolerance"}
-        Me.cbRoofName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbRoofName", .Text = "Name"}
-        Me.cbRoofLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbRoofLevel", .Text = "Base Level"}
-        Me.cbRoofLevelO = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbRoofLevelO", .Text = "Base Level Offset"}
-        Me.txtRoofOffset = New TextBox With {.Location = New Point(230, 75), .Name = "txtRoofOffset"}
-        Me.cbRoofConstructionP = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbRoofConstructionP", .Text = "Construction Parameters"}
-        Me.cbRoofSlope = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbRoofSlope", .Text = "Slope"}
-        Me.txtRoofSlope = New TextBox With {.Location = New Point(230, 123), .Name = "txtRoofSlope"}
-        Me.cbRoofThk = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbRoofThk", .Text = "Thickness"}
-        Me.txtRoofThk = New TextBox With {.Location = New Point(230, 147), .Name = "txtRoofThk"}
-        Me.cbRoofArea = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbRoofArea", .Text = "Area"}
-        Me.txtRoofArea = New TextBox With {.Location = New Point(230, 171), .Name = "txtRoofArea"}
-        Me.cbRoofMat = New CheckBox With {.AutoSize = True, .Location = New Point(10, 196), .Name = "cbRoofMat", .Text = "Material"}
-        Me.cbRoofBB = New CheckBox With {.AutoSize = True, .Location = New Point(10, 220), .Name = "cbRoofBB", .Text = "Bounding Box"}
-        Me.txtRoofLocBB = New TextBox With {.Location = New Point(230, 219), .Name = "txtRoofLocBB"}
-        Me.cbRoofEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 244), .Name = "cbRoofEx", .Text = "Extended Geometry"}
-        Me.txtRoofEx = New TextBox With {.Location = New Point(230, 243), .Name = "txtRoofEx"}
-        Me.TabPage6.Controls.AddRange(New Control() {Me.Label67, Me.cbRoofName, Me.cbRoofLevel, Me.cbRoofLevelO, _
-            Me.txtRoofOffset, Me.cbRoofConstructionP, Me.cbRoofSlope, Me.txtRoofSlope, Me.cbRoofThk, Me.txtRoofThk, _
-            Me.cbRoofArea, Me.txtRoofArea, Me.cbRoofMat, Me.cbRoofBB, Me.txtRoofLocBB, Me.cbRoofEx, Me.txtRoofEx})
-        Me.TabPage7 = New TabPage With {.Name = "TabPage7", .Text = "Stairs"}
-        Me.Label61 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label61", .Text = "Tolerance"}
-        Me.cbStrName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbStrName", .Text = "Name"}
-        Me.cbStrBaseLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbStrBaseLevel", .Text = "Base Level"}
-        Me.cbStrBaseLevelO = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbStrBaseLevelO", .Text = "Base Level Offset"}
-        Me.txtStrBaseLevelO = New TextBox With {.Location = New Point(230, 75), .Name = "txtStrBaseLevelO"}
-        Me.cbStrTopLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbStrTopLevel", .Text = "Top Level"}
-        Me.cbStrTopLevelO = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbStrTopLevelO", .Text = "Top Level Offset"}
-        Me.txtStrTopLevelO = New TextBox With {.Location = New Point(230, 123), .Name = "txtStrTopLevelO"}
-        Me.cbStrHeight = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbStrHeight", .Text = "Height"}
-        Me.txtStrHeight = New TextBox With {.Location = New Point(230, 147), .Name = "txtStrHeight"}
-        Me.cbStrWidth = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbStrWidth", .Text = "Width"}
-        Me.txtStrWidth = New TextBox With {.Location = New Point(230, 171), .Name = "txtStrWidth"}
-        Me.cbStrNrRisers = New CheckBox With {.AutoSize = True, .Location = New Point(10, 196), .Name = "cbStrNrRisers", .Text = "Number of Risers"}
-        Me.cbStrRiserHeight = New CheckBox With {.AutoSize = True, .Location = New Point(10, 220), .Name = "cbStrRiserHeight", .Text = "Riser Height"}
-        Me.txtStrRiserHeight = New TextBox With {.Location = New Point(230, 219), .Name = "txtStrRiserHeight"}
-        Me.cbStrTreadDepth = New CheckBox With {.AutoSize = True, .Location = New Point(10, 244), .Name = "cbStrTreadDepth", .Text = "Tread Depth"}
-        Me.txtStrTreadDepth = New TextBox With {.Location = New Point(230, 243), .Name = "txtStrTreadDepth"}
-        Me.cbStrMat = New CheckBox With {.AutoSize = True, .Location = New Point(10, 268), .Name = "cbStrMat", .Text = "Material"}
-        Me.cbStrBB = New CheckBox With {.AutoSize = True, .Location = New Point(10, 292), .Name = "cbStrBB", .Text = "Bounding Box"}
-        Me.txtStrBB = New TextBox With {.Location = New Point(230, 291), .Name = "txtStrBB"}
-        Me.cbStrEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 316), .Name = "cbStrEx", .Text = "Extended Geometry"}
-        Me.txtStrEx = New TextBox With {.Location = New Point(230, 315), .Name = "txtStrEx"}
-        Me.TabPage7.Controls.AddRange(New Control() {Me.Label61, Me.cbStrName, Me.cbStrBaseLevel, Me.cbStrBaseLevelO, _
-            Me.txtStrBaseLevelO, Me.cbStrTopLevel, Me.cbStrTopLevelO, Me.txtStrTopLevelO, Me.cbStrHeight, _
-            Me.txtStrHeight, Me.cbStrWidth, Me.txtStrWidth, Me.cbStrNrRisers, Me.cbStrRiserHeight, _
-            Me.txtStrRiserHeight, Me.cbStrTreadDepth, Me.txtStrTreadDepth, Me.cbStrMat, Me.cbStrBB, Me.txtStrBB, _
-            Me.cbStrEx, Me.txtStrEx})
-        Me.TabPage8 = New TabPage With {.Name = "TabPage8", .Text = "Beams"}
-        Me.Label21 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label21", .Text = "Tolerance"}
-        Me.cbBmName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbBmName", .Text = "Name"}
-        Me.cbBmRefLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbBmRefLevel", .Text = "Reference Level"}
-        Me.cbBmStartLevelO = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbBmStartLevelO", .Text = "Start Level Offset"}
-        Me.txtBmStartLevelO = New TextBox With {.Location = New Point(230, 75), .Name = "txtBmStartLevelO"}
-        Me.cbBmEndLevelO = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbBmEndLevelO", .Text = "End Level Offset"}
-        Me.txtBmEndLevelO = New TextBox With {.Location = New Point(230, 99), .Name = "txtBmEndLevelO"}
-        Me.cbBmElevatTop = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbBmElevatTop", .Text = "Elevation at Top"}
-        Me.txtBmElevatTop = New TextBox With {.Location = New Point(230, 123), .Name = "txtBmElevatTop"}
-        Me.cbBmElevatBot = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbBmElevatBot", .Text = "Elevation at Bottom"}
-        Me.txtBmElevatBot = New TextBox With {.Location = New Point(230, 147), .Name = "txtBmElevatBot"}
-        Me.cbBmRot = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbBmRot", .Text = "Rotation"}
-        Me.txtBmRot = New TextBox With {.Location = New Point(230, 171), .Name = "txtBmRot"}
-        Me.cbBmLength = New CheckBox With {.AutoSize = True, .Location = New Point(10, 196), .Name = "cbBmLength", .Text = "Length"}
-        Me.txtBmLength = New TextBox With {.Location = New Point(230, 195), .Name = "txtBmLength"}
-        Me.cbBmVol = New CheckBox With {.AutoSize = True, .Location = New Point(10, 220), .Name = "cbBmVol", .Text = "Volume"}
-        Me.txtBmVol = New TextBox With {.Location = New Point(230, 219), .Name = "txtBmVol"}
-        Me.cbBmMat = New CheckBox With {.AutoSize = True, .Location = New Point(10, 244), .Name = "cbBmMat", .Text = "Material"}
-        Me.cbBmEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 268), .Name = "cbBmEx", .Text = "Extended Geometry"}
-        Me.txtBmEx = New TextBox With {.Location = New Point(230, 267), .Name = "txtBmEx"}
-        Me.TabPage8.Controls.AddRange(New Control() {Me.Label21, Me.cbBmName, Me.cbBmRefLevel, Me.cbBmStartLevelO, _
-            Me.txtBmStartLevelO, Me.cbBmEndLevelO, Me.txtBmEndLevelO, Me.cbBmElevatTop, Me.txtBmElevatTop, _
-            Me.cbBmElevatBot, Me.txtBmElevatBot, Me.cbBmRot, Me.txtBmRot, Me.cbBmLength, Me.txtBmLength, Me.cbBmVol, _
-            Me.txtBmVol, Me.cbBmMat, Me.cbBmEx, Me.txtBmEx})
-        Me.TabPage9 = New TabPage With {.Name = "TabPage9", .Text = "Foundations"}
-        Me.Label78 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label78", .Text = "Tolerance"}
-        Me.cbFoundName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbFoundName", .Text = "Name"}
-        Me.cbFoundElevTop = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbFoundElevTop", .Text = "Elevation at Top"}
-        Me.cbFoundElevBot = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbFoundElevBot", .Text = "Elevation at Bottom"}
-        Me.cbFoundVol = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbFoundVol", .Text = "Volume"}
-        Me.txtFoundVol = New TextBox With {.Location = New Point(230, 99), .Name = "txtFoundVol"}
-        Me.cbFoundMat = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbFoundMat", .Text = "Material"}
-        Me.cbFoundBB = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbFoundBB", .Text = "Location"}
-        Me.txtFoundBB = New TextBox With {.Location = New Point(230, 147), .Name = "txtFoundBB"}
-        Me.cbFoundEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbFoundEx", .Text = "Extended Geometry"}
-        Me.txtFoundEx = New TextBox With {.Location = New Point(230, 171), .Name = "txtFoundEx"}
-        Me.TabPage9.Controls.AddRange(New Control() {Me.Label78, Me.cbFoundName, Me.cbFoundElevTop, Me.cbFoundElevBot, _
-            Me.cbFoundVol, Me.txtFoundVol, Me.cbFoundMat, Me.cbFoundBB, Me.txtFoundBB, Me.cbFoundEx, Me.txtFoundEx})
-        Me.TabPage10 = New TabPage With {.Name = "TabPage10", .Text = "Walls"}
-        Me.Label30 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label30", .Text = "Tolerance"}
-        Me.cbWallName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbWallName", .Text = "Name"}
-        Me.cbWallBaseLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbWallBaseLevel", .Text = "Base Level"}
-        Me.cbWallTopLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbWallTopLevel", .Text = "Top Level"}
-        Me.cbWallHeight = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbWallHeight", .Text = "Height"}
-        Me.txtWallHeight = New TextBox With {.Location = New Point(230, 99), .Name = "txtWallHeight"}
-        Me.cbWallWidth = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbWallWidth", .Text = "Width"}
-        Me.txtWallWidth = New TextBox With {.Location = New Point(230, 123), .Name = "txtWallWidth"}
-        Me.cbWallMat = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbWallMat", .Text = "Material"}
-        Me.cbWallFaceArea = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbWallFaceArea", .Text = "Total Face Area"}
-        Me.txtWallFaceArea = New TextBox With {.Location = New Point(230, 171), .Name = "txtWallFaceArea"}
-        Me.cbWallLoc = New CheckBox With {.AutoSize = True, .Location = New Point(10, 196), .Name = "cbWallLoc", .Text = "Location"}
-        Me.txtWallLoc = New TextBox With {.Location = New Point(230, 195), .Name = "txtWallLoc"}
-        Me.cbWallEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 220), .Name = "cbWallEx", .Text = "Extended Geometry"}
-        Me.txtWallEx = New TextBox With {.Location = New Point(230, 219), .Name = "txtWallEx"}
-        Me.cbWallStruct = New CheckBox With {.AutoSize = True, .Location = New Point(360, 28), .Name = "cbWallStruct", .Text = "Structural"}
-        Me.cbWallArch = New CheckBox With {.AutoSize = True, .Location = New Point(360, 52), .Name = "cbWallArch", .Text = "Architectural"}
-        Me.TabPage10.Controls.AddRange(New Control() {Me.Label30, Me.cbWallName, Me.cbWallBaseLevel, Me.cbWallTopLevel, _
-            Me.cbWallHeight, Me.txtWallHeight, Me.cbWallWidth, Me.txtWallWidth, Me.cbWallMat, Me.cbWallFaceArea, _
-            Me.txtWallFaceArea, Me.cbWallLoc, Me.txtWallLoc, Me.cbWallEx, Me.txtWallEx, Me.cbWallStruct, Me.cbWallArch})
-        Me.TabPage11 = New TabPage With {.Name = "TabPage11", .Text = "Windows"}
-        Me.Label43 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label43", .Text = "Tolerance"}
-        Me.cbWinName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbWinName", .Text = "Name"}
-        Me.cbWinLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbWinLevel", .Text = "Level"}
-        Me.cbWinSillheight = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbWinSillheight", .Text = "Sill Height"}
-        Me.txtWinSillHeight = New TextBox With {.Location = New Point(230, 75), .Name = "txtWinSillHeight"}
-        Me.cbWinHeadHeight = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbWinHeadHeight", .Text = "Head Height"}
-        Me.txtWinHeadHeight = New TextBox With {.Location = New Point(230, 99), .Name = "txtWinHeadHeight"}
-        Me.cbWinMat = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbWinMat", .Text = "Material"}
-        Me.cbWinLoc = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbWinLoc", .Text = "Location Point"}
-        Me.txtWinLoc = New TextBox With {.Location = New Point(230, 147), .Name = "txtWinLoc"}
-        Me.cbWinEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbWinEx", .Text = "Extended Geometry"}
-        Me.txtWinEx = New TextBox With {.Location = New Point(230, 171), .Name = "txtWinEx"}
-        Me.TabPage11.Controls.AddRange(New Control() {Me.Label43, Me.cbWinName, Me.cbWinLevel, Me.cbWinSillheight, _
-            Me.txtWinSillHeight, Me.cbWinHeadHeight, Me.txtWinHeadHeight, Me.cbWinMat, Me.cbWinLoc, Me.txtWinLoc, _
-            Me.cbWinEx, Me.txtWinEx})
-        Me.TabPage12 = New TabPage With {.Name = "TabPage12", .Text = "MEP"}
-        Me.TabControl2 = New TabControl With {.Name = "TabControl2", .Dock = DockStyle.Fill}
-        Me.TabPage101 = New TabPage With {.Name = "TabPage101", .Text = "Air Terminals"}
-        Me.Label85 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label85", .Text = "Tolerance"}
-        Me.cbmAirTermName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbmAirTermName", .Text = "Name"}
-        Me.cbmAirTermSystemCl = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbmAirTermSystemCl", .Text = "System Classification"}
-        Me.cbmAirTermLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbmAirTermLevel", .Text = "Level"}
-        Me.cbmAirTermOffset = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbmAirTermOffset", .Text = "Offset"}
-        Me.txtmAirTermOffset = New TextBox With {.Location = New Point(230, 99), .Name = "txtmAirTermOffset"}
-        Me.cbmAirTermSize = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbmAirTermSize", .Text = "Size"}
-        Me.cbmAirTermLoc = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbmAirTermLoc", .Text = "Location Point"}
-        Me.txtmAirTermLoc = New TextBox With {.Location = New Point(230, 147), .Name = "txtmAirTermLoc"}
-        Me.cbmAirTermEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbmAirTermEx", .Text = "Bounding Box"}
-        Me.txtmAirTermEx = New TextBox With {.Location = New Point(230, 171), .Name = "txtmAirTermEx"}
-        Me.TabPage101.Controls.AddRange(New Control() {Me.Label85, Me.cbmAirTermName, Me.cbmAirTermSystemCl, _
-            Me.cbmAirTermLevel, Me.cbmAirTermOffset, Me.txtmAirTermOffset, Me.cbmAirTermSize, Me.cbmAirTermLoc, _
-            Me.txtmAirTermLoc, Me.cbmAirTermEx, Me.txtmAirTermEx})
-        Me.TabPage102 = New TabPage With {.Name = "TabPage102", .Text = "Ducts"}
-        Me.Label84 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label84", .Text = "Tolerance"}
-        Me.cbmDuctName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbmDuctName", .Text = "Name"}
-        Me.cbmDuctSystemCl = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbmDuctSystemCl", .Text = "System Classification"}
-        Me.cbmDuctRefLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbmDuctRefLevel", .Text = "Level"}
-        Me.cbmDuctLevelO = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbmDuctLevelO", .Text = "Offset"}
-        Me.txtmDuctLevelO = New TextBox With {.Location = New Point(230, 99), .Name = "txtmDuctLevelO"}
-        Me.cbmDuctStartO = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbmDuctStartO", .Text = "Start Offset"}
-        Me.txtmDuctStartO = New TextBox With {.Location = New Point(230, 123), .Name = "txtmDuctStartO"}
-        Me.cbmDuctEndO = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbmDuctEndO", .Text = "End Offset"}
-        Me.txtmDuctEndO = New TextBox With {.Location = New Point(230, 147), .Name = "txtmDuctEndO"}
-        Me.cbmDuctSize = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbmDuctSize", .Text = "Size"}
-        Me.cbmDuctLength = New CheckBox With {.AutoSize = True, .Location = New Point(10, 196), .Name = "cbmDuctLength", .Text = "Length"}
-        Me.txtmDuctLength = New TextBox With {.Location = New Point(230, 195), .Name = "txtmDuctLength"}
-        Me.cbmDuctLoc = New CheckBox With {.AutoSize = True, .Location = New Point(10, 220), .Name = "cbmDuctLoc", .Text = "Location Point"}
-        Me.txtmDuctLoc = New TextBox With {.Location = New Point(230, 219), .Name = "txtmDuctLoc"}
-        Me.cbmDuctEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 244), .Name = "cbmDuctEx", .Text = "Bounding Box"}
-        Me.txtmDuctEx = New TextBox With {.Location = New Point(230, 243), .Name = "txtmDuctEx"}
-        Me.TabPage102.Controls.AddRange(New Control() {Me.Label84, Me.cbmDuctName, Me.cbmDuctSystemCl, _
-            Me.cbmDuctRefLevel, Me.cbmDuctLevelO, Me.txtmDuctLevelO, Me.cbmDuctStartO, Me.txtmDuctStartO, _
-            Me.cbmDuctEndO, Me.txtmDuctEndO, Me.cbmDuctSize, Me.cbmDuctLength, Me.txtmDuctLength, Me.cbmDuctLoc, _
-            Me.txtmDuctLoc, Me.cbmDuctEx, Me.txtmDuctEx})
-        Me.TabPage103 = New TabPage With {.Name = "TabPage103", .Text = "Flex Ducts"}
-        Me.Label99 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label99", .Text = "Tolerance"}
-        Me.cbmFDuctName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbmFDuctName", .Text = "Name"}
-        Me.cbmFDuctSystemCl = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbmFDuctSystemCl", .Text = "System Classification"}
-        Me.cbmFDuctRefLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbmFDuctRefLevel", .Text = "Level"}
-        Me.cbmFDuctDia = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbmFDuctDia", .Text = "Diameter"}
-        Me.txtmFDuctDia = New TextBox With {.Location = New Point(230, 99), .Name = "txtmFDuctDia"}
-        Me.cbmFDuctLength = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbmFDuctLength", .Text = "Length"}
-        Me.txtmFDuctLength = New TextBox With {.Location = New Point(230, 123), .Name = "txtmFDuctLength"}
-        Me.cbmFDuctLoc = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbmFDuctLoc", .Text = "Location Point"}
-        Me.txtmFDuctLoc = New TextBox With {.Location = New Point(230, 147), .Name = "txtmFDuctLoc"}
-        Me.cbmFDuctEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbmFDuctEx", .Text = "Bounding Box"}
-        Me.txtmFDuctEx = New TextBox With {.Location = New Point(230, 171), .Name = "txtmFDuctEx"}
-        Me.TabPage103.Controls.AddRange(New Control() {Me.Label99, Me.cbmFDuctName, Me.cbmFDuctSystemCl, _
-            Me.cbmFDuctRefLevel, Me.cbmFDuctDia, Me.txtmFDuctDia, Me.cbmFDuctLength, Me.txtmFDuctLength, _
-            Me.cbmFDuctLoc, Me.txtmFDuctLoc, Me.cbmFDuctEx, Me.txtmFDuctEx})
-        Me.TabPage104 = New TabPage With {.Name = "TabPage104", .Text = "Pipes"}
-        Me.Label98 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label98", .Text = "Tolerance"}
-        Me.cbmPipeName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbmPipeName", .Text = "Name"}
-        Me.cbmPipeSystemCl = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbmPipeSystemCl", .Text = "System Classification"}
-        Me.cbmPipeRefLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbmPipeRefLevel", .Text = "Level"}
-        Me.cbmPipeOffset = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbmPipeOffset", .Text = "Offset"}
-        Me.txtmPipeOffset = New TextBox With {.Location = New Point(230, 99), .Name = "txtmPipeOffset"}
-        Me.cbmPipeStartO = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbmPipeStartO", .Text = "Start Offset"}
-        Me.txtmPipeStartO = New TextBox With {.Location = New Point(230, 123), .Name = "txtmPipeStartO"}
-        Me.cbmPipeEndO = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbmPipeEndO", .Text = "End Offset"}
-        Me.txtmPipeEndO = New TextBox With {.Location = New Point(230, 147), .Name = "txtmPipeEndO"}
-        Me.cbmPipeSize = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbmPipeSize", .Text = "Size"}
-        Me.cbmPipeLength = New CheckBox With {.AutoSize = True, .Location = New Point(10, 196), .Name = "cbmPipeLength", .Text = "Length"}
-        Me.txtmPipeLength = New TextBox With {.Location = New Point(230, 195), .Name = "txtmPipeLength"}
-        Me.cbmPipeLoc = New CheckBox With {.AutoSize = True, .Location = New Point(10, 220), .Name = "cbmPipeLoc", .Text = "Location Point"}
-        Me.txtmPipeLoc = New TextBox With {.Location = New Point(230, 219), .Name = "txtmPipeLoc"}
-        Me.cbmPipeEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 244), .Name = "cbmPipeEx", .Text = "Bounding Box"}
-        Me.txtmPipeEx = New TextBox With {.Location = New Point(230, 243), .Name = "txtmPipeEx"}
-        Me.TabPage104.Controls.AddRange(New Control() {Me.Label98, Me.cbmPipeName, Me.cbmPipeSystemCl, _
-            Me.cbmPipeRefLevel, Me.cbmPipeOffset, Me.txtmPipeOffset, Me.cbmPipeStartO, Me.txtmPipeStartO, _
-            Me.cbmPipeEndO, Me.txtmPipeEndO, Me.cbmPipeSize, Me.cbmPipeLength, Me.txtmPipeLength, Me.cbmPipeLoc, _
-            Me.txtmPipeLoc, Me.cbmPipeEx, Me.txtmPipeEx})
-        Me.TabPage105 = New TabPage With {.Name = "TabPage105", .Text = "Electrical Fixtures"}
-        Me.Label113 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label113", .Text = "Tolerance"}
-        Me.cbmEFName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbmEFName", .Text = "Name"}
-        Me.cbmEFElecData = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbmEFElecData", .Text = "Electrical Data"}
-        Me.cbmEFSchedLevel = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbmEFSchedLevel", .Text = "Level"}
-        Me.cbmEFElev = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbmEFElev", .Text = "Elevation"}
-        Me.txtmEFElev = New TextBox With {.Location = New Point(230, 99), .Name = "txtmEFElev"}
-        Me.cbmEFOffset = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbmEFOffset", .Text = "Offset"}
-        Me.txtmEFOffset = New TextBox With {.Location = New Point(230, 123), .Name = "txtmEFOffset"}
-        Me.cbmEFLoc = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbmEFLoc", .Text = "Location Point"}
-        Me.txtmEFLoc = New TextBox With {.Location = New Point(230, 147), .Name = "txtmEFLoc"}
-        Me.cbmEFEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbmEFEx", .Text = "Bounding Box"}
-        Me.txtmEFEx = New TextBox With {.Location = New Point(230, 171), .Name = "txtmEFEx"}
-        Me.TabPage105.Controls.AddRange(New Control() {Me.Label113, Me.cbmEFName, Me.cbmEFElecData, Me.cbmEFSchedLevel, _
-            Me.cbmEFElev, Me.txtmEFElev, Me.cbmEFOffset, Me.txtmEFOffset, Me.cbmEFLoc, Me.txtmEFLoc, Me.cbmEFEx, _
-            Me.txtmEFEx})
-        Me.TabPage106 = New TabPage With {.Name = "TabPage106", .Text = "Lighting Fixtures"}
-        Me.Label119 = New Label With {.AutoSize = True, .Location = New Point(230, 8), .Name = "Label119", .Text = "Tolerance"}
-        Me.cbmLFName = New CheckBox With {.AutoSize = True, .Location = New Point(10, 28), .Name = "cbmLFName", .Text = "Name"}
-        Me.cbmLFElecData = New CheckBox With {.AutoSize = True, .Location = New Point(10, 52), .Name = "cbmLFElecData", .Text = "Electrical Data"}
-        Me.cbmLFSchedLev = New CheckBox With {.AutoSize = True, .Location = New Point(10, 76), .Name = "cbmLFSchedLev", .Text = "Level"}
-        Me.cbmLFElev = New CheckBox With {.AutoSize = True, .Location = New Point(10, 100), .Name = "cbmLFElev", .Text = "Elevation"}
-        Me.txtmLFElev = New TextBox With {.Location = New Point(230, 99), .Name = "txtmLFElev"}
-        Me.cbmLFOffset = New CheckBox With {.AutoSize = True, .Location = New Point(10, 124), .Name = "cbmLFOffset", .Text = "Offset"}
-        Me.txtmLFOffset = New TextBox With {.Location = New Point(230, 123), .Name = "txtmLFOffset"}
-        Me.cbmLFLoc = New CheckBox With {.AutoSize = True, .Location = New Point(10, 148), .Name = "cbmLFLoc", .Text = "Location Point"}
-        Me.txtmLFLoc = New TextBox With {.Location = New Point(230, 147), .Name = "txtmLFLoc"}
-        Me.cbmLFEx = New CheckBox With {.AutoSize = True, .Location = New Point(10, 172), .Name = "cbmLFEx", .Text = "Bounding Box"}
-        Me.txtmLFEx = New TextBox With {.Location = New Point(230, 171), .Name = "txtmLFEx"}
-        Me.TabPage106.Controls.AddRange(New Control() {Me.Label119, Me.cbmLFName, Me.cbmLFElecData, Me.cbmLFSchedLev, _
-            Me.cbmLFElev, Me.txtmLFElev, Me.cbmLFOffset, Me.txtmLFOffset, Me.cbmLFLoc, Me.txtmLFLoc, Me.cbmLFEx, _
-            Me.txtmLFEx})
-        Me.TabControl2.Controls.AddRange(New Control() {Me.TabPage101, Me.TabPage102, Me.TabPage103, Me.TabPage104, _
-            Me.TabPage105, Me.TabPage106})
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.basetxtCurMod = New System.Windows.Forms.TextBox()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.basetxtPrevMod = New System.Windows.Forms.TextBox()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.basetxtTemplate = New System.Windows.Forms.TextBox()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.cbColName = New System.Windows.Forms.CheckBox()
+        Me.cbColBaseLevel = New System.Windows.Forms.CheckBox()
+        Me.cbColBaseLevelO = New System.Windows.Forms.CheckBox()
+        Me.txtColBaseLevelO = New System.Windows.Forms.TextBox()
+        Me.cbColTopLevel = New System.Windows.Forms.CheckBox()
+        Me.cbColTopLevelO = New System.Windows.Forms.CheckBox()
+        Me.txtColTopLevelO = New System.Windows.Forms.TextBox()
+        Me.cbColLoc = New System.Windows.Forms.CheckBox()
+        Me.txtColLoc = New System.Windows.Forms.TextBox()
+        Me.cbColVol = New System.Windows.Forms.CheckBox()
+        Me.txtColVol = New System.Windows.Forms.TextBox()
+        Me.cbColMat = New System.Windows.Forms.CheckBox()
+        Me.cbColEx = New System.Windows.Forms.CheckBox()
+        Me.txtColEx = New System.Windows.Forms.TextBox()
+        Me.cbColArch = New System.Windows.Forms.CheckBox()
+        Me.cbColStruct = New System.Windows.Forms.CheckBox()
+        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.cbDoorName = New System.Windows.Forms.CheckBox()
+        Me.cbDoorLevel = New System.Windows.Forms.CheckBox()
+        Me.cbDoorSillHeight = New System.Windows.Forms.CheckBox()
+        Me.txtDoorSillHeight = New System.Windows.Forms.TextBox()
+        Me.cbDoorHeadHeight = New System.Windows.Forms.CheckBox()
+        Me.txtDoorHeadHeight = New System.Windows.Forms.TextBox()
+        Me.cbDoorMat = New System.Windows.Forms.CheckBox()
+        Me.cbDoorLoc = New System.Windows.Forms.CheckBox()
+        Me.txtDoorLoc = New System.Windows.Forms.TextBox()
+        Me.cbDoorEx = New System.Windows.Forms.CheckBox()
+        Me.txtDoorEx = New System.Windows.Forms.TextBox()
+        Me.TabPage3 = New System.Windows.Forms.TabPage()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.cbFlrName = New System.Windows.Forms.CheckBox()
+        Me.cbFlrLevel = New System.Windows.Forms.CheckBox()
+        Me.cbFlrLevelO = New System.Windows.Forms.CheckBox()
+        Me.txtFlrLevelO = New System.Windows.Forms.TextBox()
+        Me.cbFlrTopLevel = New System.Windows.Forms.CheckBox()
+        Me.cbFlrBotLevel = New System.Windows.Forms.CheckBox()
+        Me.cbFlrVol = New System.Windows.Forms.CheckBox()
+        Me.txtFlrVol = New System.Windows.Forms.TextBox()
+        Me.cbFlrThickness = New System.Windows.Forms.CheckBox()
+        Me.txtFlrThk = New System.Windows.Forms.TextBox()
+        Me.cbFlrMat = New System.Windows.Forms.CheckBox()
+        Me.cbFlrFaceArea = New System.Windows.Forms.CheckBox()
+        Me.txtFlrFaceArea = New System.Windows.Forms.TextBox()
+        Me.cbFlrEx = New System.Windows.Forms.CheckBox()
+        Me.txtFlrEx = New System.Windows.Forms.TextBox()
+        Me.cbFlrStruct = New System.Windows.Forms.CheckBox()
+        Me.cbFlrNonStruct = New System.Windows.Forms.CheckBox()
+        Me.TabPage4 = New System.Windows.Forms.TabPage()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.cbGenName = New System.Windows.Forms.CheckBox()
+        Me.cbGenVol = New System.Windows.Forms.CheckBox()
+        Me.txtGenVol = New System.Windows.Forms.TextBox()
+        Me.cbGenMat = New System.Windows.Forms.CheckBox()
+        Me.cbGenBB = New System.Windows.Forms.CheckBox()
+        Me.txtGenBB = New System.Windows.Forms.TextBox()
+        Me.TabPage5 = New System.Windows.Forms.TabPage()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.cbMassName = New System.Windows.Forms.CheckBox()
+        Me.cbMassElev = New System.Windows.Forms.CheckBox()
+        Me.txtMassElev = New System.Windows.Forms.TextBox()
+        Me.cbMassArea = New System.Windows.Forms.CheckBox()
+        Me.txtMassArea = New System.Windows.Forms.TextBox()
+        Me.cbMassVol = New System.Windows.Forms.CheckBox()
+        Me.txtMassVol = New System.Windows.Forms.TextBox()
+        Me.cbMassMat = New System.Windows.Forms.CheckBox()
+        Me.cbMassLoc = New System.Windows.Forms.CheckBox()
+        Me.txtMassLoc = New System.Windows.Forms.TextBox()
+        Me.cbMassEx = New System.Windows.Forms.CheckBox()
+        Me.txtMassEx = New System.Windows.Forms.TextBox()
+        Me.TabPage6 = New System.Windows.Forms.TabPage()
+        Me.Label67 = New System.Windows.Forms.Label()
+        Me.cbRoofName = New System.Windows.Forms.CheckBox()
+        Me.cbRoofLevel = New System.Windows.Forms.CheckBox()
+        Me.cbRoofLevelO = New System.Windows.Forms.CheckBox()
+        Me.txtRoofOffset = New System.Windows.Forms.TextBox()
+        Me.cbRoofConstructionP = New System.Windows.Forms.CheckBox()
+        Me.cbRoofSlope = New System.Windows.Forms.CheckBox()
+        Me.txtRoofSlope = New System.Windows.Forms.TextBox()
+        Me.cbRoofThk = New System.Windows.Forms.CheckBox()
+        Me.txtRoofThk = New System.Windows.Forms.TextBox()
+        Me.cbRoofArea = New System.Windows.Forms.CheckBox()
+        Me.txtRoofArea = New System.Windows.Forms.TextBox()
+        Me.cbRoofMat = New System.Windows.Forms.CheckBox()
+        Me.cbRoofBB = New System.Windows.Forms.CheckBox()
+        Me.txtRoofLocBB = New System.Windows.Forms.TextBox()
+        Me.cbRoofEx = New System.Windows.Forms.CheckBox()
+        Me.txtRoofEx = New System.Windows.Forms.TextBox()
+        Me.TabPage7 = New System.Windows.Forms.TabPage()
+        Me.Label61 = New System.Windows.Forms.Label()
+        Me.cbStrName = New System.Windows.Forms.CheckBox()
+        Me.cbStrBaseLevel = New System.Windows.Forms.CheckBox()
+        Me.cbStrBaseLevelO = New System.Windows.Forms.CheckBox()
+        Me.txtStrBaseLevelO = New System.Windows.Forms.TextBox()
+        Me.cbStrTopLevel = New System.Windows.Forms.CheckBox()
+        Me.cbStrTopLevelO = New System.Windows.Forms.CheckBox()
+        Me.txtStrTopLevelO = New System.Windows.Forms.TextBox()
+        Me.cbStrHeight = New System.Windows.Forms.CheckBox()
+        Me.txtStrHeight = New System.Windows.Forms.TextBox()
+        Me.cbStrWidth = New System.Windows.Forms.CheckBox()
+        Me.txtStrWidth = New System.Windows.Forms.TextBox()
+        Me.cbStrNrRisers = New System.Windows.Forms.CheckBox()
+        Me.cbStrRiserHeight = New System.Windows.Forms.CheckBox()
+        Me.txtStrRiserHeight = New System.Windows.Forms.TextBox()
+        Me.cbStrTreadDepth = New System.Windows.Forms.CheckBox()
+        Me.txtStrTreadDepth = New System.Windows.Forms.TextBox()
+        Me.cbStrMat = New System.Windows.Forms.CheckBox()
+        Me.cbStrBB = New System.Windows.Forms.CheckBox()
+        Me.txtStrBB = New System.Windows.Forms.TextBox()
+        Me.cbStrEx = New System.Windows.Forms.CheckBox()
+        Me.txtStrEx = New System.Windows.Forms.TextBox()
+        Me.TabPage8 = New System.Windows.Forms.TabPage()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.cbBmName = New System.Windows.Forms.CheckBox()
+        Me.cbBmRefLevel = New System.Windows.Forms.CheckBox()
+        Me.cbBmStartLevelO = New System.Windows.Forms.CheckBox()
+        Me.txtBmStartLevelO = New System.Windows.Forms.TextBox()
+        Me.cbBmEndLevelO = New System.Windows.Forms.CheckBox()
+        Me.txtBmEndLevelO = New System.Windows.Forms.TextBox()
+        Me.cbBmElevatTop = New System.Windows.Forms.CheckBox()
+        Me.txtBmElevatTop = New System.Windows.Forms.TextBox()
+        Me.cbBmElevatBot = New System.Windows.Forms.CheckBox()
+        Me.txtBmElevatBot = New System.Windows.Forms.TextBox()
+        Me.cbBmRot = New System.Windows.Forms.CheckBox()
+        Me.txtBmRot = New System.Windows.Forms.TextBox()
+        Me.cbBmLength = New System.Windows.Forms.CheckBox()
+        Me.txtBmLength = New System.Windows.Forms.TextBox()
+        Me.cbBmVol = New System.Windows.Forms.CheckBox()
+        Me.txtBmVol = New System.Windows.Forms.TextBox()
+        Me.cbBmMat = New System.Windows.Forms.CheckBox()
+        Me.cbBmEx = New System.Windows.Forms.CheckBox()
+        Me.txtBmEx = New System.Windows.Forms.TextBox()
+        Me.TabPage9 = New System.Windows.Forms.TabPage()
+        Me.Label78 = New System.Windows.Forms.Label()
+        Me.cbFoundName = New System.Windows.Forms.CheckBox()
+        Me.cbFoundElevTop = New System.Windows.Forms.CheckBox()
+        Me.cbFoundElevBot = New System.Windows.Forms.CheckBox()
+        Me.cbFoundVol = New System.Windows.Forms.CheckBox()
+        Me.txtFoundVol = New System.Windows.Forms.TextBox()
+        Me.cbFoundMat = New System.Windows.Forms.CheckBox()
+        Me.cbFoundBB = New System.Windows.Forms.CheckBox()
+        Me.txtFoundBB = New System.Windows.Forms.TextBox()
+        Me.cbFoundEx = New System.Windows.Forms.CheckBox()
+        Me.txtFoundEx = New System.Windows.Forms.TextBox()
+        Me.TabPage10 = New System.Windows.Forms.TabPage()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.cbWallName = New System.Windows.Forms.CheckBox()
+        Me.cbWallBaseLevel = New System.Windows.Forms.CheckBox()
+        Me.cbWallTopLevel = New System.Windows.Forms.CheckBox()
+        Me.cbWallHeight = New System.Windows.Forms.CheckBox()
+        Me.txtWallHeight = New System.Windows.Forms.TextBox()
+        Me.cbWallWidth = New System.Windows.Forms.CheckBox()
+        Me.txtWallWidth = New System.Windows.Forms.TextBox()
+        Me.cbWallMat = New System.Windows.Forms.CheckBox()
+        Me.cbWallFaceArea = New System.Windows.Forms.CheckBox()
+        Me.txtWallFaceArea = New System.Windows.Forms.TextBox()
+        Me.cbWallLoc = New System.Windows.Forms.CheckBox()
+        Me.txtWallLoc = New System.Windows.Forms.TextBox()
+        Me.cbWallEx = New System.Windows.Forms.CheckBox()
+        Me.txtWallEx = New System.Windows.Forms.TextBox()
+        Me.cbWallStruct = New System.Windows.Forms.CheckBox()
+        Me.cbWallArch = New System.Windows.Forms.CheckBox()
+        Me.TabPage11 = New System.Windows.Forms.TabPage()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.cbWinName = New System.Windows.Forms.CheckBox()
+        Me.cbWinLevel = New System.Windows.Forms.CheckBox()
+        Me.cbWinSillheight = New System.Windows.Forms.CheckBox()
+        Me.txtWinSillHeight = New System.Windows.Forms.TextBox()
+        Me.cbWinHeadHeight = New System.Windows.Forms.CheckBox()
+        Me.txtWinHeadHeight = New System.Windows.Forms.TextBox()
+        Me.cbWinMat = New System.Windows.Forms.CheckBox()
+        Me.cbWinLoc = New System.Windows.Forms.CheckBox()
+        Me.txtWinLoc = New System.Windows.Forms.TextBox()
+        Me.cbWinEx = New System.Windows.Forms.CheckBox()
+        Me.txtWinEx = New System.Windows.Forms.TextBox()
+        Me.TabPage12 = New System.Windows.Forms.TabPage()
+        Me.TabControl2 = New System.Windows.Forms.TabControl()
+        Me.TabPage101 = New System.Windows.Forms.TabPage()
+        Me.Label85 = New System.Windows.Forms.Label()
+        Me.cbmAirTermName = New System.Windows.Forms.CheckBox()
+        Me.cbmAirTermSystemCl = New System.Windows.Forms.CheckBox()
+        Me.cbmAirTermLevel = New System.Windows.Forms.CheckBox()
+        Me.cbmAirTermOffset = New System.Windows.Forms.CheckBox()
+        Me.txtmAirTermOffset = New System.Windows.Forms.TextBox()
+        Me.cbmAirTermSize = New System.Windows.Forms.CheckBox()
+        Me.cbmAirTermLoc = New System.Windows.Forms.CheckBox()
+        Me.txtmAirTermLoc = New System.Windows.Forms.TextBox()
+        Me.cbmAirTermEx = New System.Windows.Forms.CheckBox()
+        Me.txtmAirTermEx = New System.Windows.Forms.TextBox()
+        Me.TabPage102 = New System.Windows.Forms.TabPage()
+        Me.Label84 = New System.Windows.Forms.Label()
+        Me.cbmDuctName = New System.Windows.Forms.CheckBox()
+        Me.cbmDuctSystemCl = New System.Windows.Forms.CheckBox()
+        Me.cbmDuctRefLevel = New System.Windows.Forms.CheckBox()
+        Me.cbmDuctLevelO = New System.Windows.Forms.CheckBox()
+        Me.txtmDuctLevelO = New System.Windows.Forms.TextBox()
+        Me.cbmDuctStartO = New System.Windows.Forms.CheckBox()
+        Me.txtmDuctStartO = New System.Windows.Forms.TextBox()
+        Me.cbmDuctEndO = New System.Windows.Forms.CheckBox()
+        Me.txtmDuctEndO = New System.Windows.Forms.TextBox()
+        Me.cbmDuctSize = New System.Windows.Forms.CheckBox()
+        Me.cbmDuctLength = New System.Windows.Forms.CheckBox()
+        Me.txtmDuctLength = New System.Windows.Forms.TextBox()
+        Me.cbmDuctLoc = New System.Windows.Forms.CheckBox()
+        Me.txtmDuctLoc = New System.Windows.Forms.TextBox()
+        Me.cbmDuctEx = New System.Windows.Forms.CheckBox()
+        Me.txtmDuctEx = New System.Windows.Forms.TextBox()
+        Me.TabPage103 = New System.Windows.Forms.TabPage()
+        Me.Label99 = New System.Windows.Forms.Label()
+        Me.cbmFDuctName = New System.Windows.Forms.CheckBox()
+        Me.cbmFDuctSystemCl = New System.Windows.Forms.CheckBox()
+        Me.cbmFDuctRefLevel = New System.Windows.Forms.CheckBox()
+        Me.cbmFDuctDia = New System.Windows.Forms.CheckBox()
+        Me.txtmFDuctDia = New System.Windows.Forms.TextBox()
+        Me.cbmFDuctLength = New System.Windows.Forms.CheckBox()
+        Me.txtmFDuctLength = New System.Windows.Forms.TextBox()
+        Me.cbmFDuctLoc = New System.Windows.Forms.CheckBox()
+        Me.txtmFDuctLoc = New System.Windows.Forms.TextBox()
+        Me.cbmFDuctEx = New System.Windows.Forms.CheckBox()
+        Me.txtmFDuctEx = New System.Windows.Forms.TextBox()
+        Me.TabPage104 = New System.Windows.Forms.TabPage()
+        Me.Label98 = New System.Windows.Forms.Label()
+        Me.cbmPipeName = New System.Windows.Forms.CheckBox()
+        Me.cbmPipeSystemCl = New System.Windows.Forms.CheckBox()
+        Me.cbmPipeRefLevel = New System.Windows.Forms.CheckBox()
+        Me.cbmPipeOffset = New System.Windows.Forms.CheckBox()
+        Me.txtmPipeOffset = New System.Windows.Forms.TextBox()
+        Me.cbmPipeStartO = New System.Windows.Forms.CheckBox()
+        Me.txtmPipeStartO = New System.Windows.Forms.TextBox()
+        Me.cbmPipeEndO = New System.Windows.Forms.CheckBox()
+        Me.txtmPipeEndO = New System.Windows.Forms.TextBox()
+        Me.cbmPipeSize = New System.Windows.Forms.CheckBox()
+        Me.cbmPipeLength = New System.Windows.Forms.CheckBox()
+        Me.txtmPipeLength = New System.Windows.Forms.TextBox()
+        Me.cbmPipeLoc = New System.Windows.Forms.CheckBox()
+        Me.txtmPipeLoc = New System.Windows.Forms.TextBox()
+        Me.cbmPipeEx = New System.Windows.Forms.CheckBox()
+        Me.txtmPipeEx = New System.Windows.Forms.TextBox()
+        Me.TabPage105 = New System.Windows.Forms.TabPage()
+        Me.Label113 = New System.Windows.Forms.Label()
+        Me.cbmEFName = New System.Windows.Forms.CheckBox()
+        Me.cbmEFElecData = New System.Windows.Forms.CheckBox()
+        Me.cbmEFSchedLevel = New System.Windows.Forms.CheckBox()
+        Me.cbmEFElev = New System.Windows.Forms.CheckBox()
+        Me.txtmEFElev = New System.Windows.Forms.TextBox()
+        Me.cbmEFOffset = New System.Windows.Forms.CheckBox()
+        Me.txtmEFOffset = New System.Windows.Forms.TextBox()
+        Me.cbmEFLoc = New System.Windows.Forms.CheckBox()
+        Me.txtmEFLoc = New System.Windows.Forms.TextBox()
+        Me.cbmEFEx = New System.Windows.Forms.CheckBox()
+        Me.txtmEFEx = New System.Windows.Forms.TextBox()
+        Me.TabPage106 = New System.Windows.Forms.TabPage()
+        Me.Label119 = New System.Windows.Forms.Label()
+        Me.cbmLFName = New System.Windows.Forms.CheckBox()
+        Me.cbmLFElecData = New System.Windows.Forms.CheckBox()
+        Me.cbmLFSchedLev = New System.Windows.Forms.CheckBox()
+        Me.cbmLFElev = New System.Windows.Forms.CheckBox()
+        Me.txtmLFElev = New System.Windows.Forms.TextBox()
+        Me.cbmLFOffset = New System.Windows.Forms.CheckBox()
+        Me.txtmLFOffset = New System.Windows.Forms.TextBox()
+        Me.cbmLFLoc = New System.Windows.Forms.CheckBox()
+        Me.txtmLFLoc = New System.Windows.Forms.TextBox()
+        Me.cbmLFEx = New System.Windows.Forms.CheckBox()
+        Me.txtmLFEx = New System.Windows.Forms.TextBox()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.Button7 = New System.Windows.Forms.Button()
+        Me.Button8 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button9 = New System.Windows.Forms.Button()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
+        Me.SuspendLayout()
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(12, 15)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "Current model"
+        Me.basetxtCurMod.Location = New System.Drawing.Point(110, 12)
+        Me.basetxtCurMod.Name = "basetxtCurMod"
+        Me.basetxtCurMod.Size = New System.Drawing.Size(560, 20)
+        Me.Button1.Location = New System.Drawing.Point(676, 11)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(36, 22)
+        Me.Button1.Text = "..."
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(12, 43)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Text = "Previous model"
+        Me.basetxtPrevMod.Location = New System.Drawing.Point(110, 40)
+        Me.basetxtPrevMod.Name = "basetxtPrevMod"
+        Me.basetxtPrevMod.Size = New System.Drawing.Size(560, 20)
+        Me.Button2.Location = New System.Drawing.Point(676, 39)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(36, 22)
+        Me.Button2.Text = "..."
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(12, 71)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Text = "Template"
+        Me.basetxtTemplate.Location = New System.Drawing.Point(110, 68)
+        Me.basetxtTemplate.Name = "basetxtTemplate"
+        Me.basetxtTemplate.Size = New System.Drawing.Size(560, 20)
+        Me.Button4.Location = New System.Drawing.Point(676, 67)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(36, 22)
+        Me.Button4.Text = "..."
+        Me.TabControl1.Controls.Add(Me.TabPage1)
+        Me.TabControl1.Controls.Add(Me.TabPage2)
+        Me.TabControl1.Controls.Add(Me.TabPage3)
+        Me.TabControl1.Controls.Add(Me.TabPage4)
+        Me.TabControl1.Controls.Add(Me.TabPage5)
+        Me.TabControl1.Controls.Add(Me.TabPage6)
+        Me.TabControl1.Controls.Add(Me.TabPage7)
+        Me.TabControl1.Controls.Add(Me.TabPage8)
+        Me.TabControl1.Controls.Add(Me.TabPage9)
+        Me.TabControl1.Controls.Add(Me.TabPage10)
+        Me.TabControl1.Controls.Add(Me.TabPage11)
+        Me.TabControl1.Controls.Add(Me.TabPage12)
+        Me.TabControl1.Location = New System.Drawing.Point(12, 96)
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.Size = New System.Drawing.Size(700, 390)
+        Me.TabPage1.Controls.Add(Me.Label6)
+        Me.TabPage1.Controls.Add(Me.cbColName)
+        Me.TabPage1.Controls.Add(Me.cbColBaseLevel)
+        Me.TabPage1.Controls.Add(Me.cbColBaseLevelO)
+        Me.TabPage1.Controls.Add(Me.txtColBaseLevelO)
+        Me.TabPage1.Controls.Add(Me.cbColTopLevel)
+        Me.TabPage1.Controls.Add(Me.cbColTopLevelO)
+        Me.TabPage1.Controls.Add(Me.txtColTopLevelO)
+        Me.TabPage1.Controls.Add(Me.cbColLoc)
+        Me.TabPage1.Controls.Add(Me.txtColLoc)
+        Me.TabPage1.Controls.Add(Me.cbColVol)
+        Me.TabPage1.Controls.Add(Me.txtColVol)
+        Me.TabPage1.Controls.Add(Me.cbColMat)
+        Me.TabPage1.Controls.Add(Me.cbColEx)
+        Me.TabPage1.Controls.Add(Me.txtColEx)
+        Me.TabPage1.Controls.Add(Me.cbColArch)
+        Me.TabPage1.Controls.Add(Me.cbColStruct)
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.Text = "Columns"
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(230, 8)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Text = "Tolerance"
+        Me.cbColName.AutoSize = True
+        Me.cbColName.Location = New System.Drawing.Point(10, 28)
+        Me.cbColName.Name = "cbColName"
+        Me.cbColName.Text = "Name"
+        Me.cbColBaseLevel.AutoSize = True
+        Me.cbColBaseLevel.Location = New System.Drawing.Point(10, 52)
+        Me.cbColBaseLevel.Name = "cbColBaseLevel"
+        Me.cbColBaseLevel.Text = "Base Level"
+        Me.cbColBaseLevelO.AutoSize = True
+        Me.cbColBaseLevelO.Location = New System.Drawing.Point(10, 76)
+        Me.cbColBaseLevelO.Name = "cbColBaseLevelO"
+        Me.cbColBaseLevelO.Text = "Base Offset"
+        Me.txtColBaseLevelO.Location = New System.Drawing.Point(230, 75)
+        Me.txtColBaseLevelO.Name = "txtColBaseLevelO"
+        Me.cbColTopLevel.AutoSize = True
+        Me.cbColTopLevel.Location = New System.Drawing.Point(10, 100)
+        Me.cbColTopLevel.Name = "cbColTopLevel"
+        Me.cbColTopLevel.Text = "Top Level"
+        Me.cbColTopLevelO.AutoSize = True
+        Me.cbColTopLevelO.Location = New System.Drawing.Point(10, 124)
+        Me.cbColTopLevelO.Name = "cbColTopLevelO"
+        Me.cbColTopLevelO.Text = "Top Offset"
+        Me.txtColTopLevelO.Location = New System.Drawing.Point(230, 123)
+        Me.txtColTopLevelO.Name = "txtColTopLevelO"
+        Me.cbColLoc.AutoSize = True
+        Me.cbColLoc.Location = New System.Drawing.Point(10, 148)
+        Me.cbColLoc.Name = "cbColLoc"
+        Me.cbColLoc.Text = "Location"
+        Me.txtColLoc.Location = New System.Drawing.Point(230, 147)
+        Me.txtColLoc.Name = "txtColLoc"
+        Me.cbColVol.AutoSize = True
+        Me.cbColVol.Location = New System.Drawing.Point(10, 172)
+        Me.cbColVol.Name = "cbColVol"
+        Me.cbColVol.Text = "Volume"
+        Me.txtColVol.Location = New System.Drawing.Point(230, 171)
+        Me.txtColVol.Name = "txtColVol"
+        Me.cbColMat.AutoSize = True
+        Me.cbColMat.Location = New System.Drawing.Point(10, 196)
+        Me.cbColMat.Name = "cbColMat"
+        Me.cbColMat.Text = "Material"
+        Me.cbColEx.AutoSize = True
+        Me.cbColEx.Location = New System.Drawing.Point(10, 220)
+        Me.cbColEx.Name = "cbColEx"
+        Me.cbColEx.Text = "Extended Geometry"
+        Me.txtColEx.Location = New System.Drawing.Point(230, 219)
+        Me.txtColEx.Name = "txtColEx"
+        Me.cbColArch.AutoSize = True
+        Me.cbColArch.Location = New System.Drawing.Point(360, 28)
+        Me.cbColArch.Name = "cbColArch"
+        Me.cbColArch.Text = "Architectural"
+        Me.cbColStruct.AutoSize = True
+        Me.cbColStruct.Location = New System.Drawing.Point(360, 52)
+        Me.cbColStruct.Name = "cbColStruct"
+        Me.cbColStruct.Text = "Structural"
+        Me.TabPage2.Controls.Add(Me.Label37)
+        Me.TabPage2.Controls.Add(Me.cbDoorName)
+        Me.TabPage2.Controls.Add(Me.cbDoorLevel)
+        Me.TabPage2.Controls.Add(Me.cbDoorSillHeight)
+        Me.TabPage2.Controls.Add(Me.txtDoorSillHeight)
+        Me.TabPage2.Controls.Add(Me.cbDoorHeadHeight)
+        Me.TabPage2.Controls.Add(Me.txtDoorHeadHeight)
+        Me.TabPage2.Controls.Add(Me.cbDoorMat)
+        Me.TabPage2.Controls.Add(Me.cbDoorLoc)
+        Me.TabPage2.Controls.Add(Me.txtDoorLoc)
+        Me.TabPage2.Controls.Add(Me.cbDoorEx)
+        Me.TabPage2.Controls.Add(Me.txtDoorEx)
+        Me.TabPage2.Name = "TabPage2"
+        Me.TabPage2.Text = "Doors"
+        Me.Label37.AutoSize = True
+        Me.Label37.Location = New System.Drawing.Point(230, 8)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Text = "Tolerance"
+        Me.cbDoorName.AutoSize = True
+        Me.cbDoorName.Location = New System.Drawing.Point(10, 28)
+        Me.cbDoorName.Name = "cbDoorName"
+        Me.cbDoorName.Text = "Name"
+        Me.cbDoorLevel.AutoSize = True
+        Me.cbDoorLevel.Location = New System.Drawing.Point(10, 52)
+        Me.cbDoorLevel.Name = "cbDoorLevel"
+        Me.cbDoorLevel.Text = "Level"
+        Me.cbDoorSillHeight.AutoSize = True
+        Me.cbDoorSillHeight.Location = New System.Drawing.Point(10, 76)
+        Me.cbDoorSillHeight.Name = "cbDoorSillHeight"
+        Me.cbDoorSillHeight.Text = "Sill Height"
+        Me.txtDoorSillHeight.Location = New System.Drawing.Point(230, 75)
+        Me.txtDoorSillHeight.Name = "txtDoorSillHeight"
+        Me.cbDoorHeadHeight.AutoSize = True
+        Me.cbDoorHeadHeight.Location = New System.Drawing.Point(10, 100)
+        Me.cbDoorHeadHeight.Name = "cbDoorHeadHeight"
+        Me.cbDoorHeadHeight.Text = "Head Height"
+        Me.txtDoorHeadHeight.Location = New System.Drawing.Point(230, 99)
+        Me.txtDoorHeadHeight.Name = "txtDoorHeadHeight"
+        Me.cbDoorMat.AutoSize = True
+        Me.cbDoorMat.Location = New System.Drawing.Point(10, 124)
+        Me.cbDoorMat.Name = "cbDoorMat"
+        Me.cbDoorMat.Text = "Material"
+        Me.cbDoorLoc.AutoSize = True
+        Me.cbDoorLoc.Location = New System.Drawing.Point(10, 148)
+        Me.cbDoorLoc.Name = "cbDoorLoc"
+        Me.cbDoorLoc.Text = "Location Point"
+        Me.txtDoorLoc.Location = New System.Drawing.Point(230, 147)
+        Me.txtDoorLoc.Name = "txtDoorLoc"
+        Me.cbDoorEx.AutoSize = True
+        Me.cbDoorEx.Location = New System.Drawing.Point(10, 172)
+        Me.cbDoorEx.Name = "cbDoorEx"
+        Me.cbDoorEx.Text = "Extended Geometry"
+        Me.txtDoorEx.Location = New System.Drawing.Point(230, 171)
+        Me.txtDoorEx.Name = "txtDoorEx"
+        Me.TabPage3.Controls.Add(Me.Label13)
+        Me.TabPage3.Controls.Add(Me.cbFlrName)
+        Me.TabPage3.Controls.Add(Me.cbFlrLevel)
+        Me.TabPage3.Controls.Add(Me.cbFlrLevelO)
+        Me.TabPage3.Controls.Add(Me.txtFlrLevelO)
+        Me.TabPage3.Controls.Add(Me.cbFlrTopLevel)
+        Me.TabPage3.Controls.Add(Me.cbFlrBotLevel)
+        Me.TabPage3.Controls.Add(Me.cbFlrVol)
+        Me.TabPage3.Controls.Add(Me.txtFlrVol)
+        Me.TabPage3.Controls.Add(Me.cbFlrThickness)
+        Me.TabPage3.Controls.Add(Me.txtFlrThk)
+        Me.TabPage3.Controls.Add(Me.cbFlrMat)
+        Me.TabPage3.Controls.Add(Me.cbFlrFaceArea)
+        Me.TabPage3.Controls.Add(Me.txtFlrFaceArea)
+        Me.TabPage3.Controls.Add(Me.cbFlrEx)
+        Me.TabPage3.Controls.Add(Me.txtFlrEx)
+        Me.TabPage3.Controls.Add(Me.cbFlrStruct)
+        Me.TabPage3.Controls.Add(Me.cbFlrNonStruct)
+        Me.TabPage3.Name = "TabPage3"
+        Me.TabPage3.Text = "Floors"
+        Me.Label13.AutoSize = True
+        Me.Label13.Location = New System.Drawing.Point(230, 8)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Text = "Tolerance"
+        Me.cbFlrName.AutoSize = True
+        Me.cbFlrName.Location = New System.Drawing.Point(10, 28)
+        Me.cbFlrName.Name = "cbFlrName"
+        Me.cbFlrName.Text = "Name"
+        Me.cbFlrLevel.AutoSize = True
+        Me.cbFlrLevel.Location = New System.Drawing.Point(10, 52)
+        Me.cbFlrLevel.Name = "cbFlrLevel"
+        Me.cbFlrLevel.Text = "Level"
+        Me.cbFlrLevelO.AutoSize = True
+        Me.cbFlrLevelO.Location = New System.Drawing.Point(10, 76)
+        Me.cbFlrLevelO.Name = "cbFlrLevelO"
+        Me.cbFlrLevelO.Text = "Level Offset"
+        Me.txtFlrLevelO.Location = New System.Drawing.Point(230, 75)
+        Me.txtFlrLevelO.Name = "txtFlrLevelO"
+        Me.cbFlrTopLevel.AutoSize = True
+        Me.cbFlrTopLevel.Location = New System.Drawing.Point(10, 100)
+        Me.cbFlrTopLevel.Name = "cbFlrTopLevel"
+        Me.cbFlrTopLevel.Text = "Elevation at Top"
+        Me.cbFlrBotLevel.AutoSize = True
+        Me.cbFlrBotLevel.Location = New System.Drawing.Point(10, 124)
+        Me.cbFlrBotLevel.Name = "cbFlrBotLevel"
+        Me.cbFlrBotLevel.Text = "Elevation at Bottom"
+        Me.cbFlrVol.AutoSize = True
+        Me.cbFlrVol.Location = New System.Drawing.Point(10, 148)
+        Me.cbFlrVol.Name = "cbFlrVol"
+        Me.cbFlrVol.Text = "Volume"
+        Me.txtFlrVol.Location = New System.Drawing.Point(230, 147)
+        Me.txtFlrVol.Name = "txtFlrVol"
+        Me.cbFlrThickness.AutoSize = True
+        Me.cbFlrThickness.Location = New System.Drawing.Point(10, 172)
+        Me.cbFlrThickness.Name = "cbFlrThickness"
+        Me.cbFlrThickness.Text = "Thickness"
+        Me.txtFlrThk.Location = New System.Drawing.Point(230, 171)
+        Me.txtFlrThk.Name = "txtFlrThk"
+        Me.cbFlrMat.AutoSize = True
+        Me.cbFlrMat.Location = New System.Drawing.Point(10, 196)
+        Me.cbFlrMat.Name = "cbFlrMat"
+        Me.cbFlrMat.Text = "Material"
+        Me.cbFlrFaceArea.AutoSize = True
+        Me.cbFlrFaceArea.Location = New System.Drawing.Point(10, 220)
+        Me.cbFlrFaceArea.Name = "cbFlrFaceArea"
+        Me.cbFlrFaceArea.Text = "Total Face Area"
+        Me.txtFlrFaceArea.Location = New System.Drawing.Point(230, 219)
+        Me.txtFlrFaceArea.Name = "txtFlrFaceArea"
+        Me.cbFlrEx.AutoSize = True
+        Me.cbFlrEx.Location = New System.Drawing.Point(10, 244)
+        Me.cbFlrEx.Name = "cbFlrEx"
+        Me.cbFlrEx.Text = "Extended Geometry"
+        Me.txtFlrEx.Location = New System.Drawing.Point(230, 243)
+        Me.txtFlrEx.Name = "txtFlrEx"
+        Me.cbFlrStruct.AutoSize = True
+        Me.cbFlrStruct.Location = New System.Drawing.Point(360, 28)
+        Me.cbFlrStruct.Name = "cbFlrStruct"
+        Me.cbFlrStruct.Text = "Structural"
+        Me.cbFlrNonStruct.AutoSize = True
+        Me.cbFlrNonStruct.Location = New System.Drawing.Point(360, 52)
+        Me.cbFlrNonStruct.Name = "cbFlrNonStruct"
+        Me.cbFlrNonStruct.Text = "Non-structural"
+        Me.TabPage4.Controls.Add(Me.Label49)
+        Me.TabPage4.Controls.Add(Me.cbGenName)
+        Me.TabPage4.Controls.Add(Me.cbGenVol)
+        Me.TabPage4.Controls.Add(Me.txtGenVol)
+        Me.TabPage4.Controls.Add(Me.cbGenMat)
+        Me.TabPage4.Controls.Add(Me.cbGenBB)
+        Me.TabPage4.Controls.Add(Me.txtGenBB)
+        Me.TabPage4.Name = "TabPage4"
+        Me.TabPage4.Text = "Generic Models"
+        Me.Label49.AutoSize = True
+        Me.Label49.Location = New System.Drawing.Point(230, 8)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Text = "Tolerance"
+        Me.cbGenName.AutoSize = True
+        Me.cbGenName.Location = New System.Drawing.Point(10, 28)
+        Me.cbGenName.Name = "cbGenName"
+        Me.cbGenName.Text = "Name"
+        Me.cbGenVol.AutoSize = True
+        Me.cbGenVol.Location = New System.Drawing.Point(10, 52)
+        Me.cbGenVol.Name = "cbGenVol"
+        Me.cbGenVol.Text = "Volume"
+        Me.txtGenVol.Location = New System.Drawing.Point(230, 51)
+        Me.txtGenVol.Name = "txtGenVol"
+        Me.cbGenMat.AutoSize = True
+        Me.cbGenMat.Location = New System.Drawing.Point(10, 76)
+        Me.cbGenMat.Name = "cbGenMat"
+        Me.cbGenMat.Text = "Material"
+        Me.cbGenBB.AutoSize = True
+        Me.cbGenBB.Location = New System.Drawing.Point(10, 100)
+        Me.cbGenBB.Name = "cbGenBB"
+        Me.cbGenBB.Text = "Bounding Box"
+        Me.txtGenBB.Location = New System.Drawing.Point(230, 99)
+        Me.txtGenBB.Name = "txtGenBB"
+        Me.TabPage5.Controls.Add(Me.Label55)
+        Me.TabPage5.Controls.Add(Me.cbMassName)
+        Me.TabPage5.Controls.Add(Me.cbMassElev)
+        Me.TabPage5.Controls.Add(Me.txtMassElev)
+        Me.TabPage5.Controls.Add(Me.cbMassArea)
+        Me.TabPage5.Controls.Add(Me.txtMassArea)
+        Me.TabPage5.Controls.Add(Me.cbMassVol)
+        Me.TabPage5.Controls.Add(Me.txtMassVol)
+        Me.TabPage5.Controls.Add(Me.cbMassMat)
+        Me.TabPage5.Controls.Add(Me.cbMassLoc)
+        Me.TabPage5.Controls.Add(Me.txtMassLoc)
+        Me.TabPage5.Controls.Add(Me.cbMassEx)
+        Me.TabPage5.Controls.Add(Me.txtMassEx)
+        Me.TabPage5.Name = "TabPage5"
+        Me.TabPage5.Text = "Mass"
+        Me.Label55.AutoSize = True
+        Me.Label55.Location = New System.Drawing.Point(230, 8)
+        Me.Label55.Name = "Label55"
+        Me.Label55.Text = "Tolerance"
+        Me.cbMassName.AutoSize = True
+        Me.cbMassName.Location = New System.Drawing.Point(10, 28)
+        Me.cbMassName.Name = "cbMassName"
+        Me.cbMassName.Text = "Name"
+        Me.cbMassElev.AutoSize = True
+        Me.cbMassElev.Location = New System.Drawing.Point(10, 52)
+        Me.cbMassElev.Name = "cbMassElev"
+        Me.cbMassElev.Text = "Elevation"
+        Me.txtMassElev.Location = New System.Drawing.Point(230, 51)
+        Me.txtMassElev.Name = "txtMassElev"
+        Me.cbMassArea.AutoSize = True
+        Me.cbMassArea.Location = New System.Drawing.Point(10, 76)
+        Me.cbMassArea.Name = "cbMassArea"
+        Me.cbMassArea.Text = "Surface Area"
+        Me.txtMassArea.Location = New System.Drawing.Point(230, 75)
+        Me.txtMassArea.Name = "txtMassArea"
+        Me.cbMassVol.AutoSize = True
+        Me.cbMassVol.Location = New System.Drawing.Point(10, 100)
+        Me.cbMassVol.Name = "cbMassVol"
+        Me.cbMassVol.Text = "Volume"
+        Me.txtMassVol.Location = New System.Drawing.Point(230, 99)
+        Me.txtMassVol.Name = "txtMassVol"
+        Me.cbMassMat.AutoSize = True
+        Me.cbMassMat.Location = New System.Drawing.Point(10, 124)
+        Me.cbMassMat.Name = "cbMassMat"
+        Me.cbMassMat.Text = "Material"
+        Me.cbMassLoc.AutoSize = True
+        Me.cbMassLoc.Location = New System.Drawing.Point(10, 148)
+        Me.cbMassLoc.Name = "cbMassLoc"
+        Me.cbMassLoc.Text = "Location Point"
+        Me.txtMassLoc.Location = New System.Drawing.Point(230, 147)
+        Me.txtMassLoc.Name = "txtMassLoc"
+        Me.cbMassEx.AutoSize = True
+        Me.cbMassEx.Location = New System.Drawing.Point(10, 172)
+        Me.cbMassEx.Name = "cbMassEx"
+        Me.cbMassEx.Text = "Extended Geometry"
+        Me.txtMassEx.Location = New System.Drawing.Point(230, 171)
+        Me.txtMassEx.Name = "txtMassEx"
+        Me.TabPage6.Controls.Add(Me.Label67)
+        Me.TabPage6.Controls.Add(Me.cbRoofName)
+        Me.TabPage6.Controls.Add(Me.cbRoofLevel)
+        Me.TabPage6.Controls.Add(Me.cbRoofLevelO)
+        Me.TabPage6.Controls.Add(Me.txtRoofOffset)
+        Me.TabPage6.Controls.Add(Me.cbRoofConstructionP)
+        Me.TabPage6.Controls.Add(Me.cbRoofSlope)
+        Me.TabPage6.Controls.Add(Me.txtRoofSlope)
+        Me.TabPage6.Controls.Add(Me.cbRoofThk)
+        Me.TabPage6.Controls.Add(Me.txtRoofThk)
+        Me.TabPage6.Controls.Add(Me.cbRoofArea)
+        Me.TabPage6.Controls.Add(Me.txtRoofArea)
+        Me.TabPage6.Controls.Add(Me.cbRoofMat)
+        Me.TabPage6.Controls.Add(Me.cbRoofBB)
+        Me.TabPage6.Controls.Add(Me.txtRoofLocBB)
+        Me.TabPage6.Controls.Add(Me.cbRoofEx)
+        Me.TabPage6.Controls.Add(Me.txtRoofEx)
+        Me.TabPage6.Name = "TabPage6"
+        Me.TabPage6.Text = "Roofs"
+        Me.Label67.AutoSize = True
+        Me.Label67.Location = New System.Drawing.Point(230, 8)
+        Me.Label67.Name = "Label67"
+        Me.Label67.Text = "Tolerance"
+        Me.cbRoofName.AutoSize = True
+        Me.cbRoofName.Location = New System.Drawing.Point(10, 28)
+        Me.cbRoofName.Name = "cbRoofName"
+        Me.cbRoofName.Text = "Name"
+        Me.cbRoofLevel.AutoSize = True
+        Me.cbRoofLevel.Location = New System.Drawing.Point(10, 52)
+        Me.cbRoofLevel.Name = "cbRoofLevel"
+        Me.cbRoofLevel.Text = "Base Level"
+        Me.cbRoofLevelO.AutoSize = True
+        Me.cbRoofLevelO.Location = New System.Drawing.Point(10, 76)
+        Me.cbRoofLevelO.Name = "cbRoofLevelO"
+        Me.cbRoofLevelO.Text = "Base Level Offset"
+        Me.txtRoofOffset.Location = New System.Drawing.Point(230, 75)
+        Me.txtRoofOffset.Name = "txtRoofOffset"
+        Me.cbRoofConstructionP.AutoSize = True
+        Me.cbRoofConstructionP.Location = New System.Drawing.Point(10, 100)
+        Me.cbRoofConstructionP.Name = "cbRoofConstructionP"
+        Me.cbRoofConstructionP.Text = "Construction Parameters"
+        Me.cbRoofSlope.AutoSize = True
+        Me.cbRoofSlope.Location = New System.Drawing.Point(10, 124)
+        Me.cbRoofSlope.Name = "cbRoofSlope"
+        Me.cbRoofSlope.Text = "Slope"
+        Me.txtRoofSlope.Location = New System.Drawing.Point(230, 123)
+        Me.txtRoofSlope.Name = "txtRoofSlope"
+        Me.cbRoofThk.AutoSize = True
+        Me.cbRoofThk.Location = New System.Drawing.Point(10, 148)
+        Me.cbRoofThk.Name = "cbRoofThk"
+        Me.cbRoofThk.Text = "Thickness"
+        Me.txtRoofThk.Location = New System.Drawing.Point(230, 147)
+        Me.txtRoofThk.Name = "txtRoofThk"
+        Me.cbRoofArea.AutoSize = True
+        Me.cbRoofArea.Location = New System.Drawing.Point(10, 172)
+        Me.cbRoofArea.Name = "cbRoofArea"
+        Me.cbRoofArea.Text = "Area"
+        Me.txtRoofArea.Location = New System.Drawing.Point(230, 171)
+        Me.txtRoofArea.Name = "txtRoofArea"
+        Me.cbRoofMat.AutoSize = True
+        Me.cbRoofMat.Location = New System.Drawing.Point(10, 196)
+        Me.cbRoofMat.Name = "cbRoofMat"
+        Me.cbRoofMat.Text = "Material"
+        Me.cbRoofBB.AutoSize = True
+        Me.cbRoofBB.Location = New System.Drawing.Point(10, 220)
+        Me.cbRoofBB.Name = "cbRoofBB"
+        Me.cbRoofBB.Text = "Bounding Box"
+        Me.txtRoofLocBB.Location = New System.Drawing.Point(230, 219)
+        Me.txtRoofLocBB.Name = "txtRoofLocBB"
+        Me.cbRoofEx.AutoSize = True
+        Me.cbRoofEx.Location = New System.Drawing.Point(10, 244)
+        Me.cbRoofEx.Name = "cbRoofEx"
+        Me.cbRoofEx.Text = "Extended Geometry"
+        Me.txtRoofEx.Location = New System.Drawing.Point(230, 243)
+        Me.txtRoofEx.Name = "txtRoofEx"
+        Me.TabPage7.Controls.Add(Me.Label61)
+        Me.TabPage7.Controls.Add(Me.cbStrName)
+        Me.TabPage7.Controls.Add(Me.cbStrBaseLevel)
+        Me.TabPage7.Controls.Add(Me.cbStrBaseLevelO)
+        Me.TabPage7.Controls.Add(Me.txtStrBaseLevelO)
+        Me.TabPage7.Controls.Add(Me.cbStrTopLevel)
+        Me.TabPage7.Controls.Add(Me.cbStrTopLevelO)
+        Me.TabPage7.Controls.Add(Me.txtStrTopLevelO)
+        Me.TabPage7.Controls.Add(Me.cbStrHeight)
+        Me.TabPage7.Controls.Add(Me.txtStrHeight)
+        Me.TabPage7.Controls.Add(Me.cbStrWidth)
+        Me.TabPage7.Controls.Add(Me.txtStrWidth)
+        Me.TabPage7.Controls.Add(Me.cbStrNrRisers)
+        Me.TabPage7.Controls.Add(Me.cbStrRiserHeight)
+        Me.TabPage7.Controls.Add(Me.txtStrRiserHeight)
+        Me.TabPage7.Controls.Add(Me.cbStrTreadDepth)
+        Me.TabPage7.Controls.Add(Me.txtStrTreadDepth)
+        Me.TabPage7.Controls.Add(Me.cbStrMat)
+        Me.TabPage7.Controls.Add(Me.cbStrBB)
+        Me.TabPage7.Controls.Add(Me.txtStrBB)
+        Me.TabPage7.Controls.Add(Me.cbStrEx)
+        Me.TabPage7.Controls.Add(Me.txtStrEx)
+        Me.TabPage7.Name = "TabPage7"
+        Me.TabPage7.Text = "Stairs"
+        Me.Label61.AutoSize = True
+        Me.Label61.Location = New System.Drawing.Point(230, 8)
+        Me.Label61.Name = "Label61"
+        Me.Label61.Text = "Tolerance"
+        Me.cbStrName.AutoSize = True
+        Me.cbStrName.Location = New System.Drawing.Point(10, 28)
+        Me.cbStrName.Name = "cbStrName"
+        Me.cbStrName.Text = "Name"
+        Me.cbStrBaseLevel.AutoSize = True
+        Me.cbStrBaseLevel.Location = New System.Drawing.Point(10, 52)
+        Me.cbStrBaseLevel.Name = "cbStrBaseLevel"
+        Me.cbStrBaseLevel.Text = "Base Level"
+        Me.cbStrBaseLevelO.AutoSize = True
+        Me.cbStrBaseLevelO.Location = New System.Drawing.Point(10, 76)
+        Me.cbStrBaseLevelO.Name = "cbStrBaseLevelO"
+        Me.cbStrBaseLevelO.Text = "Base Level Offset"
+        Me.txtStrBaseLevelO.Location = New System.Drawing.Point(230, 75)
+        Me.txtStrBaseLevelO.Name = "txtStrBaseLevelO"
+        Me.cbStrTopLevel.AutoSize = True
+        Me.cbStrTopLevel.Location = New System.Drawing.Point(10, 100)
+        Me.cbStrTopLevel.Name = "cbStrTopLevel"
+        Me.cbStrTopLevel.Text = "Top Level"
+        Me.cbStrTopLevelO.AutoSize = True
+        Me.cbStrTopLevelO.Location = New System.Drawing.Point(10, 124)
+        Me.cbStrTopLevelO.Name = "cbStrTopLevelO"
+        Me.cbStrTopLevelO.Text = "Top Level Offset"
+        Me.txtStrTopLevelO.Location = New System.Drawing.Point(230, 123)
+        Me.txtStrTopLevelO.Name = "txtStrTopLevelO"
+        Me.cbStrHeight.AutoSize = True
+        Me.cbStrHeight.Location = New System.Drawing.Point(10, 148)
+        Me.cbStrHeight.Name = "cbStrHeight"
+        Me.cbStrHeight.Text = "Height"
+        Me.txtStrHeight.Location = New System.Drawing.Point(230, 147)
+        Me.txtStrHeight.Name = "txtStrHeight"
+        Me.cbStrWidth.AutoSize = True
+        Me.cbStrWidth.Location = New System.Drawing.Point(10, 172)
+        Me.cbStrWidth.Name = "cbStrWidth"
+        Me.cbStrWidth.Text = "Width"
+        Me.txtStrWidth.Location = New System.Drawing.Point(230, 171)
+        Me.txtStrWidth.Name = "txtStrWidth"
+        Me.cbStrNrRisers.AutoSize = True
+        Me.cbStrNrRisers.Location = New System.Drawing.Point(10, 196)
+        Me.cbStrNrRisers.Name = "cbStrNrRisers"
+        Me.cbStrNrRisers.Text = "Number of Risers"
+        Me.cbStrRiserHeight.AutoSize = True
+        Me.cbStrRiserHeight.Location = New System.Drawing.Point(10, 220)
+        Me.cbStrRiserHeight.Name = "cbStrRiserHeight"
+        Me.cbStrRiserHeight.Text = "Riser Height"
+        Me.txtStrRiserHeight.Location = New System.Drawing.Point(230, 219)
+        Me.txtStrRiserHeight.Name = "txtStrRiserHeight"
+        Me.cbStrTreadDepth.AutoSize = True
+        Me.cbStrTreadDepth.Location = New System.Drawing.Point(10, 244)
+        Me.cbStrTreadDepth.Name = "cbStrTreadDepth"
+        Me.cbStrTreadDepth.Text = "Tread Depth"
+        Me.txtStrTreadDepth.Location = New System.Drawing.Point(230, 243)
+        Me.txtStrTreadDepth.Name = "txtStrTreadDepth"
+        Me.cbStrMat.AutoSize = True
+        Me.cbStrMat.Location = New System.Drawing.Point(10, 268)
+        Me.cbStrMat.Name = "cbStrMat"
+        Me.cbStrMat.Text = "Material"
+        Me.cbStrBB.AutoSize = True
+        Me.cbStrBB.Location = New System.Drawing.Point(10, 292)
+        Me.cbStrBB.Name = "cbStrBB"
+        Me.cbStrBB.Text = "Bounding Box"
+        Me.txtStrBB.Location = New System.Drawing.Point(230, 291)
+        Me.txtStrBB.Name = "txtStrBB"
+        Me.cbStrEx.AutoSize = True
+        Me.cbStrEx.Location = New System.Drawing.Point(10, 316)
+        Me.cbStrEx.Name = "cbStrEx"
+        Me.cbStrEx.Text = "Extended Geometry"
+        Me.txtStrEx.Location = New System.Drawing.Point(230, 315)
+        Me.txtStrEx.Name = "txtStrEx"
+        Me.TabPage8.Controls.Add(Me.Label21)
+        Me.TabPage8.Controls.Add(Me.cbBmName)
+        Me.TabPage8.Controls.Add(Me.cbBmRefLevel)
+        Me.TabPage8.Controls.Add(Me.cbBmStartLevelO)
+        Me.TabPage8.Controls.Add(Me.txtBmStartLevelO)
+        Me.TabPage8.Controls.Add(Me.cbBmEndLevelO)
+        Me.TabPage8.Controls.Add(Me.txtBmEndLevelO)
+        Me.TabPage8.Controls.Add(Me.cbBmElevatTop)
+        Me.TabPage8.Controls.Add(Me.txtBmElevatTop)
+        Me.TabPage8.Controls.Add(Me.cbBmElevatBot)
+        Me.TabPage8.Controls.Add(Me.txtBmElevatBot)
+        Me.TabPage8.Controls.Add(Me.cbBmRot)
+        Me.TabPage8.Controls.Add(Me.txtBmRot)
+        Me.TabPage8.Controls.Add(Me.cbBmLength)
+        Me.TabPage8.Controls.Add(Me.txtBmLength)
+        Me.TabPage8.Controls.Add(Me.cbBmVol)
+        Me.TabPage8.Controls.Add(Me.txtBmVol)
+        Me.TabPage8.Controls.Add(Me.cbBmMat)
+        Me.TabPage8.Controls.Add(Me.cbBmEx)
+        Me.TabPage8.Controls.Add(Me.txtBmEx)
+        Me.TabPage8.Name = "TabPage8"
+        Me.TabPage8.Text = "Beams"
+        Me.Label21.AutoSize = True
+        Me.Label21.Location = New System.Drawing.Point(230, 8)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Text = "Tolerance"
+        Me.cbBmName.AutoSize = True
+        Me.cbBmName.Location = New System.Drawing.Point(10, 28)
+        Me.cbBmName.Name = "cbBmName"
+        Me.cbBmName.Text = "Name"
+        Me.cbBmRefLevel.AutoSize = True
+        Me.cbBmRefLevel.Location = New System.Drawing.Point(10, 52)
+        Me.cbBmRefLevel.Name = "cbBmRefLevel"
+        Me.cbBmRefLevel.Text = "Reference Level"
+        Me.cbBmStartLevelO.AutoSize = True
+        Me.cbBmStartLevelO.Location = New System.Drawing.Point(10, 76)
+        Me.cbBmStartLevelO.Name = "cbBmStartLevelO"
+        Me.cbBmStartLevelO.Text = "Start Level Offset"
+        Me.txtBmStartLevelO.Location = New System.Drawing.Point(230, 75)
+        Me.txtBmStartLevelO.Name = "txtBmStartLevelO"
+        Me.cbBmEndLevelO.AutoSize = True
+        Me.cbBmEndLevelO.Location = New System.Drawing.Point(10, 100)
+        Me.cbBmEndLevelO.Name = "cbBmEndLevelO"
+        Me.cbBmEndLevelO.Text = "End Level Offset"
+        Me.txtBmEndLevelO.Location = New System.Drawing.Point(230, 99)
+        Me.txtBmEndLevelO.Name = "txtBmEndLevelO"
+        Me.cbBmElevatTop.AutoSize = True
+        Me.cbBmElevatTop.Location = New System.Drawing.Point(10, 124)
+        Me.cbBmElevatTop.Name = "cbBmElevatTop"
+        Me.cbBmElevatTop.Text = "Elevation at Top"
+        Me.txtBmElevatTop.Location = New System.Drawing.Point(230, 123)
+        Me.txtBmElevatTop.Name = "txtBmElevatTop"
+        Me.cbBmElevatBot.AutoSize = True
+        Me.cbBmElevatBot.Location = New System.Drawing.Point(10, 148)
+        Me.cbBmElevatBot.Name = "cbBmElevatBot"
+        Me.cbBmElevatBot.Text = "Elevation at Bottom"
+        Me.txtBmElevatBot.Location = New System.Drawing.Point(230, 147)
+        Me.txtBmElevatBot.Name = "txtBmElevatBot"
+        Me.cbBmRot.AutoSize = True
+        Me.cbBmRot.Location = New System.Drawing.Point(10, 172)
+        Me.cbBmRot.Name = "cbBmRot"
+        Me.cbBmRot.Text = "Rotation"
+        Me.txtBmRot.Location = New System.Drawing.Point(230, 171)
+        Me.txtBmRot.Name = "txtBmRot"
+        Me.cbBmLength.AutoSize = True
+        Me.cbBmLength.Location = New System.Drawing.Point(10, 196)
+        Me.cbBmLength.Name = "cbBmLength"
+        Me.cbBmLength.Text = "Length"
+        Me.txtBmLength.Location = New System.Drawing.Point(230, 195)
+        Me.txtBmLength.Name = "txtBmLength"
+        Me.cbBmVol.AutoSize = True
+        Me.cbBmVol.Location = New System.Drawing.Point(10, 220)
+        Me.cbBmVol.Name = "cbBmVol"
+        Me.cbBmVol.Text = "Volume"
+        Me.txtBmVol.Location = New System.Drawing.Point(230, 219)
+        Me.txtBmVol.Name = "txtBmVol"
+        Me.cbBmMat.AutoSize = True
+        Me.cbBmMat.Location = New System.Drawing.Point(10, 244)
+        Me.cbBmMat.Name = "cbBmMat"
+        Me.cbBmMat.Text = "Material"
+        Me.cbBmEx.AutoSize = True
+        Me.cbBmEx.Location = New System.Drawing.Point(10, 268)
+        Me.cbBmEx.Name = "cbBmEx"
+        Me.cbBmEx.Text = "Extended Geometry"
+        Me.txtBmEx.Location = New System.Drawing.Point(230, 267)
+        Me.txtBmEx.Name = "txtBmEx"
+        Me.TabPage9.Controls.Add(Me.Label78)
+        Me.TabPage9.Controls.Add(Me.cbFoundName)
+        Me.TabPage9.Controls.Add(Me.cbFoundElevTop)
+        Me.TabPage9.Controls.Add(Me.cbFoundElevBot)
+        Me.TabPage9.Controls.Add(Me.cbFoundVol)
+        Me.TabPage9.Controls.Add(Me.txtFoundVol)
+        Me.TabPage9.Controls.Add(Me.cbFoundMat)
+        Me.TabPage9.Controls.Add(Me.cbFoundBB)
+        Me.TabPage9.Controls.Add(Me.txtFoundBB)
+        Me.TabPage9.Controls.Add(Me.cbFoundEx)
+        Me.TabPage9.Controls.Add(Me.txtFoundEx)
+        Me.TabPage9.Name = "TabPage9"
+        Me.TabPage9.Text = "Foundations"
+        Me.Label78.AutoSize = True
+        Me.Label78.Location = New System.Drawing.Point(230, 8)
+        Me.Label78.Name = "Label78"
+        Me.Label78.Text = "Tolerance"
+        Me.cbFoundName.AutoSize = True
+        Me.cbFoundName.Location = New System.Drawing.Point(10, 28)
+        Me.cbFoundName.Name = "cbFoundName"
+        Me.cbFoundName.Text = "Name"
+        Me.cbFoundElevTop.AutoSize = True
+        Me.cbFoundElevTop.Location = New System.Drawing.Point(10, 52)
+        Me.cbFoundElevTop.Name = "cbFoundElevTop"
+        Me.cbFoundElevTop.Text = "Elevation at Top"
+        Me.cbFoundElevBot.AutoSize = True
+        Me.cbFoundElevBot.Location = New System.Drawing.Point(10, 76)
+        Me.cbFoundElevBot.Name = "cbFoundElevBot"
+        Me.cbFoundElevBot.Text = "Elevation at Bottom"
+        Me.cbFoundVol.AutoSize = True
+        Me.cbFoundVol.Location = New System.Drawing.Point(10, 100)
+        Me.cbFoundVol.Name = "cbFoundVol"
+        Me.cbFoundVol.Text = "Volume"
+        Me.txtFoundVol.Location = New System.Drawing.Point(230, 99)
+        Me.txtFoundVol.Name = "txtFoundVol"
+        Me.cbFoundMat.AutoSize = True
+        Me.cbFoundMat.Location = New System.Drawing.Point(10, 124)
+        Me.cbFoundMat.Name = "cbFoundMat"
+        Me.cbFoundMat.Text = "Material"
+        Me.cbFoundBB.AutoSize = True
+        Me.cbFoundBB.Location = New System.Drawing.Point(10, 148)
+        Me.cbFoundBB.Name = "cbFoundBB"
+        Me.cbFoundBB.Text = "Location"
+        Me.txtFoundBB.Location = New System.Drawing.Point(230, 147)
+        Me.txtFoundBB.Name = "txtFoundBB"
+        Me.cbFoundEx.AutoSize = True
+        Me.cbFoundEx.Location = New System.Drawing.Point(10, 172)
+        Me.cbFoundEx.Name = "cbFoundEx"
+        Me.cbFoundEx.Text = "Extended Geometry"
+        Me.txtFoundEx.Location = New System.Drawing.Point(230, 171)
+        Me.txtFoundEx.Name = "txtFoundEx"
+        Me.TabPage10.Controls.Add(Me.Label30)
+        Me.TabPage10.Controls.Add(Me.cbWallName)
+        Me.TabPage10.Controls.Add(Me.cbWallBaseLevel)
+        Me.TabPage10.Controls.Add(Me.cbWallTopLevel)
+        Me.TabPage10.Controls.Add(Me.cbWallHeight)
+        Me.TabPage10.Controls.Add(Me.txtWallHeight)
+        Me.TabPage10.Controls.Add(Me.cbWallWidth)
+        Me.TabPage10.Controls.Add(Me.txtWallWidth)
+        Me.TabPage10.Controls.Add(Me.cbWallMat)
+        Me.TabPage10.Controls.Add(Me.cbWallFaceArea)
+        Me.TabPage10.Controls.Add(Me.txtWallFaceArea)
+        Me.TabPage10.Controls.Add(Me.cbWallLoc)
+        Me.TabPage10.Controls.Add(Me.txtWallLoc)
+        Me.TabPage10.Controls.Add(Me.cbWallEx)
+        Me.TabPage10.Controls.Add(Me.txtWallEx)
+        Me.TabPage10.Controls.Add(Me.cbWallStruct)
+        Me.TabPage10.Controls.Add(Me.cbWallArch)
+        Me.TabPage10.Name = "TabPage10"
+        Me.TabPage10.Text = "Walls"
+        Me.Label30.AutoSize = True
+        Me.Label30.Location = New System.Drawing.Point(230, 8)
+        Me.Label30.Name = "Label30"
+        Me.Label30.Text = "Tolerance"
+        Me.cbWallName.AutoSize = True
+        Me.cbWallName.Location = New System.Drawing.Point(10, 28)
+        Me.cbWallName.Name = "cbWallName"
+        Me.cbWallName.Text = "Name"
+        Me.cbWallBaseLevel.AutoSize = True
+        Me.cbWallBaseLevel.Location = New System.Drawing.Point(10, 52)
+        Me.cbWallBaseLevel.Name = "cbWallBaseLevel"
+        Me.cbWallBaseLevel.Text = "Base Level"
+        Me.cbWallTopLevel.AutoSize = True
+        Me.cbWallTopLevel.Location = New System.Drawing.Point(10, 76)
+        Me.cbWallTopLevel.Name = "cbWallTopLevel"
+        Me.cbWallTopLevel.Text = "Top Level"
+        Me.cbWallHeight.AutoSize = True
+        Me.cbWallHeight.Location = New System.Drawing.Point(10, 100)
+        Me.cbWallHeight.Name = "cbWallHeight"
+        Me.cbWallHeight.Text = "Height"
+        Me.txtWallHeight.Location = New System.Drawing.Point(230, 99)
+        Me.txtWallHeight.Name = "txtWallHeight"
+        Me.cbWallWidth.AutoSize = True
+        Me.cbWallWidth.Location = New System.Drawing.Point(10, 124)
+        Me.cbWallWidth.Name = "cbWallWidth"
+        Me.cbWallWidth.Text = "Width"
+        Me.txtWallWidth.Location = New System.Drawing.Point(230, 123)
+        Me.txtWallWidth.Name = "txtWallWidth"
+        Me.cbWallMat.AutoSize = True
+        Me.cbWallMat.Location = New System.Drawing.Point(10, 148)
+        Me.cbWallMat.Name = "cbWallMat"
+        Me.cbWallMat.Text = "Material"
+        Me.cbWallFaceArea.AutoSize = True
+        Me.cbWallFaceArea.Location = New System.Drawing.Point(10, 172)
+        Me.cbWallFaceArea.Name = "cbWallFaceArea"
+        Me.cbWallFaceArea.Text = "Total Face Area"
+        Me.txtWallFaceArea.Location = New System.Drawing.Point(230, 171)
+        Me.txtWallFaceArea.Name = "txtWallFaceArea"
+        Me.cbWallLoc.AutoSize = True
+        Me.cbWallLoc.Location = New System.Drawing.Point(10, 196)
+        Me.cbWallLoc.Name = "cbWallLoc"
+        Me.cbWallLoc.Text = "Location"
+        Me.txtWallLoc.Location = New System.Drawing.Point(230, 195)
+        Me.txtWallLoc.Name = "txtWallLoc"
+        Me.cbWallEx.AutoSize = True
+        Me.cbWallEx.Location = New System.Drawing.Point(10, 220)
+        Me.cbWallEx.Name = "cbWallEx"
+        Me.cbWallEx.Text = "Extended Geometry"
+        Me.txtWallEx.Location = New System.Drawing.Point(230, 219)
+        Me.txtWallEx.Name = "txtWallEx"
+        Me.cbWallStruct.AutoSize = True
+        Me.cbWallStruct.Location = New System.Drawing.Point(360, 28)
+        Me.cbWallStruct.Name = "cbWallStruct"
+        Me.cbWallStruct.Text = "Structural"
+        Me.cbWallArch.AutoSize = True
+        Me.cbWallArch.Location = New System.Drawing.Point(360, 52)
+        Me.cbWallArch.Name = "cbWallArch"
+        Me.cbWallArch.Text = "Architectural"
+        Me.TabPage11.Controls.Add(Me.Label43)
+        Me.TabPage11.Controls.Add(Me.cbWinName)
+        Me.TabPage11.Controls.Add(Me.cbWinLevel)
+        Me.TabPage11.Controls.Add(Me.cbWinSillheight)
+        Me.TabPage11.Controls.Add(Me.txtWinSillHeight)
+        Me.TabPage11.Controls.Add(Me.cbWinHeadHeight)
+        Me.TabPage11.Controls.Add(Me.txtWinHeadHeight)
+        Me.TabPage11.Controls.Add(Me.cbWinMat)
+        Me.TabPage11.Controls.Add(Me.cbWinLoc)
+        Me.TabPage11.Controls.Add(Me.txtWinLoc)
+        Me.TabPage11.Controls.Add(Me.cbWinEx)
+        Me.TabPage11.Controls.Add(Me.txtWinEx)
+        Me.TabPage11.Name = "TabPage11"
+        Me.TabPage11.Text = "Windows"
+        Me.Label43.AutoSize = True
+        Me.Label43.Location = New System.Drawing.Point(230, 8)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Text = "Tolerance"
+        Me.cbWinName.AutoSize = True
+        Me.cbWinName.Location = New System.Drawing.Point(10, 28)
+        Me.cbWinName.Name = "cbWinName"
+        Me.cbWinName.Text = "Name"
+        Me.cbWinLevel.AutoSize = True
+        Me.cbWinLevel.Location = New System.Drawing.Point(10, 52)
+        Me.cbWinLevel.Name = "cbWinLevel"
+        Me.cbWinLevel.Text = "Level"
+        Me.cbWinSillheight.AutoSize = True
+        Me.cbWinSillheight.Location = New System.Drawing.Point(10, 76)
+        Me.cbWinSillheight.Name = "cbWinSillheight"
+        Me.cbWinSillheight.Text = "Sill Height"
+        Me.txtWinSillHeight.Location = New System.Drawing.Point(230, 75)
+        Me.txtWinSillHeight.Name = "txtWinSillHeight"
+        Me.cbWinHeadHeight.AutoSize = True
+        Me.cbWinHeadHeight.Location = New System.Drawing.Point(10, 100)
+        Me.cbWinHeadHeight.Name = "cbWinHeadHeight"
+        Me.cbWinHeadHeight.Text = "Head Height"
+        Me.txtWinHeadHeight.Location = New System.Drawing.Point(230, 99)
+        Me.txtWinHeadHeight.Name = "txtWinHeadHeight"
+        Me.cbWinMat.AutoSize = True
+        Me.cbWinMat.Location = New System.Drawing.Point(10, 124)
+        Me.cbWinMat.Name = "cbWinMat"
+        Me.cbWinMat.Text = "Material"
+        Me.cbWinLoc.AutoSize = True
+        Me.cbWinLoc.Location = New System.Drawing.Point(10, 148)
+        Me.cbWinLoc.Name = "cbWinLoc"
+        Me.cbWinLoc.Text = "Location Point"
+        Me.txtWinLoc.Location = New System.Drawing.Point(230, 147)
+        Me.txtWinLoc.Name = "txtWinLoc"
+        Me.cbWinEx.AutoSize = True
+        Me.cbWinEx.Location = New System.Drawing.Point(10, 172)
+        Me.cbWinEx.Name = "cbWinEx"
+        Me.cbWinEx.Text = "Extended Geometry"
+        Me.txtWinEx.Location = New System.Drawing.Point(230, 171)
+        Me.txtWinEx.Name = "txtWinEx"
         Me.TabPage12.Controls.Add(Me.TabControl2)
-        Me.TabControl1.Controls.AddRange(New Control() {Me.TabPage1, Me.TabPage2, Me.TabPage3, Me.TabPage4, _
-            Me.TabPage5, Me.TabPage6, Me.TabPage7, Me.TabPage8, Me.TabPage9, Me.TabPage10, Me.TabPage11, Me.TabPage12})
-        Me.Button5 = New Button With {.Location = New Point(12, 496), .Name = "Button5", .Text = "Check All"}
-        Me.Button6 = New Button With {.Location = New Point(93, 496), .Name = "Button6", .Text = "Clear All"}
-        Me.Button7 = New Button With {.Location = New Point(174, 496), .Name = "Button7", .Text = "Help"}
-        Me.Button8 = New Button With {.Location = New Point(255, 496), .Name = "Button8", .Text = "Info"}
-        Me.Button3 = New Button With {.Location = New Point(556, 496), .Name = "Button3", .Text = "Compare"}
-        Me.Button9 = New Button With {.Location = New Point(637, 496), .Name = "Button9", .Text = "Cancel"}
-        Me.OpenFileDialog1 = New OpenFileDialog With {.Filter = "Revit Project|*.rvt"}
-        Me.SaveFileDialog1 = New SaveFileDialog()
-        Me.ClientSize = New Size(724, 531)
-        Me.Controls.AddRange(New Control() {Me.Label1, Me.basetxtCurMod, Me.Button1, Me.Label2, Me.basetxtPrevMod, _
-            Me.Button2, Me.Label5, Me.basetxtTemplate, Me.Button4, Me.TabControl1, Me.Button5, Me.Button6, Me.Button7, _
-            Me.Button8, Me.Button3, Me.Button9})
-        Me.FormBorderStyle = FormBorderStyle.FixedDialog
+        Me.TabPage12.Name = "TabPage12"
+        Me.TabPage12.Text = "MEP"
+        Me.TabControl2.Controls.Add(Me.TabPage101)
+        Me.TabControl2.Controls.Add(Me.TabPage102)
+        Me.TabControl2.Controls.Add(Me.TabPage103)
+        Me.TabControl2.Controls.Add(Me.TabPage104)
+        Me.TabControl2.Controls.Add(Me.TabPage105)
+        Me.TabControl2.Controls.Add(Me.TabPage106)
+        Me.TabControl2.Name = "TabControl2"
+        Me.TabControl2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TabPage101.Controls.Add(Me.Label85)
+        Me.TabPage101.Controls.Add(Me.cbmAirTermName)
+        Me.TabPage101.Controls.Add(Me.cbmAirTermSystemCl)
+        Me.TabPage101.Controls.Add(Me.cbmAirTermLevel)
+        Me.TabPage101.Controls.Add(Me.cbmAirTermOffset)
+        Me.TabPage101.Controls.Add(Me.txtmAirTermOffset)
+        Me.TabPage101.Controls.Add(Me.cbmAirTermSize)
+        Me.TabPage101.Controls.Add(Me.cbmAirTermLoc)
+        Me.TabPage101.Controls.Add(Me.txtmAirTermLoc)
+        Me.TabPage101.Controls.Add(Me.cbmAirTermEx)
+        Me.TabPage101.Controls.Add(Me.txtmAirTermEx)
+        Me.TabPage101.Name = "TabPage101"
+        Me.TabPage101.Text = "Air Terminals"
+        Me.Label85.AutoSize = True
+        Me.Label85.Location = New System.Drawing.Point(230, 8)
+        Me.Label85.Name = "Label85"
+        Me.Label85.Text = "Tolerance"
+        Me.cbmAirTermName.AutoSize = True
+        Me.cbmAirTermName.Location = New System.Drawing.Point(10, 28)
+        Me.cbmAirTermName.Name = "cbmAirTermName"
+        Me.cbmAirTermName.Text = "Name"
+        Me.cbmAirTermSystemCl.AutoSize = True
+        Me.cbmAirTermSystemCl.Location = New System.Drawing.Point(10, 52)
+        Me.cbmAirTermSystemCl.Name = "cbmAirTermSystemCl"
+        Me.cbmAirTermSystemCl.Text = "System Classification"
+        Me.cbmAirTermLevel.AutoSize = True
+        Me.cbmAirTermLevel.Location = New System.Drawing.Point(10, 76)
+        Me.cbmAirTermLevel.Name = "cbmAirTermLevel"
+        Me.cbmAirTermLevel.Text = "Level"
+        Me.cbmAirTermOffset.AutoSize = True
+        Me.cbmAirTermOffset.Location = New System.Drawing.Point(10, 100)
+        Me.cbmAirTermOffset.Name = "cbmAirTermOffset"
+        Me.cbmAirTermOffset.Text = "Offset"
+        Me.txtmAirTermOffset.Location = New System.Drawing.Point(230, 99)
+        Me.txtmAirTermOffset.Name = "txtmAirTermOffset"
+        Me.cbmAirTermSize.AutoSize = True
+        Me.cbmAirTermSize.Location = New System.Drawing.Point(10, 124)
+        Me.cbmAirTermSize.Name = "cbmAirTermSize"
+        Me.cbmAirTermSize.Text = "Size"
+        Me.cbmAirTermLoc.AutoSize = True
+        Me.cbmAirTermLoc.Location = New System.Drawing.Point(10, 148)
+        Me.cbmAirTermLoc.Name = "cbmAirTermLoc"
+        Me.cbmAirTermLoc.Text = "Location Point"
+        Me.txtmAirTermLoc.Location = New System.Drawing.Point(230, 147)
+        Me.txtmAirTermLoc.Name = "txtmAirTermLoc"
+        Me.cbmAirTermEx.AutoSize = True
+        Me.cbmAirTermEx.Location = New System.Drawing.Point(10, 172)
+        Me.cbmAirTermEx.Name = "cbmAirTermEx"
+        Me.cbmAirTermEx.Text = "Bounding Box"
+        Me.txtmAirTermEx.Location = New System.Drawing.Point(230, 171)
+        Me.txtmAirTermEx.Name = "txtmAirTermEx"
+        Me.TabPage102.Controls.Add(Me.Label84)
+        Me.TabPage102.Controls.Add(Me.cbmDuctName)
+        Me.TabPage102.Controls.Add(Me.cbmDuctSystemCl)
+        Me.TabPage102.Controls.Add(Me.cbmDuctRefLevel)
+        Me.TabPage102.Controls.Add(Me.cbmDuctLevelO)
+        Me.TabPage102.Controls.Add(Me.txtmDuctLevelO)
+        Me.TabPage102.Controls.Add(Me.cbmDuctStartO)
+        Me.TabPage102.Controls.Add(Me.txtmDuctStartO)
+        Me.TabPage102.Controls.Add(Me.cbmDuctEndO)
+        Me.TabPage102.Controls.Add(Me.txtmDuctEndO)
+        Me.TabPage102.Controls.Add(Me.cbmDuctSize)
+        Me.TabPage102.Controls.Add(Me.cbmDuctLength)
+        Me.TabPage102.Controls.Add(Me.txtmDuctLength)
+        Me.TabPage102.Controls.Add(Me.cbmDuctLoc)
+        Me.TabPage102.Controls.Add(Me.txtmDuctLoc)
+        Me.TabPage102.Controls.Add(Me.cbmDuctEx)
+        Me.TabPage102.Controls.Add(Me.txtmDuctEx)
+        Me.TabPage102.Name = "TabPage102"
+        Me.TabPage102.Text = "Ducts"
+        Me.Label84.AutoSize = True
+        Me.Label84.Location = New System.Drawing.Point(230, 8)
+        Me.Label84.Name = "Label84"
+        Me.Label84.Text = "Tolerance"
+        Me.cbmDuctName.AutoSize = True
+        Me.cbmDuctName.Location = New System.Drawing.Point(10, 28)
+        Me.cbmDuctName.Name = "cbmDuctName"
+        Me.cbmDuctName.Text = "Name"
+        Me.cbmDuctSystemCl.AutoSize = True
+        Me.cbmDuctSystemCl.Location = New System.Drawing.Point(10, 52)
+        Me.cbmDuctSystemCl.Name = "cbmDuctSystemCl"
+        Me.cbmDuctSystemCl.Text = "System Classification"
+        Me.cbmDuctRefLevel.AutoSize = True
+        Me.cbmDuctRefLevel.Location = New System.Drawing.Point(10, 76)
+        Me.cbmDuctRefLevel.Name = "cbmDuctRefLevel"
+        Me.cbmDuctRefLevel.Text = "Level"
+        Me.cbmDuctLevelO.AutoSize = True
+        Me.cbmDuctLevelO.Location = New System.Drawing.Point(10, 100)
+        Me.cbmDuctLevelO.Name = "cbmDuctLevelO"
+        Me.cbmDuctLevelO.Text = "Offset"
+        Me.txtmDuctLevelO.Location = New System.Drawing.Point(230, 99)
+        Me.txtmDuctLevelO.Name = "txtmDuctLevelO"
+        Me.cbmDuctStartO.AutoSize = True
+        Me.cbmDuctStartO.Location = New System.Drawing.Point(10, 124)
+        Me.cbmDuctStartO.Name = "cbmDuctStartO"
+        Me.cbmDuctStartO.Text = "Start Offset"
+        Me.txtmDuctStartO.Location = New System.Drawing.Point(230, 123)
+        Me.txtmDuctStartO.Name = "txtmDuctStartO"
+        Me.cbmDuctEndO.AutoSize = True
+        Me.cbmDuctEndO.Location = New System.Drawing.Point(10, 148)
+        Me.cbmDuctEndO.Name = "cbmDuctEndO"
+        Me.cbmDuctEndO.Text = "End Offset"
+        Me.txtmDuctEndO.Location = New System.Drawing.Point(230, 147)
+        Me.txtmDuctEndO.Name = "txtmDuctEndO"
+        Me.cbmDuctSize.AutoSize = True
+        Me.cbmDuctSize.Location = New System.Drawing.Point(10, 172)
+        Me.cbmDuctSize.Name = "cbmDuctSize"
+        Me.cbmDuctSize.Text = "Size"
+        Me.cbmDuctLength.AutoSize = True
+        Me.cbmDuctLength.Location = New System.Drawing.Point(10, 196)
+        Me.cbmDuctLength.Name = "cbmDuctLength"
+        Me.cbmDuctLength.Text = "Length"
+        Me.txtmDuctLength.Location = New System.Drawing.Point(230, 195)
+        Me.txtmDuctLength.Name = "txtmDuctLength"
+        Me.cbmDuctLoc.AutoSize = True
+        Me.cbmDuctLoc.Location = New System.Drawing.Point(10, 220)
+        Me.cbmDuctLoc.Name = "cbmDuctLoc"
+        Me.cbmDuctLoc.Text = "Location Point"
+        Me.txtmDuctLoc.Location = New System.Drawing.Point(230, 219)
+        Me.txtmDuctLoc.Name = "txtmDuctLoc"
+        Me.cbmDuctEx.AutoSize = True
+        Me.cbmDuctEx.Location = New System.Drawing.Point(10, 244)
+        Me.cbmDuctEx.Name = "cbmDuctEx"
+        Me.cbmDuctEx.Text = "Bounding Box"
+        Me.txtmDuctEx.Location = New System.Drawing.Point(230, 243)
+        Me.txtmDuctEx.Name = "txtmDuctEx"
+        Me.TabPage103.Controls.Add(Me.Label99)
+        Me.TabPage103.Controls.Add(Me.cbmFDuctName)
+        Me.TabPage103.Controls.Add(Me.cbmFDuctSystemCl)
+        Me.TabPage103.Controls.Add(Me.cbmFDuctRefLevel)
+        Me.TabPage103.Controls.Add(Me.cbmFDuctDia)
+        Me.TabPage103.Controls.Add(Me.txtmFDuctDia)
+        Me.TabPage103.Controls.Add(Me.cbmFDuctLength)
+        Me.TabPage103.Controls.Add(Me.txtmFDuctLength)
+        Me.TabPage103.Controls.Add(Me.cbmFDuctLoc)
+        Me.TabPage103.Controls.Add(Me.txtmFDuctLoc)
+        Me.TabPage103.Controls.Add(Me.cbmFDuctEx)
+        Me.TabPage103.Controls.Add(Me.txtmFDuctEx)
+        Me.TabPage103.Name = "TabPage103"
+        Me.TabPage103.Text = "Flex Ducts"
+        Me.Label99.AutoSize = True
+        Me.Label99.Location = New System.Drawing.Point(230, 8)
+        Me.Label99.Name = "Label99"
+        Me.Label99.Text = "Tolerance"
+        Me.cbmFDuctName.AutoSize = True
+        Me.cbmFDuctName.Location = New System.Drawing.Point(10, 28)
+        Me.cbmFDuctName.Name = "cbmFDuctName"
+        Me.cbmFDuctName.Text = "Name"
+        Me.cbmFDuctSystemCl.AutoSize = True
+        Me.cbmFDuctSystemCl.Location = New System.Drawing.Point(10, 52)
+        Me.cbmFDuctSystemCl.Name = "cbmFDuctSystemCl"
+        Me.cbmFDuctSystemCl.Text = "System Classification"
+        Me.cbmFDuctRefLevel.AutoSize = True
+        Me.cbmFDuctRefLevel.Location = New System.Drawing.Point(10, 76)
+        Me.cbmFDuctRefLevel.Name = "cbmFDuctRefLevel"
+        Me.cbmFDuctRefLevel.Text = "Level"
+        Me.cbmFDuctDia.AutoSize = True
+        Me.cbmFDuctDia.Location = New System.Drawing.Point(10, 100)
+        Me.cbmFDuctDia.Name = "cbmFDuctDia"
+        Me.cbmFDuctDia.Text = "Diameter"
+        Me.txtmFDuctDia.Location = New System.Drawing.Point(230, 99)
+        Me.txtmFDuctDia.Name = "txtmFDuctDia"
+        Me.cbmFDuctLength.AutoSize = True
+        Me.cbmFDuctLength.Location = New System.Drawing.Point(10, 124)
+        Me.cbmFDuctLength.Name = "cbmFDuctLength"
+        Me.cbmFDuctLength.Text = "Length"
+        Me.txtmFDuctLength.Location = New System.Drawing.Point(230, 123)
+        Me.txtmFDuctLength.Name = "txtmFDuctLength"
+        Me.cbmFDuctLoc.AutoSize = True
+        Me.cbmFDuctLoc.Location = New System.Drawing.Point(10, 148)
+        Me.cbmFDuctLoc.Name = "cbmFDuctLoc"
+        Me.cbmFDuctLoc.Text = "Location Point"
+        Me.txtmFDuctLoc.Location = New System.Drawing.Point(230, 147)
+        Me.txtmFDuctLoc.Name = "txtmFDuctLoc"
+        Me.cbmFDuctEx.AutoSize = True
+        Me.cbmFDuctEx.Location = New System.Drawing.Point(10, 172)
+        Me.cbmFDuctEx.Name = "cbmFDuctEx"
+        Me.cbmFDuctEx.Text = "Bounding Box"
+        Me.txtmFDuctEx.Location = New System.Drawing.Point(230, 171)
+        Me.txtmFDuctEx.Name = "txtmFDuctEx"
+        Me.TabPage104.Controls.Add(Me.Label98)
+        Me.TabPage104.Controls.Add(Me.cbmPipeName)
+        Me.TabPage104.Controls.Add(Me.cbmPipeSystemCl)
+        Me.TabPage104.Controls.Add(Me.cbmPipeRefLevel)
+        Me.TabPage104.Controls.Add(Me.cbmPipeOffset)
+        Me.TabPage104.Controls.Add(Me.txtmPipeOffset)
+        Me.TabPage104.Controls.Add(Me.cbmPipeStartO)
+        Me.TabPage104.Controls.Add(Me.txtmPipeStartO)
+        Me.TabPage104.Controls.Add(Me.cbmPipeEndO)
+        Me.TabPage104.Controls.Add(Me.txtmPipeEndO)
+        Me.TabPage104.Controls.Add(Me.cbmPipeSize)
+        Me.TabPage104.Controls.Add(Me.cbmPipeLength)
+        Me.TabPage104.Controls.Add(Me.txtmPipeLength)
+        Me.TabPage104.Controls.Add(Me.cbmPipeLoc)
+        Me.TabPage104.Controls.Add(Me.txtmPipeLoc)
+        Me.TabPage104.Controls.Add(Me.cbmPipeEx)
+        Me.TabPage104.Controls.Add(Me.txtmPipeEx)
+        Me.TabPage104.Name = "TabPage104"
+        Me.TabPage104.Text = "Pipes"
+        Me.Label98.AutoSize = True
+        Me.Label98.Location = New System.Drawing.Point(230, 8)
+        Me.Label98.Name = "Label98"
+        Me.Label98.Text = "Tolerance"
+        Me.cbmPipeName.AutoSize = True
+        Me.cbmPipeName.Location = New System.Drawing.Point(10, 28)
+        Me.cbmPipeName.Name = "cbmPipeName"
+        Me.cbmPipeName.Text = "Name"
+        Me.cbmPipeSystemCl.AutoSize = True
+        Me.cbmPipeSystemCl.Location = New System.Drawing.Point(10, 52)
+        Me.cbmPipeSystemCl.Name = "cbmPipeSystemCl"
+        Me.cbmPipeSystemCl.Text = "System Classification"
+        Me.cbmPipeRefLevel.AutoSize = True
+        Me.cbmPipeRefLevel.Location = New System.Drawing.Point(10, 76)
+        Me.cbmPipeRefLevel.Name = "cbmPipeRefLevel"
+        Me.cbmPipeRefLevel.Text = "Level"
+        Me.cbmPipeOffset.AutoSize = True
+        Me.cbmPipeOffset.Location = New System.Drawing.Point(10, 100)
+        Me.cbmPipeOffset.Name = "cbmPipeOffset"
+        Me.cbmPipeOffset.Text = "Offset"
+        Me.txtmPipeOffset.Location = New System.Drawing.Point(230, 99)
+        Me.txtmPipeOffset.Name = "txtmPipeOffset"
+        Me.cbmPipeStartO.AutoSize = True
+        Me.cbmPipeStartO.Location = New System.Drawing.Point(10, 124)
+        Me.cbmPipeStartO.Name = "cbmPipeStartO"
+        Me.cbmPipeStartO.Text = "Start Offset"
+        Me.txtmPipeStartO.Location = New System.Drawing.Point(230, 123)
+        Me.txtmPipeStartO.Name = "txtmPipeStartO"
+        Me.cbmPipeEndO.AutoSize = True
+        Me.cbmPipeEndO.Location = New System.Drawing.Point(10, 148)
+        Me.cbmPipeEndO.Name = "cbmPipeEndO"
+        Me.cbmPipeEndO.Text = "End Offset"
+        Me.txtmPipeEndO.Location = New System.Drawing.Point(230, 147)
+        Me.txtmPipeEndO.Name = "txtmPipeEndO"
+        Me.cbmPipeSize.AutoSize = True
+        Me.cbmPipeSize.Location = New System.Drawing.Point(10, 172)
+        Me.cbmPipeSize.Name = "cbmPipeSize"
+        Me.cbmPipeSize.Text = "Size"
+        Me.cbmPipeLength.AutoSize = True
+        Me.cbmPipeLength.Location = New System.Drawing.Point(10, 196)
+        Me.cbmPipeLength.Name = "cbmPipeLength"
+        Me.cbmPipeLength.Text = "Length"
+        Me.txtmPipeLength.Location = New System.Drawing.Point(230, 195)
+        Me.txtmPipeLength.Name = "txtmPipeLength"
+        Me.cbmPipeLoc.AutoSize = True
+        Me.cbmPipeLoc.Location = New System.Drawing.Point(10, 220)
+        Me.cbmPipeLoc.Name = "cbmPipeLoc"
+        Me.cbmPipeLoc.Text = "Location Point"
+        Me.txtmPipeLoc.Location = New System.Drawing.Point(230, 219)
+        Me.txtmPipeLoc.Name = "txtmPipeLoc"
+        Me.cbmPipeEx.AutoSize = True
+        Me.cbmPipeEx.Location = New System.Drawing.Point(10, 244)
+        Me.cbmPipeEx.Name = "cbmPipeEx"
+        Me.cbmPipeEx.Text = "Bounding Box"
+        Me.txtmPipeEx.Location = New System.Drawing.Point(230, 243)
+        Me.txtmPipeEx.Name = "txtmPipeEx"
+        Me.TabPage105.Controls.Add(Me.Label113)
+        Me.TabPage105.Controls.Add(Me.cbmEFName)
+        Me.TabPage105.Controls.Add(Me.cbmEFElecData)
+        Me.TabPage105.Controls.Add(Me.cbmEFSchedLevel)
+        Me.TabPage105.Controls.Add(Me.cbmEFElev)
+        Me.TabPage105.Controls.Add(Me.txtmEFElev)
+        Me.TabPage105.Controls.Add(Me.cbmEFOffset)
+        Me.TabPage105.Controls.Add(Me.txtmEFOffset)
+        Me.TabPage105.Controls.Add(Me.cbmEFLoc)
+        Me.TabPage105.Controls.Add(Me.txtmEFLoc)
+        Me.TabPage105.Controls.Add(Me.cbmEFEx)
+        Me.TabPage105.Controls.Add(Me.txtmEFEx)
+        Me.TabPage105.Name = "TabPage105"
+        Me.TabPage105.Text = "Electrical Fixtures"
+        Me.Label113.AutoSize = True
+        Me.Label113.Location = New System.Drawing.Point(230, 8)
+        Me.Label113.Name = "Label113"
+        Me.Label113.Text = "Tolerance"
+        Me.cbmEFName.AutoSize = True
+        Me.cbmEFName.Location = New System.Drawing.Point(10, 28)
+        Me.cbmEFName.Name = "cbmEFName"
+        Me.cbmEFName.Text = "Name"
+        Me.cbmEFElecData.AutoSize = True
+        Me.cbmEFElecData.Location = New System.Drawing.Point(10, 52)
+        Me.cbmEFElecData.Name = "cbmEFElecData"
+        Me.cbmEFElecData.Text = "Electrical Data"
+        Me.cbmEFSchedLevel.AutoSize = True
+        Me.cbmEFSchedLevel.Location = New System.Drawing.Point(10, 76)
+        Me.cbmEFSchedLevel.Name = "cbmEFSchedLevel"
+        Me.cbmEFSchedLevel.Text = "Level"
+        Me.cbmEFElev.AutoSize = True
+        Me.cbmEFElev.Location = New System.Drawing.Point(10, 100)
+        Me.cbmEFElev.Name = "cbmEFElev"
+        Me.cbmEFElev.Text = "Elevation"
+        Me.txtmEFElev.Location = New System.Drawing.Point(230, 99)
+        Me.txtmEFElev.Name = "txtmEFElev"
+        Me.cbmEFOffset.AutoSize = True
+        Me.cbmEFOffset.Location = New System.Drawing.Point(10, 124)
+        Me.cbmEFOffset.Name = "cbmEFOffset"
+        Me.cbmEFOffset.Text = "Offset"
+        Me.txtmEFOffset.Location = New System.Drawing.Point(230, 123)
+        Me.txtmEFOffset.Name = "txtmEFOffset"
+        Me.cbmEFLoc.AutoSize = True
+        Me.cbmEFLoc.Location = New System.Drawing.Point(10, 148)
+        Me.cbmEFLoc.Name = "cbmEFLoc"
+        Me.cbmEFLoc.Text = "Location Point"
+        Me.txtmEFLoc.Location = New System.Drawing.Point(230, 147)
+        Me.txtmEFLoc.Name = "txtmEFLoc"
+        Me.cbmEFEx.AutoSize = True
+        Me.cbmEFEx.Location = New System.Drawing.Point(10, 172)
+        Me.cbmEFEx.Name = "cbmEFEx"
+        Me.cbmEFEx.Text = "Bounding Box"
+        Me.txtmEFEx.Location = New System.Drawing.Point(230, 171)
+        Me.txtmEFEx.Name = "txtmEFEx"
+        Me.TabPage106.Controls.Add(Me.Label119)
+        Me.TabPage106.Controls.Add(Me.cbmLFName)
+        Me.TabPage106.Controls.Add(Me.cbmLFElecData)
+        Me.TabPage106.Controls.Add(Me.cbmLFSchedLev)
+        Me.TabPage106.Controls.Add(Me.cbmLFElev)
+        Me.TabPage106.Controls.Add(Me.txtmLFElev)
+        Me.TabPage106.Controls.Add(Me.cbmLFOffset)
+        Me.TabPage106.Controls.Add(Me.txtmLFOffset)
+        Me.TabPage106.Controls.Add(Me.cbmLFLoc)
+        Me.TabPage106.Controls.Add(Me.txtmLFLoc)
+        Me.TabPage106.Controls.Add(Me.cbmLFEx)
+        Me.TabPage106.Controls.Add(Me.txtmLFEx)
+        Me.TabPage106.Name = "TabPage106"
+        Me.TabPage106.Text = "Lighting Fixtures"
+        Me.Label119.AutoSize = True
+        Me.Label119.Location = New System.Drawing.Point(230, 8)
+        Me.Label119.Name = "Label119"
+        Me.Label119.Text = "Tolerance"
+        Me.cbmLFName.AutoSize = True
+        Me.cbmLFName.Location = New System.Drawing.Point(10, 28)
+        Me.cbmLFName.Name = "cbmLFName"
+        Me.cbmLFName.Text = "Name"
+        Me.cbmLFElecData.AutoSize = True
+        Me.cbmLFElecData.Location = New System.Drawing.Point(10, 52)
+        Me.cbmLFElecData.Name = "cbmLFElecData"
+        Me.cbmLFElecData.Text = "Electrical Data"
+        Me.cbmLFSchedLev.AutoSize = True
+        Me.cbmLFSchedLev.Location = New System.Drawing.Point(10, 76)
+        Me.cbmLFSchedLev.Name = "cbmLFSchedLev"
+        Me.cbmLFSchedLev.Text = "Level"
+        Me.cbmLFElev.AutoSize = True
+        Me.cbmLFElev.Location = New System.Drawing.Point(10, 100)
+        Me.cbmLFElev.Name = "cbmLFElev"
+        Me.cbmLFElev.Text = "Elevation"
+        Me.txtmLFElev.Location = New System.Drawing.Point(230, 99)
+        Me.txtmLFElev.Name = "txtmLFElev"
+        Me.cbmLFOffset.AutoSize = True
+        Me.cbmLFOffset.Location = New System.Drawing.Point(10, 124)
+        Me.cbmLFOffset.Name = "cbmLFOffset"
+        Me.cbmLFOffset.Text = "Offset"
+        Me.txtmLFOffset.Location = New System.Drawing.Point(230, 123)
+        Me.txtmLFOffset.Name = "txtmLFOffset"
+        Me.cbmLFLoc.AutoSize = True
+        Me.cbmLFLoc.Location = New System.Drawing.Point(10, 148)
+        Me.cbmLFLoc.Name = "cbmLFLoc"
+        Me.cbmLFLoc.Text = "Location Point"
+        Me.txtmLFLoc.Location = New System.Drawing.Point(230, 147)
+        Me.txtmLFLoc.Name = "txtmLFLoc"
+        Me.cbmLFEx.AutoSize = True
+        Me.cbmLFEx.Location = New System.Drawing.Point(10, 172)
+        Me.cbmLFEx.Name = "cbmLFEx"
+        Me.cbmLFEx.Text = "Bounding Box"
+        Me.txtmLFEx.Location = New System.Drawing.Point(230, 171)
+        Me.txtmLFEx.Name = "txtmLFEx"
+        Me.Button5.Location = New System.Drawing.Point(12, 496)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Text = "Check All"
+        Me.Button6.Location = New System.Drawing.Point(93, 496)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Text = "Clear All"
+        Me.Button7.Location = New System.Drawing.Point(174, 496)
+        Me.Button7.Name = "Button7"
+        Me.Button7.Text = "Help"
+        Me.Button8.Location = New System.Drawing.Point(255, 496)
+        Me.Button8.Name = "Button8"
+        Me.Button8.Text = "Info"
+        Me.Button3.Location = New System.Drawing.Point(556, 496)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Text = "Compare"
+        Me.Button9.Location = New System.Drawing.Point(637, 496)
+        Me.Button9.Name = "Button9"
+        Me.Button9.Text = "Cancel"
+        Me.OpenFileDialog1.Filter = "Revit Project|*.rvt"
+        Me.ClientSize = New System.Drawing.Size(724, 531)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Name = "frmOpenDocs"
-        Me.StartPosition = FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "ZenveTro - Compare Models"
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.basetxtCurMod)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.basetxtPrevMod)
+        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.basetxtTemplate)
+        Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.TabControl1)
+        Me.Controls.Add(Me.Button5)
+        Me.Controls.Add(Me.Button6)
+        Me.Controls.Add(Me.Button7)
+        Me.Controls.Add(Me.Button8)
+        Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.Button9)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
     End Sub
 
     Friend WithEvents Label1 As System.Windows.Forms.Label
