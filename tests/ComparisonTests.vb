@@ -16,7 +16,7 @@ Public Class ComparisonTests
                         "3W|Wall|Height=10|Location=0.2,0,0;10.2,0,0", "5W|Wall|Height=10", "6W|Wall|Height=10|Width=2")
         Dim prev = Walls(d, "prev.rvt", "1W|Wall|Height=10|Location=0,0,0;10,0,0", "2W|Wall|Height=10|Location=0,0,0;10,0,0",
                          "3W|Wall|Height=10|Location=0,0,0;10,0,0", "4W|Wall|Height=10", "6W|Wall|Height=10|Width=1")
-        Dim wb = Compare(cur, prev).Workbook
+        Dim wb = Compare(cur, prev)
 
         Assert.Equal({"1=No Change", "2=Mod: , Height, Location Orientation Coords", "3=No Change", "5=New Element, not present in older version",
                       "6=No Change", "4=Removed Element, not present in this version"}, Rows(wb, "Walls"))
@@ -33,12 +33,12 @@ Public Class ComparisonTests
         Dim d = NewFolder()
         CheckWalls = True : cbWallName = True
         Dim many = Walls(d, "many.rvt", Enumerable.Range(1, 25).Select(Function(i) i & "W|Wall").ToArray())
-        Assert.Equal(20, Rows(Compare(many, many).Workbook, "Walls").Length)
+        Assert.Equal(20, Rows(Compare(many, many), "Walls").Length)
 
         Fresh()
         CheckWalls = True : cbWallStruct = True
         Dim kinds = Walls(d, "kinds.rvt", "1W|Bearing|Structural=1", "2W|Partition|Structural=0")
-        Assert.Equal({"1=No Change"}, Rows(Compare(kinds, kinds).Workbook, "Walls"))
+        Assert.Equal({"1=No Change"}, Rows(Compare(kinds, kinds), "Walls"))
     End Sub
 
     <Fact>
@@ -46,8 +46,8 @@ Public Class ComparisonTests
         Fresh()
         CheckDoors = True : cbDoorName = True
         Dim doors = Model(NewFolder(), "doors.rvt", "7|Doors|Door")
-        Dim f = Compare(doors, doors)
-        Dim wb = f.Workbook
+        Dim f As frmChanges = Nothing
+        Dim wb = Compare(doors, doors, f)
         Dim count = wb.Worksheets.Count
         wb.Worksheets("Doors").Select()
         GetType(frmChanges).GetMethod("Button1_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})

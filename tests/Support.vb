@@ -82,20 +82,17 @@ Public Module Support
         ZenveTro.c_cmdChangeManager.gvlf = New ZenveTro.globalvars With {.globalapp = New UIApplication(New Autodesk.Revit.ApplicationServices.Application())}
     End Sub
 
-    ''' <summary>Runs the comparison as the command does: frmChanges shown modally over the compared files.</summary>
-    Public Function Compare(file1 As String, file2 As String) As ZenveTro.frmChanges
+    ''' <summary>
+    ''' Runs the comparison as the command does, frmChanges shown modally over the compared files, and
+    ''' returns the report workbook that it hands on in SharedParams.wb.
+    ''' </summary>
+    Public Function Compare(file1 As String, file2 As String, Optional ByRef form As ZenveTro.frmChanges = Nothing) As SpreadsheetGear.IWorkbook
         ZenveTro.SharedParams.compFile1 = file1
         ZenveTro.SharedParams.compFile2 = file2
-        Dim f As New ZenveTro.frmChanges
+        form = New ZenveTro.frmChanges
         Using New Answerer()
-            f.ShowDialog()
+            form.ShowDialog()
         End Using
-        Return f
-    End Function
-
-    ''' <summary>The report workbook of a comparison, which it hands on in SharedParams.wb.</summary>
-    <Runtime.CompilerServices.Extension>
-    Public Function Workbook(f As ZenveTro.frmChanges) As SpreadsheetGear.IWorkbook
         Return ZenveTro.SharedParams.wb.ActiveWorkbook
     End Function
 
