@@ -548,8 +548,8 @@ Partial Public Class frmChanges
             For Each el In els(0).Concat(els(1).Where(Function(x) Not ids.Contains(x.Id.ToString())))
                 Dim id As String = el.Id.ToString()
                 Dim old As Element = Nothing
-                Dim status As String = If(ids.Contains(id), "New Element, not present in older version", "Removed Element, not present in this version")
-                Dim both As Boolean = ids.Contains(id) AndAlso olds.TryGetValue(id, old)
+                Dim current As Boolean = ids.Contains(id)
+                Dim both As Boolean = current AndAlso olds.TryGetValue(id, old)
                 Dim changed As String = ""
                 For c = 1 To heads.Count
                     If Not opts(c - 1).Item1 Then Continue For
@@ -557,7 +557,8 @@ Partial Public Class frmChanges
                     If both AndAlso ValuesDiffer(v, ElementValue(old, heads(c - 1)), opts(c - 1).Item2) Then changed &= ", " & heads(c - 1).TrimEnd(":"c)
                     ExtractToSheet(workbook, name, row, c + 1, v)
                 Next
-                If both Then status = If(changed = "", "No Change", "Mod: " & changed)
+                Dim status As String = If(both, If(changed = "", "No Change", "Mod: " & changed),
+                    If(current, "New Element, not present in older version", "Removed Element, not present in this version"))
                 ExtractToSheet(workbook, name, row, 0, id)
                 ExtractToSheet(workbook, name, row, 1, status)
                 row += 1
