@@ -540,10 +540,17 @@ Partial Public Class frmChanges
             WorkbookView1.GetLock()
             Dim heads = Enumerable.Range(1, opts.Count).Select(Function(c) workbook.Worksheets(name).Cells(0, c).Value.ToString()).ToList()
             WorkbookView1.ReleaseLock()
-            ' Current model first, then previous; matched by id. Demo mode keeps 20 of each.
-            Dim els = docs.Select(Function(d) New FilteredElementCollector(d).OfCategory(cat.Item2).ToElements().Where(Function(el) OfCheckedKind(el, name)).Take(If(Licensing.ActiveLic, Integer.MaxValue, 20)).ToList()).ToArray()
-            Dim olds = els(1).ToDictionary(Function(el) el.Id.ToString())
-            Dim ids As New HashSet(Of String)(els(0).Select(Function(el) el.Id.ToString()))
+            ' Column 1 holds the status, so each header moves one column right, over its values.
+            ExtractToSheet(workbook, name, 0, 1, "Delta Status:")
+            For c = 1 To heads.Count
+                ExtractToSheet(workbook, name, 0, c + 1, heads(c - 1))
+            Next
+            ' Current model first, then previous; matched by id against the whole other model.
+            ' Demo mode keeps 20 rows of each.
+            Dim all = docs.Select(Function(d) New FilteredElementCollector(d).OfCategory(cat.Item2).ToElements().Where(Function(el) OfCheckedKind(el, name)).ToList()).ToArray()
+            Dim els = all.Select(Function(l) l.Take(If(Licensing.ActiveLic, Integer.MaxValue, 20))).ToArray()
+            Dim olds = all(1).ToDictionary(Function(el) el.Id.ToString())
+            Dim ids As New HashSet(Of String)(all(0).Select(Function(el) el.Id.ToString()))
             Dim row As Integer = 1
             For Each el In els(0).Concat(els(1).Where(Function(x) Not ids.Contains(x.Id.ToString())))
                 Dim id As String = el.Id.ToString()
@@ -570,7 +577,8 @@ Partial Public Class frmChanges
             workbook.Worksheets(sheet).Select()
             Button1_Click(Nothing, EventArgs.Empty)
             Button2_Click(Nothing, EventArgs.Empty)
-            Button3_Click(Nothing, EventArgs.Empty)
+            ' A sheet name holds at most 31 characters, so "Architectural Columns - Modified" cannot be made.
+            If (sheet & " - Modified").Length <= 31 Then Button3_Click(Nothing, EventArgs.Empty)
         Next
         Return True
     End Function

@@ -9,7 +9,7 @@ Public Class CommandTests
     ''' <summary>The Delta Status of each element of a model file, as "id=status".</summary>
     Private Shared Function Statuses(file As String) As String()
         Dim doc = New RevitApp().OpenDocumentFile(file)
-        Return New FilteredElementCollector(doc).OfCategory(BuiltInCategory.OST_Walls).Select(Function(e) e.Id.ToString() & "=" & e.LookupParameter("Delta Status").AsString()).ToArray()
+        Return New FilteredElementCollector(doc).Select(Function(e) e.Id.ToString() & "=" & e.LookupParameter("Delta Status").AsString()).ToArray()
     End Function
 
     <Fact>
@@ -42,14 +42,16 @@ Public Class CommandTests
     Public Sub The_command_tags_links_and_reports_both_models()
         Fresh()
         Dim d = NewFolder()
-        Dim cur = Model(d, "Current.rvt", "1|Walls|Kept|Height=10|Structural=1", "2|Walls|Raised|Height=12|Structural=1", "3|Walls|Partition|Structural=0", "5|Walls|Added|Structural=1")
-        Dim prev = Model(d, "Previous.rvt", "1|Walls|Kept|Height=10|Structural=1", "2|Walls|Raised|Height=10|Structural=1", "3|Walls|Partition|Structural=0", "4|Walls|Gone|Structural=1")
+        Dim cur = Model(d, "Current.rvt", "1|Walls|Kept|Height=10|Structural=1", "2|Walls|Raised|Height=12|Structural=1", "3|Walls|Partition|Structural=0", "5|Walls|Added|Structural=1", "7|Columns|Pillar")
+        Dim prev = Model(d, "Previous.rvt", "1|Walls|Kept|Height=10|Structural=1", "2|Walls|Raised|Height=10|Structural=1", "3|Walls|Partition|Structural=0", "4|Walls|Gone|Structural=1", "7|Columns|Pillar")
         Dim template = Model(d, "Template.rte", "# results")
+        Dim shown As String() = Nothing
         Dim options = Function(x As Form)
+                          If TypeOf x Is frmResults Then shown = CType(x, frmResults).ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray()
                           Dim f = TryCast(x, frmOpenDocs)
                           If f Is Nothing Then Return False
                           f.basetxtCurMod.Text = cur : f.basetxtPrevMod.Text = prev : f.basetxtTemplate.Text = template
-                          f.cbWallStruct.Checked = True : f.cbWallHeight.Checked = True
+                          f.cbWallStruct.Checked = True : f.cbWallHeight.Checked = True : f.cbColArch.Checked = True
                           Return Answerer.Post(f, Sub() f.Button3.PerformClick())
                       End Function
         Dim app As New RevitApp
@@ -59,11 +61,13 @@ Public Class CommandTests
         End Using
         Application.OpenForms.OfType(Of frmSelector)().Single().Close()
 
-        Assert.Equal({"1=No Change", "2=Mod: , Height", "3=Empty", "5=New Element, not present in older version"}, Statuses(Path.Combine(d, "Current_.rvt")))
-        Assert.Equal({"1=No Change", "2=Mod: , Height", "3=Empty", "4=Removed Element, not present in this version"}, Statuses(Path.Combine(d, "Previous_.rvt")))
+        Assert.Equal({"1=No Change", "2=Mod: , Height", "3=Empty", "5=New Element, not present in older version", "7=No Change"}, Statuses(Path.Combine(d, "Current_.rvt")))
+        Assert.Equal({"1=No Change", "2=Mod: , Height", "3=Empty", "4=Removed Element, not present in this version", "7=No Change"}, Statuses(Path.Combine(d, "Previous_.rvt")))
         Dim results = app.Documents.Single(Function(doc) doc.PathName = SaveAsPath)
         Assert.Equal({"Current_.rvt", "Previous_.rvt"}, New FilteredElementCollector(results).OfCategory(BuiltInCategory.OST_RvtLinks).Select(Function(e) e.Name))
-        Assert.Equal({"Info", "Walls", "Walls - Deleted", "Walls - Added", "Walls - Modified"}, MiniExcelLibs.MiniExcel.GetSheetNames(XLSPath))
+        Assert.Equal({"Architectural Columns", "Walls"}, shown)
+        Assert.Equal({"Info", "Architectural Columns", "Walls", "Architectural Columns - Deleted", "Architectural Columns - Added",
+                      "Walls - Deleted", "Walls - Added", "Walls - Modified"}, MiniExcelLibs.MiniExcel.GetSheetNames(XLSPath))
         Dim raised = CType(MiniExcelLibs.MiniExcel.Query(XLSPath, sheetName:="Walls").ElementAt(2), IDictionary(Of String, Object))
         Assert.Equal({"2", "Height"}, {raised("A").ToString(), raised("B")})
     End Sub

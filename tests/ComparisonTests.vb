@@ -32,8 +32,11 @@ Public Class ComparisonTests
         Fresh()
         Dim d = NewFolder()
         CheckWalls = True : cbWallName = True
-        Dim many = Walls(d, "many.rvt", Enumerable.Range(1, 25).Select(Function(i) i & "W|Wall").ToArray())
-        Assert.Equal(20, Rows(Compare(many, many), "Walls").Length)
+        ' Wall 20 is the 20th of the current model but the 21st of the previous one.
+        Dim lines = Enumerable.Range(1, 25).Select(Function(i) i & "W|Wall").ToArray()
+        Dim cur = Walls(d, "cur.rvt", lines)
+        Dim prev = Walls(d, "prev.rvt", {"100W|Wall"}.Concat(lines).ToArray())
+        Assert.Equal(Enumerable.Range(1, 20).Select(Function(i) i & "=No Change").Append("100=Removed Element, not present in this version"), Rows(Compare(cur, prev), "Walls"))
 
         Fresh()
         CheckWalls = True : cbWallStruct = True
@@ -65,8 +68,9 @@ Public Class ComparisonTests
         Dim xlsx = IO.Path.Combine(d, "report.xlsx")
         Call New c_cmdChangeManager().SaveActiveWorkbook(SharedParams.wb, xlsx)
         Assert.Equal({"Info", "Doors", "Doors - Deleted", "Doors - Added", "Doors - Modified"}, MiniExcelLibs.MiniExcel.GetSheetNames(xlsx))
-        Dim row = CType(MiniExcelLibs.MiniExcel.Query(xlsx, sheetName:="Doors").ElementAt(1), IDictionary(Of String, Object))
-        Assert.Equal({"7", "No Change", "Door"}, {row("A").ToString(), row("B"), row("C")})
+        Dim rows = MiniExcelLibs.MiniExcel.Query(xlsx, sheetName:="Doors").Cast(Of IDictionary(Of String, Object)).ToList()
+        Assert.Equal({"ID:", "Delta Status:", "Name:"}, {rows(0)("A"), rows(0)("B"), rows(0)("C")})
+        Assert.Equal({"7", "No Change", "Door"}, {rows(1)("A").ToString(), rows(1)("B"), rows(1)("C")})
     End Sub
 
     <Fact>
