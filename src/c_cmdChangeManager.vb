@@ -71,10 +71,10 @@ Public Class c_cmdChangeManager
         Dim app As Autodesk.Revit.ApplicationServices.Application = uiapp.Application
 
 
-        ' For "C:\m\A.rvt" this gives "C:\m\A_.tmp", and the link later targets "C:\m\A_.rvt".
-        ' Every ".rvt" in the path is replaced, not just the extension.
-        Dim tempFile1 As String = SharedParams.compFile1.Replace(".rvt", "_.tmp")
-        Dim tempFile2 As String = SharedParams.compFile2.Replace(".rvt", "_.tmp")
+        ' For "C:\m\A.rvt" or "C:\m\A.RVT" this gives "C:\m\A_.tmp", and the link later targets
+        ' "C:\m\A_.rvt". Every ".rvt" in the path, in any case, is replaced, not just the extension.
+        Dim tempFile1 As String = Replace(SharedParams.compFile1, ".rvt", "_.tmp", Compare:=CompareMethod.Text)
+        Dim tempFile2 As String = Replace(SharedParams.compFile2, ".rvt", "_.tmp", Compare:=CompareMethod.Text)
 
         Dim uidoc2 As UIDocument = uiapp.OpenAndActivateDocument(SharedParams.compFile1)
 
@@ -177,45 +177,45 @@ Public Class c_cmdChangeManager
         If SharedParams.CheckAColumns = True Then
             categorySet2.Insert(Cat23)
         End If
-        Dim Cat24 = uidoc2.Document.Settings.Categories("Doors")
+        Dim Cat24 = uidoc1p2.Document.Settings.Categories("Doors")
         If SharedParams.CheckDoors = True Then
             categorySet2.Insert(Cat24)
         End If
-        Dim Cat25 = uidoc2.Document.Settings.Categories("Generic Models")
+        Dim Cat25 = uidoc1p2.Document.Settings.Categories("Generic Models")
         If SharedParams.CheckGenericModels = True Then
             categorySet2.Insert(Cat25)
         End If
-        Dim Cat26 = uidoc2.Document.Settings.Categories("Mass")
+        Dim Cat26 = uidoc1p2.Document.Settings.Categories("Mass")
         If SharedParams.CheckMass = True Then
             categorySet2.Insert(Cat26)
         End If
-        Dim Cat27 = uidoc2.Document.Settings.Categories("Roofs")
+        Dim Cat27 = uidoc1p2.Document.Settings.Categories("Roofs")
         If SharedParams.CheckRoofs = True Then
             categorySet2.Insert(Cat27)
         End If
-        Dim Cat28 = uidoc2.Document.Settings.Categories("Stairs")
+        Dim Cat28 = uidoc1p2.Document.Settings.Categories("Stairs")
         If SharedParams.CheckStairs = True Then
             categorySet2.Insert(Cat28)
         End If
-        Dim Cat29 = uidoc2.Document.Settings.Categories("Structural Foundations")
+        Dim Cat29 = uidoc1p2.Document.Settings.Categories("Structural Foundations")
         If SharedParams.CheckFoundations = True Then
             categorySet2.Insert(Cat29)
         End If
-        Dim Cat30 = uidoc2.Document.Settings.Categories("Windows")
+        Dim Cat30 = uidoc1p2.Document.Settings.Categories("Windows")
         If SharedParams.CheckWindows = True Then
             categorySet2.Insert(Cat30)
         End If
-        Dim Cat31 = uidoc2.Document.Settings.Categories("Air Terminals")
+        Dim Cat31 = uidoc1p2.Document.Settings.Categories("Air Terminals")
         categorySet2.Insert(Cat31)
-        Dim Cat32 = uidoc2.Document.Settings.Categories("Ducts")
+        Dim Cat32 = uidoc1p2.Document.Settings.Categories("Ducts")
         categorySet2.Insert(Cat32)
-        Dim Cat33 = uidoc2.Document.Settings.Categories("Flex Ducts")
+        Dim Cat33 = uidoc1p2.Document.Settings.Categories("Flex Ducts")
         categorySet2.Insert(Cat33)
-        Dim Cat34 = uidoc2.Document.Settings.Categories("Pipes")
+        Dim Cat34 = uidoc1p2.Document.Settings.Categories("Pipes")
         categorySet2.Insert(Cat34)
-        Dim Cat35 = uidoc2.Document.Settings.Categories("Electrical Fixtures")
+        Dim Cat35 = uidoc1p2.Document.Settings.Categories("Electrical Fixtures")
         categorySet2.Insert(Cat35)
-        Dim Cat36 = uidoc2.Document.Settings.Categories("Lighting Fixtures")
+        Dim Cat36 = uidoc1p2.Document.Settings.Categories("Lighting Fixtures")
         categorySet2.Insert(Cat36)
         RawCreateProjectParameterFromExistingSharedParameter(app, "Delta Status", categorySet2, BuiltInParameterGroup.PG_GENERAL, True)
         tra2.Commit()
@@ -247,7 +247,7 @@ Public Class c_cmdChangeManager
             ' and column 1 the status. A used range of 5 rows gives 4 entries.
             For i = 1 To usedRange.RowCount - 1
                 IDList.Add(CInt(cells(i, 0).Value))
-                If cells(i, 1).Value.ToString.Contains("Mod:") Then
+                If Convert.ToString(cells(i, 1).Value).Contains("Mod:") Then
                     StatusList.Add(cells(i, 1).Value.ToString().Substring(0))
                     ' The full "Mod:" text has already gone into StatusList, so the model keeps
                     ' it. Only the sheet cell loses the prefix, which the later SaveAs writes out.
@@ -255,7 +255,7 @@ Public Class c_cmdChangeManager
                     ' "Height".
                     cells(i, 1).Value = cells(i, 1).Value.Replace("Mod: , ", "")
                 Else
-                    StatusList.Add(cells(i, 1).Value.ToString())
+                    StatusList.Add(Convert.ToString(cells(i, 1).Value))
                 End If
             Next
         Next
@@ -357,7 +357,8 @@ Public Class c_cmdChangeManager
             i2 = i2 + 1
             Try
                 ' RenameFile takes only the new file name, not a path, hence GetFileName.
-                My.Computer.FileSystem.RenameFile(tempFile1, System.IO.Path.GetFileName(tempFile1).Replace(".tmp", ".rvt"))
+                ' The first copy may already be renamed by an attempt whose second rename failed.
+                If My.Computer.FileSystem.FileExists(tempFile1) Then My.Computer.FileSystem.RenameFile(tempFile1, System.IO.Path.GetFileName(tempFile1).Replace(".tmp", ".rvt"))
                 My.Computer.FileSystem.RenameFile(tempFile2, System.IO.Path.GetFileName(tempFile2).Replace(".tmp", ".rvt"))
                 curf = True
             Catch ex As Exception

@@ -310,8 +310,8 @@ Partial Public Class frmChanges
     End Function
 
     ''' <summary>
-    ''' Copies the IDs of the selected rows to the clipboard, joined by ";". Every selected row
-    ''' needs a value in column 0.
+    ''' Copies the IDs of the selected rows to the clipboard, joined by ";". Rows with an empty
+    ''' column 0 are left out.
     ''' </summary>
     Private Sub RibbonButton8_Click(sender As Object, e As EventArgs) Handles RibbonButton8.Click
         Dim workbook As IWorkbook = WorkbookView1.ActiveWorkbook
@@ -323,6 +323,7 @@ Partial Public Class frmChanges
             ' whichever columns were selected. For example, rows holding 101 and 205 give
             ' "101;205".
             For Each currentRow As IRange In currRange.Rows
+                If workbook.ActiveWorksheet.Cells(currentRow.Row, 0).Value Is Nothing Then Continue For
                 If i = 0 Then
                     KeysText = workbook.ActiveWorksheet.Cells(currentRow.Row, 0).Value.ToString()
                 Else
@@ -333,13 +334,13 @@ Partial Public Class frmChanges
         Else
             ' A single-row selection uses the shared CurrRow, not currRange, so CurrRow must match
             ' the selected row.
-            KeysText = workbook.ActiveWorksheet.Cells(CurrRow, 0).Value.ToString()
+            KeysText = Convert.ToString(workbook.ActiveWorksheet.Cells(CurrRow, 0).Value)
         End If
 
         ' The view lock is released before the clipboard call, so the workbook is not held while
         ' the clipboard is accessed.
         WorkbookView1.ReleaseLock()
-        My.Computer.Clipboard.SetText(KeysText)
+        If KeysText <> "" Then My.Computer.Clipboard.SetText(KeysText)
     End Sub
 
     ''' <summary>
@@ -400,10 +401,12 @@ Partial Public Class frmChanges
         Catch ex As Exception
             ' The sheet that failed to take the name is the last one, so deleting it restores the
             ' previous sheet count. The existing "- Deleted" sheet is then shown instead, so
-            ' repeated clicks never build a second copy.
+            ' repeated clicks never build a second copy. Where there is none, as when the name is
+            ' too long, the error is thrown on once the lock is released.
             workbook.Worksheets(workbook.Worksheets.Count - 1).Delete()
-            workbook.Worksheets(current & append).Select()
+            If workbook.Worksheets(current & append) IsNot Nothing Then workbook.Worksheets(current & append).Select()
             WorkbookView1.ReleaseLock()
+            If workbook.Worksheets(current & append) Is Nothing Then Throw
             Exit Sub
         End Try
 
@@ -421,9 +424,9 @@ Partial Public Class frmChanges
         For j As Integer = 1 To (Worksheet.RowCount - 1)
             Dim id As Integer
             ' Rows whose column 0 is not an integer, such as category header rows, are skipped.
-            If Integer.TryParse(Cells(j, 0).Value.ToString, id) Then
+            If Integer.TryParse(Convert.ToString(Cells(j, 0).Value), id) Then
                 ' The status must match this text exactly, including case and spacing.
-                If Cells(j, 1).Value.ToString = "Removed Element, not present in this version" Then
+                If Convert.ToString(Cells(j, 1).Value) = "Removed Element, not present in this version" Then
                     defCells(currentRow, 0).Value = Cells(j, 0).Value.ToString
                     currentRow = currentRow + 1
                 End If
@@ -448,10 +451,11 @@ Partial Public Class frmChanges
             workbook.Worksheets(count).Name = current & append
         Catch ex As Exception
             ' Removes the sheet that could not take the name and shows the existing "- Added"
-            ' sheet instead.
+            ' sheet instead, or throws the error on when there is none.
             workbook.Worksheets(workbook.Worksheets.Count - 1).Delete()
-            workbook.Worksheets(current & append).Select()
+            If workbook.Worksheets(current & append) IsNot Nothing Then workbook.Worksheets(current & append).Select()
             WorkbookView1.ReleaseLock()
+            If workbook.Worksheets(current & append) Is Nothing Then Throw
             Exit Sub
         End Try
         workbook.Worksheets(current).Select()
@@ -462,8 +466,8 @@ Partial Public Class frmChanges
         defCells(0, 0).Value = "ID(s):"
         For j As Integer = 1 To (Worksheet.RowCount - 1)
             Dim id As Integer
-            If Integer.TryParse(Cells(j, 0).Value.ToString, id) Then
-                If Cells(j, 1).Value.ToString = "New Element, not present in older version" Then
+            If Integer.TryParse(Convert.ToString(Cells(j, 0).Value), id) Then
+                If Convert.ToString(Cells(j, 1).Value) = "New Element, not present in older version" Then
                     defCells(currentRow, 0).Value = Cells(j, 0).Value.ToString
                     currentRow = currentRow + 1
                 End If
@@ -488,10 +492,11 @@ Partial Public Class frmChanges
             workbook.Worksheets(count).Name = current & append
         Catch ex As Exception
             ' Removes the sheet that could not take the name and shows the existing "- Modified"
-            ' sheet instead.
+            ' sheet instead, or throws the error on when there is none.
             workbook.Worksheets(workbook.Worksheets.Count - 1).Delete()
-            workbook.Worksheets(current & append).Select()
+            If workbook.Worksheets(current & append) IsNot Nothing Then workbook.Worksheets(current & append).Select()
             WorkbookView1.ReleaseLock()
+            If workbook.Worksheets(current & append) Is Nothing Then Throw
             Exit Sub
         End Try
         workbook.Worksheets(current).Select()
@@ -504,12 +509,12 @@ Partial Public Class frmChanges
         defCells(0, 1).Value = "Detected Modification:"
         For j As Integer = 1 To (Worksheet.RowCount - 1)
             Dim id As Integer
-            If Integer.TryParse(Cells(j, 0).Value.ToString, id) Then
+            If Integer.TryParse(Convert.ToString(Cells(j, 0).Value), id) Then
                 ' A status that differs from these strings only in case or spacing is listed as a
                 ' modification.
-                If Cells(j, 1).Value.ToString <> "No Change" And Cells(j, 1).Value.ToString <> "New Element, not present in older version" And Cells(j, 1).Value.ToString <> "Removed Element, not present in this version" Then
+                If Convert.ToString(Cells(j, 1).Value) <> "No Change" And Convert.ToString(Cells(j, 1).Value) <> "New Element, not present in older version" And Convert.ToString(Cells(j, 1).Value) <> "Removed Element, not present in this version" Then
                     defCells(currentRow, 0).Value = Cells(j, 0).Value.ToString
-                    defCells(currentRow, 1).Value = Cells(j, 1).Value.ToString
+                    defCells(currentRow, 1).Value = Convert.ToString(Cells(j, 1).Value)
                     currentRow = currentRow + 1
                 End If
             End If

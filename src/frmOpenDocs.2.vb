@@ -267,6 +267,14 @@ Partial Public Class frmOpenDocs
             End Try
 
             'initialize check marks for each category
+            ' The page count and every flag start again here, so a click after a cancelled save
+            ' dialog counts each page once.
+            SharedParams.PageCounter = 0
+            SharedParams.CheckAColumns = False : SharedParams.CheckColumns = False : SharedParams.CheckDoors = False : SharedParams.CheckFloors = False
+            SharedParams.CheckGenericModels = False : SharedParams.CheckMass = False : SharedParams.CheckRoofs = False : SharedParams.CheckStairs = False
+            SharedParams.CheckBeams = False : SharedParams.CheckFoundations = False : SharedParams.CheckWalls = False : SharedParams.CheckWindows = False
+            SharedParams.CheckAirTerminals = False : SharedParams.CheckDucts = False : SharedParams.CheckFlexDucts = False : SharedParams.CheckPipes = False
+            SharedParams.CheckElectricalFixtures = False : SharedParams.CheckLightingFixtures = False
             'columns
             Dim Count As Integer
             Count = 0
@@ -291,9 +299,7 @@ Partial Public Class frmOpenDocs
             If Count > 0 Then
                 If cbColArch.Checked = True Then
                     SharedParams.CheckAColumns = True
-                    ' PageCounter is added to from whatever value it already holds, and this
-                    ' method never resets it or any Check flag. For example, starting at 0, both
-                    ' column kinds plus one checked door box give 3.
+                    ' For example, both column kinds plus one checked door box give 3.
                     SharedParams.PageCounter = SharedParams.PageCounter + 1
                 End If
                 If cbColStruct.Checked = True Then
@@ -524,21 +530,17 @@ Partial Public Class frmOpenDocs
 
             'get save as project path and create xls path
             SaveFileDialog1.Filter = "Revit Comparison Project|*.rvt"
-            ' String.Replace swaps every case-sensitive match of the file's base name in the whole
-            ' path, not only the last segment. For example, C:\Model\Model.rvt changes in both the
-            ' folder and the file name. Single-digit months and days get no leading zero. If the
-            ' base name is empty, Replace throws ArgumentException, and nothing catches it here.
-            SaveFileDialog1.FileName = basetxtCurMod.Text.Replace(IO.Path.GetFileNameWithoutExtension(basetxtCurMod.Text), "Comparison Project " & Date.Now.Year & "-" & Date.Now.Month & "-" & Date.Now.Day)
+            ' Only the file name changes; C:\Model\Model.rvt proposes C:\Model\Comparison Project ....rvt.
+            ' Single-digit months and days get no leading zero.
+            SaveFileDialog1.FileName = IO.Path.Combine(IO.Path.GetDirectoryName(basetxtCurMod.Text), "Comparison Project " & Date.Now.Year & "-" & Date.Now.Month & "-" & Date.Now.Day & IO.Path.GetExtension(basetxtCurMod.Text))
             ' GoOn starts True and can only be cleared after this point. The Cancel branch and the
             ' empty checks below are the only ways it becomes False.
             SharedParams.GoOn = True
             ' Any result other than Cancel is taken as acceptance of the chosen path.
             If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
                 SharedParams.SaveAsPath = SaveFileDialog1.FileName
-                ' Replace is case-sensitive and changes every ".rvt" in the path, not just the
-                ' extension. D:\out\x.rvt becomes D:\out\x.xlsx, while a path with no lowercase
-                ' ".rvt" is left as it is, so XLSPath then equals SaveAsPath.
-                SharedParams.XLSPath = SaveFileDialog1.FileName.Replace(".rvt", ".xlsx")
+                ' Only the extension changes, in any case: D:\out\x.RVT becomes D:\out\x.xlsx.
+                SharedParams.XLSPath = IO.Path.ChangeExtension(SaveFileDialog1.FileName, ".xlsx")
             Else
                 SharedParams.GoOn = False
             End If

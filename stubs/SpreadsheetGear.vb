@@ -92,7 +92,7 @@ Namespace SpreadsheetGear
             _name = name
         End Sub
 
-        ''' <summary>Throws when another sheet of the workbook has that name (any case).</summary>
+        ''' <summary>Throws when another sheet of the workbook has that name (any case), or when it is over 31 characters.</summary>
         Public Property Name As String
             Get
                 Return _name
@@ -100,6 +100,7 @@ Namespace SpreadsheetGear
             Set(value As String)
                 Dim other = Book.Worksheets(value)
                 If other IsNot Nothing AndAlso other IsNot Me Then Throw New ArgumentException("A sheet named '" & value & "' already exists.")
+                If value.Length > 31 Then Throw New ArgumentException("A sheet name holds at most 31 characters.")
                 _name = value
             End Set
         End Property

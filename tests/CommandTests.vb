@@ -42,7 +42,7 @@ Public Class CommandTests
     Public Sub The_command_tags_links_and_reports_both_models()
         Fresh()
         Dim d = NewFolder()
-        Dim cur = Model(d, "Current.rvt", "1|Walls|Kept|Height=10|Structural=1", "2|Walls|Raised|Height=12|Structural=1", "3|Walls|Partition|Structural=0", "5|Walls|Added|Structural=1", "7|Columns|Pillar")
+        Dim cur = Model(d, "Current.RVT", "1|Walls|Kept|Height=10|Structural=1", "2|Walls|Raised|Height=12|Structural=1", "3|Walls|Partition|Structural=0", "5|Walls|Added|Structural=1", "7|Columns|Pillar")
         Dim prev = Model(d, "Previous.rvt", "1|Walls|Kept|Height=10|Structural=1", "2|Walls|Raised|Height=10|Structural=1", "3|Walls|Partition|Structural=0", "4|Walls|Gone|Structural=1", "7|Columns|Pillar")
         Dim template = Model(d, "Template.rte", "# results")
         Dim shown As String() = Nothing
@@ -54,6 +54,12 @@ Public Class CommandTests
                           f.cbWallStruct.Checked = True : f.cbWallHeight.Checked = True : f.cbColArch.Checked = True
                           Return Answerer.Post(f, Sub() f.Button3.PerformClick())
                       End Function
+        ' The previous model's copy cannot be renamed until the current one's is.
+        Directory.CreateDirectory(Path.Combine(d, "Previous_.rvt"))
+        Threading.Tasks.Task.Run(Sub()
+                                     Threading.SpinWait.SpinUntil(Function() File.Exists(Path.Combine(d, "Current_.rvt")), 60000)
+                                     Directory.Delete(Path.Combine(d, "Previous_.rvt"))
+                                 End Sub)
         Dim app As New RevitApp
         Dim manifest = Path.Combine(Path.GetDirectoryName(GetType(c_cmdChangeManager).Assembly.Location), "ZenveTro.addin")
         Using New Answerer(options)

@@ -45,17 +45,32 @@ Public Class ComparisonTests
     End Sub
 
     <Fact>
-    Public Sub Running_an_extraction_again_shows_the_existing_sheet()
+    Public Sub Extractions_show_an_existing_sheet_read_blank_cells_and_throw_a_name_too_long()
         Fresh()
-        CheckDoors = True : cbDoorName = True
-        Dim doors = Model(NewFolder(), "doors.rvt", "7|Doors|Door")
+        CheckDoors = True : cbDoorName = True : CheckAColumns = True : cbColName = True
+        Dim d = NewFolder()
         Dim f As frmChanges = Nothing
-        Dim wb = Compare(doors, doors, f)
+        Dim wb = Compare(Model(d, "doors.rvt", "7|Doors|Door", "8|Columns|Pillar"), Model(d, "old.rvt", "7|Doors|Door", "9|Doors|Gone", "8|Columns|Pillar"), f)
+        Dim click = Sub(handler As String) GetType(frmChanges).GetMethod(handler & "_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
         Dim count = wb.Worksheets.Count
         wb.Worksheets("Doors").Select()
-        GetType(frmChanges).GetMethod("Button1_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+        click("Button1")
         Assert.Equal(count, wb.Worksheets.Count)
         Assert.Equal("Doors - Deleted", wb.ActiveWorksheet.Name)
+        ' The Deleted sheet holds IDs and no statuses.
+        For Each handler In {"Button1", "Button2", "Button3"}
+            wb.Worksheets("Doors - Deleted").Select()
+            click(handler)
+        Next
+        Assert.Equal(count + 3, wb.Worksheets.Count)
+        wb.Worksheets("Architectural Columns").Select()
+        Assert.IsType(Of ArgumentException)(Assert.Throws(Of TargetInvocationException)(Sub() click("Button3")).InnerException)
+        Assert.Equal(count + 3, wb.Worksheets.Count)
+        ' The whole ID column is selected, empty cells below the rows included.
+        wb.Worksheets("Doors").Select()
+        frmChanges.currRange = wb.Worksheets("Doors").Cells(0, 0).EntireColumn
+        click("RibbonButton8")
+        Assert.Equal("ID:;7;9", Clipboard.GetText())
     End Sub
 
     <Fact>

@@ -27,9 +27,15 @@ Public Class OptionsDialogTests
         f.basetxtPrevMod.Text = IO.Path.Combine(d, "Previous.rvt")
         f.basetxtTemplate.Text = IO.Path.Combine(d, "Template.rte")
         f.cbColStruct.Checked = True : f.cbColName.Checked = True
-        f.cbmPipeLength.Checked = True : f.txtmPipeLength.Text = "0.25"
-        Using New Answerer(Function(x) x Is f AndAlso Answerer.Post(f, Sub() f.Button3.PerformClick()))
-            f.ShowDialog()
+        f.cbmPipeLength.Checked = True : f.txtmPipeLength.Text = "0.25" : f.cbWallName.Checked = True
+        f.Show()
+        ' The save dialog is cancelled once; the walls are then cleared and Compare clicked again.
+        Using New Answerer() With {.Answer = "Cancel"}
+            f.Button3.PerformClick()
+        End Using
+        f.cbWallName.Checked = False
+        Using New Answerer()
+            f.Button3.PerformClick()
         End Using
         Dim project = IO.Path.Combine(d, "Comparison Project " & Date.Now.Year & "-" & Date.Now.Month & "-" & Date.Now.Day)
         Assert.True(GoOn)
