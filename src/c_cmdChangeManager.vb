@@ -48,7 +48,7 @@ Public Class c_cmdChangeManager
         gvcmd = commandData
 
         Dim ofrm As New frmOpenDocs
-        Dim ofrmresult As DialogResult = ofrm.ShowDialog()
+        ofrm.ShowDialog()
         ' GoOn is cleared just above, so the command only continues if frmOpenDocs sets it.
         ' Otherwise it ends as Succeeded without touching any model or file.
         If SharedParams.GoOn = False Then
@@ -67,7 +67,6 @@ Public Class c_cmdChangeManager
         path = Me.GetType().Assembly.Location
         path2 = path.Replace("ZenveTro.dll", "")
         Dim uiapp As UIApplication = commandData.Application
-        Dim uidoc1 As UIDocument = uiapp.ActiveUIDocument
         Dim app As Autodesk.Revit.ApplicationServices.Application = uiapp.Application
 
 
@@ -248,7 +247,7 @@ Public Class c_cmdChangeManager
             For i = 1 To usedRange.RowCount - 1
                 IDList.Add(CInt(cells(i, 0).Value))
                 If Convert.ToString(cells(i, 1).Value).Contains("Mod:") Then
-                    StatusList.Add(cells(i, 1).Value.ToString().Substring(0))
+                    StatusList.Add(cells(i, 1).Value.ToString())
                     ' The full "Mod:" text has already gone into StatusList, so the model keeps
                     ' it. Only the sheet cell loses the prefix, which the later SaveAs writes out.
                     ' For example, "Mod: , Height" is tagged as "Mod: , Height" but saved as
@@ -374,13 +373,11 @@ Public Class c_cmdChangeManager
             ' False makes the links store absolute paths to the "_.rvt" copies.
             Dim revOpt As RevitLinkOptions = New RevitLinkOptions(False)
             Dim revRes As RevitLinkLoadResult = RevitLinkType.Create(uidoc3.Document, modelPath, revOpt)
-            Dim revInst As RevitLinkInstance =
-              RevitLinkInstance.Create(uidoc3.Document, revRes.ElementId)
+            RevitLinkInstance.Create(uidoc3.Document, revRes.ElementId)
             Dim modelPath2 = ModelPathUtils.ConvertUserVisiblePathToModelPath(tempFile2.Replace(".tmp", ".rvt"))
             Dim revOpt2 As RevitLinkOptions = New RevitLinkOptions(False)
             Dim revRes2 As RevitLinkLoadResult = RevitLinkType.Create(uidoc3.Document, modelPath2, revOpt2)
-            Dim revInst2 As RevitLinkInstance =
-              RevitLinkInstance.Create(uidoc3.Document, revRes2.ElementId)
+            RevitLinkInstance.Create(uidoc3.Document, revRes2.ElementId)
         Catch exp As Exception
             ' Errors here are shown but the transaction still commits, so a link that was created
             ' before the failure stays in the results model.
@@ -393,8 +390,6 @@ Public Class c_cmdChangeManager
         workbook.SaveAs(SharedParams.XLSPath, SpreadsheetGear.FileFormat.OpenXMLWorkbook)
         SharedParams.wb.ReleaseLock()
         ' Zooms every open view of the results model so both links are in frame.
-        Dim currentView As View = uidoc3.Document.ActiveView
-        Dim currentUIView As UIView = Nothing
         Dim openViews As IList(Of UIView) = uidoc3.GetOpenUIViews()
         For Each u1 As UIView In openViews
             u1.ZoomToFit()
@@ -540,31 +535,27 @@ sk:
                 Case Autodesk.Revit.DB.StorageType.None
                 Case Autodesk.Revit.DB.StorageType.Double
                     If (value.GetType().Equals(GetType(String))) Then
-                        p.[Set](Double.Parse(TryCast(value, String)))
+                        p.Set(Double.Parse(TryCast(value, String)))
                     Else
-                        p.[Set](Convert.ToDouble(value))
+                        p.Set(Convert.ToDouble(value))
                     End If
-                    Exit Select
                 Case Autodesk.Revit.DB.StorageType.Integer
                     If (value.GetType().Equals(GetType(String))) Then
-                        p.[Set](Integer.Parse(TryCast(value, String)))
+                        p.Set(Integer.Parse(TryCast(value, String)))
                     Else
-                        p.[Set](Convert.ToInt32(value))
+                        p.Set(Convert.ToInt32(value))
                     End If
-                    Exit Select
                 Case Autodesk.Revit.DB.StorageType.ElementId
                     If (value.GetType().Equals(GetType(Autodesk.Revit.DB.ElementId))) Then
-                        p.[Set](TryCast(value, Autodesk.Revit.DB.ElementId))
+                        p.Set(TryCast(value, Autodesk.Revit.DB.ElementId))
                     ElseIf (value.GetType().Equals(GetType(String))) Then
-                        p.[Set](New Autodesk.Revit.DB.ElementId(Integer.Parse(TryCast(value, String))))
+                        p.Set(New Autodesk.Revit.DB.ElementId(Integer.Parse(TryCast(value, String))))
                     Else
-                        p.[Set](New Autodesk.Revit.DB.ElementId(Convert.ToInt32(value)))
+                        p.Set(New Autodesk.Revit.DB.ElementId(Convert.ToInt32(value)))
                     End If
-                    Exit Select
 
                 Case Autodesk.Revit.DB.StorageType.String
-                    p.[Set](value.ToString())
-                    Exit Select
+                    p.Set(value.ToString())
             End Select
         Catch
             Throw New Exception("Invalid Value Input!")

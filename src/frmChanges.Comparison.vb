@@ -382,7 +382,6 @@ Partial Public Class frmChanges
         Dim pmap As BindingMap = New UIApplication(app).ActiveUIDocument.Document.ParameterBindings
 
         pmap.Insert(def, binding, group)
-        Return
     End Sub
 
     ''' <summary>
