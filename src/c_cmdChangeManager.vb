@@ -75,157 +75,157 @@ Public Class c_cmdChangeManager
         Dim tempFile1 As String = Replace(SharedParams.compFile1, ".rvt", "_.tmp", Compare:=CompareMethod.Text)
         Dim tempFile2 As String = Replace(SharedParams.compFile2, ".rvt", "_.tmp", Compare:=CompareMethod.Text)
 
-        Dim uidoc2 As UIDocument = uiapp.OpenAndActivateDocument(SharedParams.compFile1)
+        Dim uidocCurrent As UIDocument = uiapp.OpenAndActivateDocument(SharedParams.compFile1)
 
-        SharedParams.Doc1 = uidoc2.Document
+        SharedParams.Doc1 = uidocCurrent.Document
 
-        Dim tra1 As Transaction = New Transaction(uidoc2.Document, "Apply Delta Parameters")
+        Dim tra1 As Transaction = New Transaction(uidocCurrent.Document, "Apply Delta Parameters")
         tra1.Start()
 
 
         SetAndOpenExternalSharedParamFile(app, path2 & "\Shared Parameters\ZenveTro.txt")
         Dim categorySet As Autodesk.Revit.DB.CategorySet = app.Create.NewCategorySet()
 
-        Dim Cat1 = uidoc2.Document.Settings.Categories("Floors")
+        Dim Cat1 = uidocCurrent.Document.Settings.Categories("Floors")
         If SharedParams.CheckFloors = True Then
             categorySet.Insert(Cat1)
         End If
-        Dim Cat2 = uidoc2.Document.Settings.Categories("Structural Columns")
+        Dim Cat2 = uidocCurrent.Document.Settings.Categories("Structural Columns")
         If SharedParams.CheckColumns = True Then
             categorySet.Insert(Cat2)
         End If
-        Dim Cat3 = uidoc2.Document.Settings.Categories("Structural Framing")
+        Dim Cat3 = uidocCurrent.Document.Settings.Categories("Structural Framing")
         If SharedParams.CheckBeams = True Then
             categorySet.Insert(Cat3)
         End If
-        Dim Cat4 = uidoc2.Document.Settings.Categories("Walls")
+        Dim Cat4 = uidocCurrent.Document.Settings.Categories("Walls")
         If SharedParams.CheckWalls = True Then
             categorySet.Insert(Cat4)
         End If
-        Dim Cat9 = uidoc2.Document.Settings.Categories("Columns")
+        Dim Cat9 = uidocCurrent.Document.Settings.Categories("Columns")
         If SharedParams.CheckAColumns = True Then
             categorySet.Insert(Cat9)
         End If
-        Dim Cat5 = uidoc2.Document.Settings.Categories("Doors")
+        Dim Cat5 = uidocCurrent.Document.Settings.Categories("Doors")
         If SharedParams.CheckDoors = True Then
             categorySet.Insert(Cat5)
         End If
-        Dim Cat6 = uidoc2.Document.Settings.Categories("Generic Models")
+        Dim Cat6 = uidocCurrent.Document.Settings.Categories("Generic Models")
         If SharedParams.CheckGenericModels = True Then
             categorySet.Insert(Cat6)
         End If
-        Dim Cat7 = uidoc2.Document.Settings.Categories("Mass")
+        Dim Cat7 = uidocCurrent.Document.Settings.Categories("Mass")
         If SharedParams.CheckMass = True Then
             categorySet.Insert(Cat7)
         End If
-        Dim Cat8 = uidoc2.Document.Settings.Categories("Roofs")
+        Dim Cat8 = uidocCurrent.Document.Settings.Categories("Roofs")
         If SharedParams.CheckRoofs = True Then
             categorySet.Insert(Cat8)
         End If
-        Dim Cat10 = uidoc2.Document.Settings.Categories("Stairs")
+        Dim Cat10 = uidocCurrent.Document.Settings.Categories("Stairs")
         If SharedParams.CheckStairs = True Then
             categorySet.Insert(Cat10)
         End If
-        Dim Cat11 = uidoc2.Document.Settings.Categories("Structural Foundations")
+        Dim Cat11 = uidocCurrent.Document.Settings.Categories("Structural Foundations")
         If SharedParams.CheckFoundations = True Then
             categorySet.Insert(Cat11)
         End If
-        Dim Cat12 = uidoc2.Document.Settings.Categories("Windows")
+        Dim Cat12 = uidocCurrent.Document.Settings.Categories("Windows")
         If SharedParams.CheckWindows = True Then
             categorySet.Insert(Cat12)
         End If
-        Dim Cat13 = uidoc2.Document.Settings.Categories("Air Terminals")
+        Dim Cat13 = uidocCurrent.Document.Settings.Categories("Air Terminals")
         categorySet.Insert(Cat13)
-        Dim Cat14 = uidoc2.Document.Settings.Categories("Ducts")
+        Dim Cat14 = uidocCurrent.Document.Settings.Categories("Ducts")
         categorySet.Insert(Cat14)
-        Dim Cat15 = uidoc2.Document.Settings.Categories("Flex Ducts")
+        Dim Cat15 = uidocCurrent.Document.Settings.Categories("Flex Ducts")
         categorySet.Insert(Cat15)
-        Dim Cat16 = uidoc2.Document.Settings.Categories("Pipes")
+        Dim Cat16 = uidocCurrent.Document.Settings.Categories("Pipes")
         categorySet.Insert(Cat16)
-        Dim Cat17 = uidoc2.Document.Settings.Categories("Electrical Fixtures")
+        Dim Cat17 = uidocCurrent.Document.Settings.Categories("Electrical Fixtures")
         categorySet.Insert(Cat17)
-        Dim Cat18 = uidoc2.Document.Settings.Categories("Lighting Fixtures")
+        Dim Cat18 = uidocCurrent.Document.Settings.Categories("Lighting Fixtures")
         categorySet.Insert(Cat18)
         RawCreateProjectParameterFromExistingSharedParameter(app, "Delta Status", categorySet, BuiltInParameterGroup.PG_GENERAL, True)
         tra1.Commit()
         ' The binding helper writes to the active document's binding map, so each model must be
         ' opened and activated before its transaction.
-        Dim uidoc1p2 As UIDocument = uiapp.OpenAndActivateDocument(SharedParams.compFile2)
-        SharedParams.Doc2 = uidoc1p2.Document
-        Dim tra2 As Transaction = New Transaction(uidoc1p2.Document, "Apply Delta Parameters")
+        Dim uidocPrevious As UIDocument = uiapp.OpenAndActivateDocument(SharedParams.compFile2)
+        SharedParams.Doc2 = uidocPrevious.Document
+        Dim tra2 As Transaction = New Transaction(uidocPrevious.Document, "Apply Delta Parameters")
         tra2.Start()
         SetAndOpenExternalSharedParamFile(app, path2 & "\Shared Parameters\ZenveTro.txt")
         Dim categorySet2 As Autodesk.Revit.DB.CategorySet = app.Create.NewCategorySet()
-        Dim Cat19 = uidoc1p2.Document.Settings.Categories("Floors")
+        Dim Cat19 = uidocPrevious.Document.Settings.Categories("Floors")
         If SharedParams.CheckFloors = True Then
             categorySet2.Insert(Cat19)
         End If
-        Dim Cat20 = uidoc1p2.Document.Settings.Categories("Structural Columns")
+        Dim Cat20 = uidocPrevious.Document.Settings.Categories("Structural Columns")
         If SharedParams.CheckColumns = True Then
             categorySet2.Insert(Cat20)
         End If
-        Dim Cat21 = uidoc1p2.Document.Settings.Categories("Structural Framing")
+        Dim Cat21 = uidocPrevious.Document.Settings.Categories("Structural Framing")
         If SharedParams.CheckBeams = True Then
             categorySet2.Insert(Cat21)
         End If
-        Dim Cat22 = uidoc1p2.Document.Settings.Categories("Walls")
+        Dim Cat22 = uidocPrevious.Document.Settings.Categories("Walls")
         If SharedParams.CheckWalls = True Then
             categorySet2.Insert(Cat22)
         End If
-        Dim Cat23 = uidoc1p2.Document.Settings.Categories("Columns")
+        Dim Cat23 = uidocPrevious.Document.Settings.Categories("Columns")
         If SharedParams.CheckAColumns = True Then
             categorySet2.Insert(Cat23)
         End If
-        Dim Cat24 = uidoc1p2.Document.Settings.Categories("Doors")
+        Dim Cat24 = uidocPrevious.Document.Settings.Categories("Doors")
         If SharedParams.CheckDoors = True Then
             categorySet2.Insert(Cat24)
         End If
-        Dim Cat25 = uidoc1p2.Document.Settings.Categories("Generic Models")
+        Dim Cat25 = uidocPrevious.Document.Settings.Categories("Generic Models")
         If SharedParams.CheckGenericModels = True Then
             categorySet2.Insert(Cat25)
         End If
-        Dim Cat26 = uidoc1p2.Document.Settings.Categories("Mass")
+        Dim Cat26 = uidocPrevious.Document.Settings.Categories("Mass")
         If SharedParams.CheckMass = True Then
             categorySet2.Insert(Cat26)
         End If
-        Dim Cat27 = uidoc1p2.Document.Settings.Categories("Roofs")
+        Dim Cat27 = uidocPrevious.Document.Settings.Categories("Roofs")
         If SharedParams.CheckRoofs = True Then
             categorySet2.Insert(Cat27)
         End If
-        Dim Cat28 = uidoc1p2.Document.Settings.Categories("Stairs")
+        Dim Cat28 = uidocPrevious.Document.Settings.Categories("Stairs")
         If SharedParams.CheckStairs = True Then
             categorySet2.Insert(Cat28)
         End If
-        Dim Cat29 = uidoc1p2.Document.Settings.Categories("Structural Foundations")
+        Dim Cat29 = uidocPrevious.Document.Settings.Categories("Structural Foundations")
         If SharedParams.CheckFoundations = True Then
             categorySet2.Insert(Cat29)
         End If
-        Dim Cat30 = uidoc1p2.Document.Settings.Categories("Windows")
+        Dim Cat30 = uidocPrevious.Document.Settings.Categories("Windows")
         If SharedParams.CheckWindows = True Then
             categorySet2.Insert(Cat30)
         End If
-        Dim Cat31 = uidoc1p2.Document.Settings.Categories("Air Terminals")
+        Dim Cat31 = uidocPrevious.Document.Settings.Categories("Air Terminals")
         categorySet2.Insert(Cat31)
-        Dim Cat32 = uidoc1p2.Document.Settings.Categories("Ducts")
+        Dim Cat32 = uidocPrevious.Document.Settings.Categories("Ducts")
         categorySet2.Insert(Cat32)
-        Dim Cat33 = uidoc1p2.Document.Settings.Categories("Flex Ducts")
+        Dim Cat33 = uidocPrevious.Document.Settings.Categories("Flex Ducts")
         categorySet2.Insert(Cat33)
-        Dim Cat34 = uidoc1p2.Document.Settings.Categories("Pipes")
+        Dim Cat34 = uidocPrevious.Document.Settings.Categories("Pipes")
         categorySet2.Insert(Cat34)
-        Dim Cat35 = uidoc1p2.Document.Settings.Categories("Electrical Fixtures")
+        Dim Cat35 = uidocPrevious.Document.Settings.Categories("Electrical Fixtures")
         categorySet2.Insert(Cat35)
-        Dim Cat36 = uidoc1p2.Document.Settings.Categories("Lighting Fixtures")
+        Dim Cat36 = uidocPrevious.Document.Settings.Categories("Lighting Fixtures")
         categorySet2.Insert(Cat36)
         RawCreateProjectParameterFromExistingSharedParameter(app, "Delta Status", categorySet2, BuiltInParameterGroup.PG_GENERAL, True)
         tra2.Commit()
 
         ''''''Write on File 1 first
-        uidoc2 = uiapp.OpenAndActivateDocument(SharedParams.compFile1)
+        uidocCurrent = uiapp.OpenAndActivateDocument(SharedParams.compFile1)
 
-        Dim tra4 As Transaction = New Transaction(uidoc2.Document, "Apply Delta Parameter Values")
+        Dim tra4 As Transaction = New Transaction(uidocCurrent.Document, "Apply Delta Parameter Values")
         tra4.Start()
 
-        Dim UniBuild As FilteredElementCollector = BuildaUnion(uidoc2)
+        Dim UniBuild As FilteredElementCollector = BuildaUnion(uidocCurrent)
         Dim UniBuildList = UniBuild.ToElements()
 
         ' The workbook belongs to a WorkbookView, whose lock must be held while cells are read or
@@ -294,16 +294,16 @@ Public Class c_cmdChangeManager
 
         '''WRITE TO FILE 2
 
-        uidoc1p2 = uiapp.OpenAndActivateDocument(SharedParams.compFile2)
+        uidocPrevious = uiapp.OpenAndActivateDocument(SharedParams.compFile2)
 
 
-        Dim tra7 As Transaction = New Transaction(uidoc1p2.Document, "Apply Delta Parameter Values")
+        Dim tra7 As Transaction = New Transaction(uidocPrevious.Document, "Apply Delta Parameter Values")
         tra7.Start()
 
-        Dim UniBuild2p2 As FilteredElementCollector = BuildaUnion(uidoc1p2)
-        Dim UniBuildList2p2 = UniBuild2p2.ToElements()
+        Dim UniBuild2 As FilteredElementCollector = BuildaUnion(uidocPrevious)
+        Dim UniBuildList2 = UniBuild2.ToElements()
 
-        For Each ElementU In UniBuildList2p2
+        For Each ElementU In UniBuildList2
             Dim tmp_param_set As Autodesk.Revit.DB.ParameterSet = ElementU.Parameters
             For Each tmp_param As Autodesk.Revit.DB.Parameter In tmp_param_set
                 If tmp_param.Definition.Name = "Delta Status" Then
@@ -318,7 +318,7 @@ Public Class c_cmdChangeManager
 
         ' File 2 uses the same id and status lists read from the report, matched against file 2's
         ' own element ids.
-        For Each ElementU In UniBuildList2p2
+        For Each ElementU In UniBuildList2
             Dim tmp_param_set As Autodesk.Revit.DB.ParameterSet = ElementU.Parameters
             For Each tmp_param As Autodesk.Revit.DB.Parameter In tmp_param_set
                 If tmp_param.Definition.Name = "Delta Status" Then
@@ -336,8 +336,8 @@ Public Class c_cmdChangeManager
         Dim uidoc3 As UIDocument = uiapp.OpenAndActivateDocument(SharedParams.SaveAsPath)
         ' Closing with save writes the tagged values to disk. The copies made next must contain
         ' them.
-        uidoc2.Document.Close(True)
-        uidoc1p2.Document.Close(True)
+        uidocCurrent.Document.Close(True)
+        uidocPrevious.Document.Close(True)
         ' Any earlier "_.rvt" copy is deleted so the rename below has a free target.
         If My.Computer.FileSystem.FileExists(tempFile1.Replace(".tmp", ".rvt")) Then My.Computer.FileSystem.DeleteFile(tempFile1.Replace(".tmp", ".rvt"))
         My.Computer.FileSystem.CopyFile(SharedParams.compFile1, tempFile1)

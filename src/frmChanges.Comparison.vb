@@ -412,7 +412,7 @@ Partial Public Class frmChanges
 
         ' Leaves the source sheet selected rather than the newly added one.
         workbook.Worksheets(current).Select()
-        Dim Worksheet As IRange = WorkbookView1.ActiveWorkbook.Worksheets(current).UsedRange
+        Dim usedRange As IRange = WorkbookView1.ActiveWorkbook.Worksheets(current).UsedRange
         Dim Cells As IRange = workbook.Worksheets(current).Cells
         ' Output rows start at 1, under the "ID(s):" header.
         Dim currentRow As Integer = 1
@@ -420,7 +420,7 @@ Partial Public Class frmChanges
         defCells(0, 0).Value = "ID(s):"
         ' Row 0 is the header, so scanning starts at 1. Using RowCount - 1 as the last index
         ' assumes the used range starts at row 0; a 50-row range scans rows 1 to 49.
-        For j As Integer = 1 To (Worksheet.RowCount - 1)
+        For j As Integer = 1 To (usedRange.RowCount - 1)
             Dim id As Integer
             ' Rows whose column 0 is not an integer, such as category header rows, are skipped.
             If Integer.TryParse(Convert.ToString(Cells(j, 0).Value), id) Then
@@ -458,12 +458,12 @@ Partial Public Class frmChanges
             Exit Sub
         End Try
         workbook.Worksheets(current).Select()
-        Dim Worksheet As IRange = WorkbookView1.ActiveWorkbook.Worksheets(current).UsedRange
+        Dim usedRange As IRange = WorkbookView1.ActiveWorkbook.Worksheets(current).UsedRange
         Dim Cells As IRange = workbook.Worksheets(current).Cells
         Dim currentRow As Integer = 1
         Dim defCells As IRange = workbook.Worksheets(current & append).Cells
         defCells(0, 0).Value = "ID(s):"
-        For j As Integer = 1 To (Worksheet.RowCount - 1)
+        For j As Integer = 1 To (usedRange.RowCount - 1)
             Dim id As Integer
             If Integer.TryParse(Convert.ToString(Cells(j, 0).Value), id) Then
                 If Convert.ToString(Cells(j, 1).Value) = "New Element, not present in older version" Then
@@ -499,14 +499,14 @@ Partial Public Class frmChanges
             Exit Sub
         End Try
         workbook.Worksheets(current).Select()
-        Dim Worksheet As IRange = WorkbookView1.ActiveWorkbook.Worksheets(current).UsedRange
+        Dim usedRange As IRange = WorkbookView1.ActiveWorkbook.Worksheets(current).UsedRange
         Dim Cells As IRange = workbook.Worksheets(current).Cells
 
         Dim currentRow As Integer = 1
         Dim defCells As IRange = workbook.Worksheets(current & append).Cells
         defCells(0, 0).Value = "ID(s):"
         defCells(0, 1).Value = "Detected Modification:"
-        For j As Integer = 1 To (Worksheet.RowCount - 1)
+        For j As Integer = 1 To (usedRange.RowCount - 1)
             Dim id As Integer
             If Integer.TryParse(Convert.ToString(Cells(j, 0).Value), id) Then
                 ' A status that differs from these strings only in case or spacing is listed as a
