@@ -532,7 +532,7 @@ Partial Public Class frmChanges
         Dim workbook As IWorkbook = WorkbookView1.ActiveWorkbook
         Dim docs As Document() = {Rvtapp.Application.OpenDocumentFile(file1), Rvtapp.Application.OpenDocumentFile(file2)}
         Dim info As String() = {"Current Model:", file1, "Previous Model:", file2, "Date:", Date.Now.ToString(), "Mode:", If(Licensing.ActiveLic, "Licensed", "Demo")}
-        For i = 0 To 7
+        For i = 0 To info.Length - 1
             ExtractToSheet(workbook, "Info", i \ 2, i Mod 2, info(i))
         Next
         Dim sheets As New List(Of String)
